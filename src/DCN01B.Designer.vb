@@ -1,0 +1,70 @@
+Partial Class DCN01B
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents TbxDESCRPT1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxADDRESS2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxADDRESS1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxTNAME As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxCUST_NAME As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxCUST_CODE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxDC_DATE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxVAT_RATE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CbxCONSIGN_FLAG As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents TbxVAT_NO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxDC_NO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA01_INVNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA08_INVNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA07_INVNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA06_INVNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA05_INVNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA04_INVNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA02_INVNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA10_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA09_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA08_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA07_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA06_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA05_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA04_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA03_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA02_WT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA10_QTY As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA09_QTY As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA08_QTY As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA07_QTY As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA06_QTY As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxA05_QTY As DevExpress.XtraEditors.TextEdit
+#End Region
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class PELNODEX10D
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tbx_PRCUNIT08 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Tbx_PRCUNIT07 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DataSet1 As System.Data.DataSet
+    Friend WithEvents DataTable1 As System.Data.DataTable
+    Friend WithEvents DataColumn1 As System.Data.DataColumn
+    Friend WithEvents DataColumn2 As System.Data.DataColumn
+    Friend WithEvents DataColumn3 As System.Data.DataColumn
+    Friend WithEvents DataColumn4 As System.Data.DataColumn
+    Friend WithEvents DataColumn5 As System.Data.DataColumn
+    Friend WithEvents DataColumn6 As System.Data.DataColumn
+    Friend WithEvents DataColumn7 As System.Data.DataColumn
+    Friend WithEvents DataColumn8 As System.Data.DataColumn
+    Friend WithEvents colPACKAGING_NO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMAT_SPEC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSIZE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colINV_QTY As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colINV_WT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPRICE_UNIT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPRICE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DataColumn9 As System.Data.DataColumn
+    Friend WithEvents DataColumn10 As System.Data.DataColumn
+    Friend WithEvents DataColumn11 As System.Data.DataColumn
+    Friend WithEvents DataColumn12 As System.Data.DataColumn
+    Friend WithEvents DataColumn13 As System.Data.DataColumn
+    Friend WithEvents DataColumn14 As System.Data.DataColumn
+    Friend WithEvents DataColumn15 As System.Data.DataColumn
+    Friend WithEvents colITEM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents colINV_AMT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents TbxCreditLine As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxCreditUse As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents TBXOLDINVAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxInvCreditUse As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TBXBfCreditUse As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReportViewerMini1 As TALRAZO.ReportViewerMini
+    Friend WithEvents BtnReload As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+End Class

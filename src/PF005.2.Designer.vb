@@ -1,0 +1,4 @@
+Partial Class PF005
+    Inherits System.Windows.Forms.Form
+
+End Class
