@@ -173,15 +173,15 @@ Partial Public Class MainMenu
         Dim f As New PF007
         f.Show()
     End Sub
-    Private Sub NavCSR008D_LinkClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs)
+    Private Sub NavCSR008D_LinkClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavCSR008D_2.LinkClicked
         Dim frm As New ReportForm("CSR008D")
         frm.Show()
     End Sub
-    Private Sub NavCSR008E_LinkClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs)
+    Private Sub NavCSR008E_LinkClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavCSR008E_2.LinkClicked
         Dim frm As New ReportForm("CSR008E")
         frm.Show()
     End Sub
-    Private Sub NavCSR008F_LinkClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs)
+    Private Sub NavCSR008F_LinkClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavCSR008F_2.LinkClicked
         Dim frm As New ReportForm("CSR008F")
         frm.Show()
     End Sub
