@@ -1,0 +1,38 @@
+''' <summary>
+''' Typed wrapper over the CSR060A report layout.
+''' </summary>
+Public Class CSR060A
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CSR060A.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "TALRAZO.CSR060A.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' do nothing
+        End Set
+    End Property
+
+End Class
