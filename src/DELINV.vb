@@ -1,0 +1,12 @@
+''' <summary>
+''' The DELINV screen that the main menu opens. Nothing else in the program says what it holds, so
+''' it is a plain form titled with its code.
+''' </summary>
+Public Class DELINV
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "DELINV"
+    End Sub
+
+End Class
