@@ -5,13 +5,6 @@
 -- row; an output parameter of its caller is filled from the column of the same name.
 -- Every seed row goes in only when its key is not there yet, so the file can be loaded again.
 
--- The document register: one row per invoice or note, with its amounts (net and VAT), so that the
--- receivable of a customer can be summed, and the flags the billing screens test.
-ALTER TABLE CS_INVOICE_NEW ADD COLUMN IF NOT EXISTS TRANS_AMT numeric(18,2);
-ALTER TABLE CS_INVOICE_NEW ADD COLUMN IF NOT EXISTS VAT_AMT numeric(18,2);
-ALTER TABLE CS_INVOICE_NEW ADD COLUMN IF NOT EXISTS CANCEL_FLAG char(1);
-ALTER TABLE CS_INVOICE_NEW ADD COLUMN IF NOT EXISTS RCV_FLAG char(1);
-
 -- dbo.CAL_DUEDATE(customer, document date, 'D'): the due date by the customer's credit term.
 -- The term is CS_CUSTOMER_CREDIT.CREDIT_TERM, else CS_CUSTOMER.CREDIT (days). It counts from the
 -- document date ('D', the only mode the program passes), or from the end of that month when the
