@@ -56,7 +56,7 @@ $$ LANGUAGE plpgsql STABLE;
 -- dated up to that day, net and VAT; a credit note (type '4') counts against it. Never NULL.
 CREATE OR REPLACE FUNCTION GET_AR_AMT_BY_CUST(p_cust varchar, p_date timestamp)
 RETURNS numeric AS $$
-    SELECT COALESCE((SELECT SUM(CC.OLD_AR_AMT) FROM CS_CUSTOMER_CREDIT CC WHERE CC.CUST_CODE = p_cust), 0)
+    SELECT round(COALESCE((SELECT SUM(CC.OLD_AR_AMT) FROM CS_CUSTOMER_CREDIT CC WHERE CC.CUST_CODE = p_cust), 0)
          + COALESCE((SELECT SUM(CASE N.TRANS_TYPE WHEN '4' THEN -1 ELSE 1 END
                                 * (COALESCE(N.TRANS_AMT, 0) + COALESCE(N.VAT_AMT, 0)))
                        FROM CS_INVOICE_NEW N
@@ -67,7 +67,7 @@ RETURNS numeric AS $$
                                        WHEN '1' THEN (SELECT I.INV_DATE FROM CS_INVOICE I WHERE I.INV_NO = N.TRANS_NO)
                                        WHEN '2' THEN (SELECT G.INV_DATE FROM CS_GEN_INVOICE G WHERE G.INV_NO = N.TRANS_NO)
                                        ELSE (SELECT D.DC_DATE FROM CS_DN_CN D WHERE D.DC_NO = N.TRANS_NO)
-                                     END, p_date) <= p_date), 0);
+                                     END, p_date) <= p_date), 0), 2);
 $$ LANGUAGE sql STABLE;
 
 -- The register row of a document (type '1' tax invoice, '2' general invoice): made on the first save,

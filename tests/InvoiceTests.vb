@@ -1,0 +1,457 @@
+Imports System.Reflection
+Imports TALRAZO
+
+' The invoice screens as the main menu opens them: PELNODEX10D (tax invoice from a D/O, J12-J16),
+' PELNODEX18 (general invoice, J17-J21), UNLOCK1 and the plain DELINV forms; then the rules they
+' rest on. Each test makes its own customer, D/O and invoice rows.
+Public Class InvoiceTests
+    Implements IDisposable
+
+    Private ReadOnly boxes As New MessageBoxWatcher()
+    Private ReadOnly forms As New List(Of Form)
+
+    ' A D/O of this month (the 5th): 1250.4 kg at 32.50 a kg and 200 pieces at 15.00 a piece,
+    ' 43638.00 before VAT.
+    Private Shared ReadOnly DoDate As Date = New Date(Date.Today.Year, Date.Today.Month, 5)
+
+    Public Sub New()
+        TestConfiguration.Load()
+        Configuration.LoginUser = "00001"
+        Configuration.LoginManagerFlag = "*"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In forms
+            f.Close()
+            f.Dispose()
+        Next
+        boxes.Dispose()
+    End Sub
+
+    ' ---- the screens as the menu opens them ----
+
+    Private Function OpenTaxInvoice(ByVal invNo As String) As PELNODEX10D
+        Dim f As New PELNODEX10D
+        f.TRACKAGE_ONLY = False
+        f.Show()
+        forms.Add(f)
+        f.TbxINV_NO.Text = invNo
+        LeaveBox(f.TbxINV_NO)
+        Return f
+    End Function
+
+    Private Function OpenGeneralInvoice() As PELNODEX18
+        Dim f As New PELNODEX18
+        f.Show()
+        forms.Add(f)
+        Return f
+    End Function
+
+    ' Leaving a box as a user does: every handler of its Leave event runs.
+    Private Shared Sub LeaveBox(ByVal box As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ' Types a value into a grid cell as a user does.
+    Private Shared Sub EditCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer, ByVal field As String, ByVal value As Object)
+        For Each col As DataGridViewColumn In grid.Columns
+            If col.DataPropertyName = field Then grid.Rows(row).Cells(col.Index).Value = value
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ' ---- rows ----
+
+    Private Shared Sub Customer(ByVal code As String, ByVal creditLine As Decimal)
+        TestDb.Execute("DELETE FROM CS_CUSTOMER_CREDIT WHERE CUST_CODE = @C", "@C", code)
+        TestDb.Execute("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = @C", "@C", code)
+        TestDb.Execute("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME, OFFICE, ADDRESS1, ADDRESS2, VAT_RATE, CREDIT, CREDIT_LINE) " &
+                       "VALUES (@C, 'INVOICE TEST CO., LTD.', 'HEAD OFFICE', '1 TEST RD.', 'BANGKOK 10100', 7, 30, @L)",
+                       "@C", code, "@L", creditLine)
+    End Sub
+
+    Private Shared Sub ForgetInvoice(ByVal no As String)
+        For Each t As String In {"CS_INVOICE_ITEM", "CS_INVOICE", "CS_GEN_INVOICE_ITEM", "CS_GEN_INVOICE"}
+            TestDb.Execute("DELETE FROM " & t & " WHERE INV_NO = @N", "@N", no)
+        Next
+        TestDb.Execute("DELETE FROM CS_INVOICE_NEW WHERE TRANS_NO = @N", "@N", no)
+    End Sub
+
+    ' A D/O of customer T10 (credit line one million) with its two lines, and no invoice yet.
+    Private Shared Function DeliveryOrder(ByVal no As String, Optional ByVal cust As String = "T10",
+                                          Optional ByVal creditLine As Decimal = 1000000D) As String
+        Customer(cust, creditLine)
+        ForgetInvoice(no)
+        TestDb.Execute("DELETE FROM CS_DO_ITEM WHERE DO_NO = @N", "@N", no)
+        TestDb.Execute("DELETE FROM CS_DO WHERE DO_NO = @N", "@N", no)
+        TestDb.Execute("INSERT INTO CS_DO (DO_NO, DO_TYPE, DO_DATE, OUT_DATE, CONTRACT_NO, ORDER_NO, CUST_PO_NO, CUST_CODE, REMARKS, USER_ID, UPDATE_TIME) " &
+                       "VALUES (@N, '1', @D, @D, 'CT-1', 'OR-1', 'PO-1', @C, 'GATE 2', '00001', @D)",
+                       "@N", no, "@D", DoDate, "@C", cust)
+        TestDb.Execute("INSERT INTO CS_DO_ITEM (DO_NO, ITEM, PACK_NO, MAT_NO, DO_QTY, DO_WT, UNIT_PRICE, UNIT_PRICE_TYPE, MAT_CODE, SIZE) VALUES " &
+                       "(@N, 1, @N || '-P1', 'M1', 10, 1250.4, 32.50, 'KGS', 'H-SPCC', '1.00X1219XC'), " &
+                       "(@N, 2, @N || '-P2', 'M2', 200, 480, 15.00, 'PCS', 'H-SPHC', '2.30X100X200')", "@N", no)
+        Return no
+    End Function
+
+    Private Shared Function Dmy(ByVal d As Date) As String
+        Return d.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ' ---- PELNODEX10D: tax invoice ----
+
+    <Fact>
+    Public Sub J12_DeliveryOrderLoadsAsNewInvoice()
+        Dim f As PELNODEX10D = OpenTaxInvoice(DeliveryOrder("T-IV12"))
+
+        Assert.Equal("T10", f.TbxCUST_CODE.Text)
+        Assert.Equal("30", f.TbxCREDIT.Text)
+        Assert.Equal(Dmy(DoDate), f.TbxINV_DATE.Text)
+        Assert.Equal(Dmy(DoDate.AddDays(30)), f.TbxDUE_DATE.Text)
+        Assert.Equal("", f.TbxRUNNING.Text)
+        Assert.Equal(2, f.GridView1.RowCount)
+        Assert.Equal("43638.00", f.TbxINV_AMT.Text)
+        Assert.Equal("3054.66", f.TbxVAT_AMT.Text)
+        Assert.Equal("46692.66", f.TbxTOTAL_AMT.Text)
+        Assert.True(f.BtnUpdate.Enabled)
+        Assert.Empty(boxes.Texts)
+    End Sub
+
+    <Fact>
+    Public Sub J12_SavedInvoiceLoadsWithItsOwnLinesAndNumber()
+        Dim no As String = DeliveryOrder("T-IV12B")
+        TestDb.Execute("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, DUE_DATE, CUST_CODE, INV_AMT, BOI, VAT_PCT, USER_ID, UPDATE_DATE) " &
+                       "VALUES (@N, @D, @D, 'T10', 500, '99990001', 10, '00001', @D)", "@N", no, "@D", DoDate.AddDays(1))
+        TestDb.Execute("INSERT INTO CS_INVOICE_ITEM (INV_NO, ITEM, PACK_NO, INV_QTY, INV_WT, PRICE, INV_AMT, PRC_TYPE) " &
+                       "VALUES (@N, 1, @N || '-P1', 10, 1000, 0.5, 500, '2')", "@N", no)
+
+        Dim f As PELNODEX10D = OpenTaxInvoice(no)
+
+        Assert.Equal("99990001", f.TbxRUNNING.Text)
+        Assert.Equal("10.00", f.TbxVAT_RATE.Text)
+        Assert.Equal(Dmy(DoDate.AddDays(1)), f.TbxINV_DATE.Text)
+        Assert.Equal(1, f.GridView1.RowCount)
+        Assert.Equal("500.00", f.TbxINV_AMT.Text)
+        Assert.Equal("550.00", f.TbxTOTAL_AMT.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J13_EditedPriceUnitAndRateRecalculateTheInvoice()
+        Dim f As PELNODEX10D = OpenTaxInvoice(DeliveryOrder("T-IV13"))
+
+        EditCell(f.GridControl1, 1, "PRICE", "20")
+        Assert.Equal("4000.00", f.DataTable1.Rows(1)("INV_AMT").ToString)
+        Assert.Equal("44638.00", f.TbxINV_AMT.Text)
+
+        EditCell(f.GridControl1, 1, "PRICE_UNIT", "LOT")
+        Assert.Equal("20.00", f.DataTable1.Rows(1)("INV_AMT").ToString)
+
+        f.TbxVAT_RATE.Text = "10"
+        LeaveBox(f.TbxVAT_RATE)
+        Assert.Equal("40658.00", f.TbxINV_AMT.Text)
+        Assert.Equal("4065.80", f.TbxVAT_AMT.Text)
+        Assert.Equal("44723.80", f.TbxTOTAL_AMT.Text)
+
+        ' Another day of the D/O's month gives another due date.
+        f.TbxINV_DATE.Text = Dmy(DoDate.AddDays(2))
+        LeaveBox(f.TbxINV_DATE)
+        Assert.Equal(Dmy(DoDate.AddDays(32)), f.TbxDUE_DATE.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J14_ReloadTakesTheDeliveryOrdersCurrentPrices()
+        Dim no As String = DeliveryOrder("T-IV14")
+        Dim f As PELNODEX10D = OpenTaxInvoice(no)
+        TestDb.Execute("UPDATE CS_DO_ITEM SET UNIT_PRICE = 40 WHERE DO_NO = @N AND ITEM = 1", "@N", no)
+
+        f.BtnReload.PerformClick()
+
+        Assert.Equal(2, f.GridView1.RowCount)
+        Assert.Equal(50016D, CDec(f.DataTable1.Rows(0)("INV_AMT")))
+        Assert.Equal("53016.00", f.TbxINV_AMT.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J15_SaveWritesHeaderLinesAndLockThenPrints()
+        Dim no As String = DeliveryOrder("T-IV15")
+        Dim f As PELNODEX10D = OpenTaxInvoice(no)
+        EditCell(f.GridControl1, 1, "PRICE", "20")
+
+        f.BtnUpdate.PerformClick()
+
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", boxes.Texts)
+        Assert.Matches("^" & DoDate.ToString("yyMM") & "[0-9]{4}$", f.TbxRUNNING.Text)
+        Assert.False(f.BtnUpdate.Enabled)
+        Assert.Equal(44638D, CDec(TestDb.Scalar("SELECT INV_AMT FROM CS_INVOICE WHERE INV_NO = @N", "@N", no)))
+        Assert.Equal(f.TbxRUNNING.Text, TestDb.Scalar("SELECT BOI FROM CS_INVOICE WHERE INV_NO = @N", "@N", no))
+        Assert.Equal(4000D, CDec(TestDb.Scalar("SELECT INV_AMT FROM CS_INVOICE_ITEM WHERE INV_NO = @N AND ITEM = 2", "@N", no)))
+        Assert.Equal("1", TestDb.Scalar("SELECT PRC_TYPE FROM CS_INVOICE_ITEM WHERE INV_NO = @N AND ITEM = 2", "@N", no))
+        Assert.Equal("*", TestDb.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '1' AND TRANS_NO = @N", "@N", no))
+        Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
+        Assert.Contains("PELNODEX10D_FORM", f.ReportViewerMini1.CrystalReportViewer1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J16_ViewReportShowsTheInvoiceForm()
+        Dim no As String = DeliveryOrder("T-IV16")
+        Dim f As PELNODEX10D = OpenTaxInvoice(no)
+
+        f.BtnViewReport.PerformClick()
+
+        Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
+        Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
+        Assert.False(f.ReportViewerMini1.CrystalReportViewer1.DisplayToolbar)
+    End Sub
+
+    ' ---- PELNODEX18: general invoice ----
+
+    <Fact>
+    Public Sub J17_GeneralInvoiceLoadsWithItsLines()
+        Customer("T18", 1000000D)
+        ForgetInvoice("T-GI17")
+        TestDb.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, VAT_NO, INV_DATE, VAT_PCT, INV_AMT, VAT_AMT, DEPOSIT_AMT, CUST_CODE, CUST_NAME, SCRAP_FLAG, USER_ID, UPDATE_DATE) " &
+                       "VALUES ('T-GI17', 'V-17', @D, 7, 1000, 70, 0, 'T18', 'INVOICE TEST CO., LTD.', '*', '00001', @D)", "@D", DoDate)
+        TestDb.Execute("INSERT INTO CS_GEN_INVOICE_ITEM (INV_NO, ITEM, DESCRPT, INV_QTY, INV_PRICE, INV_AMT) VALUES " &
+                       "('T-GI17', 1, 'SCRAP STEEL', 2, 400, 800), ('T-GI17', 2, 'TRANSPORT', 1, 200, 200)")
+        Dim f As PELNODEX18 = OpenGeneralInvoice()
+
+        f.TbxINV_NO.Text = "T-GI17"
+        LeaveBox(f.TbxINV_NO)
+
+        Assert.Equal("V-17", f.TbxVAT_NO.Text)
+        Assert.Equal("T18", f.TbxCUST_CODE.Text)
+        Assert.True(f.CbxScrap.Checked)
+        Assert.Equal("SCRAP STEEL", f.TbxA01_DESCRPT.Text)
+        Assert.Equal("TRANSPORT", f.TbxA02_DESCRPT.Text)
+        Assert.Equal("3.000", f.TbxTotal_QTY.Text)
+        Assert.Equal("1070.00", f.TbxTTOTAL.Text)
+        Assert.True(f.BtnUpdate.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub J18_CustomerLookupFillsNameAddressAndVatRate()
+        Customer("T18", 1000000D)
+        Dim f As PELNODEX18 = OpenGeneralInvoice()
+
+        f.TbxCUST_CODE.Text = "T18"
+        LeaveBox(f.TbxCUST_CODE)
+
+        Assert.Equal("INVOICE TEST CO., LTD.", f.TbxCUST_NAME.Text)
+        Assert.Equal("HEAD OFFICE", f.TbxTNAME.Text)
+        Assert.Equal("1 TEST RD.", f.TbxADDRESS1.Text)
+        Assert.Equal(7D, CDec(f.TbxVAT_RATE.Text))
+        Assert.Equal("1000000.00", f.TbxCreditLine.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J19_LinesDepositAndVatMakeTheTotal()
+        Customer("T18", 1000000D)
+        Dim f As PELNODEX18 = OpenGeneralInvoice()
+        f.TbxCUST_CODE.Text = "T18"
+        LeaveBox(f.TbxCUST_CODE)
+
+        f.TbxA01_DESCRPT.Text = "CUTTING SERVICE"
+        f.TbxA01_QTY.Text = "2.5"
+        LeaveBox(f.TbxA01_QTY)
+        f.TbxA01_Price.Text = "400"
+        LeaveBox(f.TbxA01_Price)
+        f.TbxDeposit.Text = "200"
+        LeaveBox(f.TbxDeposit)
+
+        Assert.Equal("1000.00", f.TbxA01_AMT.Text)
+        Assert.Equal("2.500", f.TbxTotal_QTY.Text)
+        Assert.Equal("800.00", f.TbxTAMT.Text)
+        Assert.Equal("56.00", f.TbxVAT.Text)
+        Assert.Equal("856.00", f.TbxTTOTAL.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J20_SaveNumbersTheInvoiceLocksItAndPrints()
+        Customer("T18", 1000000D)
+        Dim f As PELNODEX18 = OpenGeneralInvoice()
+        f.TbxCUST_CODE.Text = "T18"
+        LeaveBox(f.TbxCUST_CODE)
+        f.TbxA01_DESCRPT.Text = "CUTTING SERVICE"
+        f.TbxA01_QTY.Text = "2"
+        f.TbxA01_Price.Text = "500"
+        LeaveBox(f.TbxA01_Price)
+
+        f.BtnUpdate.PerformClick()
+
+        Dim no As String = f.TbxINV_NO.Text
+        Assert.Matches("^GI" & Date.Today.ToString("yyMM") & "[0-9]{4}$", no)
+        Assert.Equal(no, f.TbxVAT_NO.Text)
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", boxes.Texts)
+        Assert.False(f.BtnUpdate.Enabled)
+        Assert.Equal(1000D, CDec(TestDb.Scalar("SELECT INV_AMT FROM CS_GEN_INVOICE WHERE INV_NO = @N", "@N", no)))
+        Assert.Equal("CUTTING SERVICE", TestDb.Scalar("SELECT DESCRPT FROM CS_GEN_INVOICE_ITEM WHERE INV_NO = @N AND ITEM = 1", "@N", no))
+        Assert.Equal("*", TestDb.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '2' AND TRANS_NO = @N", "@N", no))
+        Assert.Equal("1070.00", f.TbxTTOTAL.Text)
+        Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
+        ForgetInvoice(no)
+    End Sub
+
+    <Fact>
+    Public Sub J21_ViewReportShowsTheGeneralInvoiceForm()
+        Dim f As PELNODEX18 = OpenGeneralInvoice()
+        f.TbxINV_NO.Text = "T-GI21"
+
+        f.SimpleButton1.PerformClick()
+
+        Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
+        Assert.Contains("PELNODEX018_01", f.ReportViewerMini1.CrystalReportViewer1.Text)
+        Assert.Contains("InvNo = T-GI21", f.ReportViewerMini1.CrystalReportViewer1.Text)
+    End Sub
+
+    ' ---- UNLOCK1 and the plain forms ----
+
+    <Fact>
+    Public Sub Unlock1ClearsTheLockOfAnInvoice()
+        Dim no As String = DeliveryOrder("T-IVUL")
+        TestDb.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, LOCK_FLAG) " &
+                       "SELECT @N, '1', ACC_BRANCH_CODE, 'T10', '*' FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'", "@N", no)
+        Dim f As New UNLOCK1
+        f.Show()
+        forms.Add(f)
+
+        f.TbxInvNo.Text = no
+        f.BtnCheck.PerformClick()
+        Assert.Equal("LOCKED", f.LblStatus.Text)
+        f.BtnUnlock.PerformClick()
+
+        Assert.Equal("NOT LOCKED", f.LblStatus.Text)
+        Assert.False(f.BtnUnlock.Enabled)
+        Assert.Equal(DBNull.Value, TestDb.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_NO = @N", "@N", no))
+        ' The invoice screen can save it again.
+        Assert.True(OpenTaxInvoice(no).BtnUpdate.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DelinvFormsOpenTitledWithTheirCodes()
+        For Each f As Form In New Form() {New DELINV, New DELINV3, New DELINV4}
+            f.Show()
+            forms.Add(f)
+        Next
+        Assert.Equal("DELINV DELINV3 DELINV4", String.Join(" ", forms.ConvertAll(Function(f) f.Text)))
+    End Sub
+
+    ' ---- the rules the jobs rest on ----
+
+    <Fact>
+    Public Sub CancelledDeliveryOrderOrInvoiceCannotBeSaved()
+        Dim cancelledDo As String = DeliveryOrder("T-IVCD")
+        TestDb.Execute("UPDATE CS_DO SET CANCEL_FLAG = '*' WHERE DO_NO = @N", "@N", cancelledDo)
+        Dim f As PELNODEX10D = OpenTaxInvoice(cancelledDo)
+        Assert.Contains("DO-NO นี้ได้ถูกยกเลิกแล้ว", boxes.Texts)
+        Assert.Equal("", f.TbxCUST_CODE.Text)
+        Assert.Equal(0, f.GridView1.RowCount)
+
+        Dim cancelledInv As String = DeliveryOrder("T-IVCI")
+        TestDb.Execute("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT_PCT, CANCEL_FLAG) VALUES (@N, @D, 'T10', 0, 7, '*')",
+                       "@N", cancelledInv, "@D", DoDate)
+        Dim g As PELNODEX10D = OpenTaxInvoice(cancelledInv)
+        Assert.Equal("T10", g.TbxCUST_CODE.Text)
+        Assert.False(g.BtnUpdate.Enabled)
+
+        Customer("T18", 1000000D)
+        ForgetInvoice("T-GICX")
+        TestDb.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, CANCEL_FLAG) VALUES ('T-GICX', @D, 'T18', '*')", "@D", DoDate)
+        Dim h As PELNODEX18 = OpenGeneralInvoice()
+        h.TbxINV_NO.Text = "T-GICX"
+        LeaveBox(h.TbxINV_NO)
+        Assert.Contains("INVOICE-NO นี้ได้ถูกยกเลิกแล้ว", boxes.Texts)
+        Assert.Equal("", h.TbxCUST_CODE.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LockedMonthOrInvoiceKeepsSaveOff()
+        ' A D/O of a locked month.
+        Dim no As String = DeliveryOrder("T-IVLM")
+        Dim lockedMonth As New Date(2001, 2, 5)
+        TestDb.Execute("UPDATE CS_DO SET DO_DATE = @D WHERE DO_NO = @N", "@N", no, "@D", lockedMonth)
+        TestDb.Execute("DELETE FROM CS_YEARMONTH_LOCK WHERE LOCK_YEAR = 2001 AND LOCK_MONTH = 2")
+        TestDb.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, ACCOUNT_LOCK_FLAG) VALUES (2001, 2, '*')")
+        Try
+            Dim f As PELNODEX10D = OpenTaxInvoice(no)
+            Assert.Contains("LOCK ประมวลผลข้อมูลแล้ว แก้ไขไม่ได้", boxes.Texts)
+            Assert.False(f.BtnUpdate.Enabled)
+        Finally
+            TestDb.Execute("DELETE FROM CS_YEARMONTH_LOCK WHERE LOCK_YEAR = 2001 AND LOCK_MONTH = 2")
+        End Try
+
+        ' A locked general invoice.
+        Customer("T18", 1000000D)
+        ForgetInvoice("T-GILK")
+        TestDb.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT_AMT) VALUES ('T-GILK', @D, 'T18', 100, 7)", "@D", DoDate)
+        TestDb.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, LOCK_FLAG) " &
+                       "SELECT 'T-GILK', '2', ACC_BRANCH_CODE, 'T18', '*' FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'")
+        Dim g As PELNODEX18 = OpenGeneralInvoice()
+        g.TbxINV_NO.Text = "T-GILK"
+        LeaveBox(g.TbxINV_NO)
+        Assert.Contains("Invoice Lock แล้ว ไม่สามารถ Print หรือ Save ได้", boxes.Texts)
+        Assert.False(g.BtnUpdate.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceDateMustStayInTheDeliveryOrdersMonth()
+        Dim f As PELNODEX10D = OpenTaxInvoice(DeliveryOrder("T-IVDT"))
+
+        f.TbxINV_DATE.Text = Dmy(DoDate.AddMonths(1))
+        LeaveBox(f.TbxINV_DATE)
+
+        Assert.Contains("ห้ามเปลี่ยนแปลงเดือนหรือปีของ INV DATE", boxes.Texts)
+        Assert.Equal(Dmy(DoDate), f.TbxINV_DATE.Text)
+        Assert.Equal(Dmy(DoDate.AddDays(30)), f.TbxDUE_DATE.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CreditLineCountsTheCustomersOpenInvoices()
+        ' Customer T11 may owe 90000.00: an open invoice of 46692.66 and this D/O's 46692.66 are too much.
+        Dim second As String = DeliveryOrder("T-IVCR2", "T11", 90000D)
+        Dim first As String = "T-IVCR1"
+        ForgetInvoice(first)
+        TestDb.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, TRANS_AMT, VAT_AMT) " &
+                       "SELECT @N, '1', ACC_BRANCH_CODE, 'T11', 43638.00, 3054.66 FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'", "@N", first)
+
+        Dim f As PELNODEX10D = OpenTaxInvoice(second)
+        Assert.Equal("46692.66", f.TBXBfCreditUse.Text)
+        Assert.Contains("Customer's credit is over maximum credit line.", boxes.Texts)
+        Assert.False(f.BtnUpdate.Enabled)
+
+        ' Once the open one is received, it no longer counts.
+        TestDb.Execute("UPDATE CS_INVOICE_NEW SET RCV_FLAG = '*' WHERE TRANS_NO = @N", "@N", first)
+        Dim g As PELNODEX10D = OpenTaxInvoice(second)
+        Assert.Equal("0.00", g.TBXBfCreditUse.Text)
+        Assert.True(g.BtnUpdate.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub FailedLineRollsBackTheWholeInvoice()
+        Dim no As String = DeliveryOrder("T-IVRB")
+        Dim f As PELNODEX10D = OpenTaxInvoice(no)
+        ' The second pack leaves the D/O after the screen loaded it.
+        TestDb.Execute("DELETE FROM CS_DO_ITEM WHERE DO_NO = @N AND ITEM = 2", "@N", no)
+
+        f.BtnUpdate.PerformClick()
+
+        Assert.Contains(boxes.Texts, Function(t) t.Contains("is not on D/O"))
+        Assert.Equal("", f.TbxINV_NO.Text)
+        Assert.Equal(0L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CS_INVOICE WHERE INV_NO = @N", "@N", no)))
+        Assert.Equal(0L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CS_INVOICE_ITEM WHERE INV_NO = @N", "@N", no)))
+        Assert.Equal(0L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CS_INVOICE_NEW WHERE TRANS_NO = @N", "@N", no)))
+    End Sub
+
+    <Fact>
+    Public Sub NewGeneralInvoiceMayNotTakeASystemNumber()
+        ForgetInvoice("GI-MINE")
+        Dim f As PELNODEX18 = OpenGeneralInvoice()
+
+        f.TbxINV_NO.Text = "GI-MINE"
+        LeaveBox(f.TbxINV_NO)
+
+        Assert.Equal("", f.TbxINV_NO.Text)
+        Assert.Equal("", f.TbxVAT_NO.Text)
+        Assert.Contains(boxes.Texts, Function(t) t.StartsWith("รูปแบบหมายเลขใบแจ้งหนี้"))
+    End Sub
+
+End Class
