@@ -35,8 +35,7 @@ Public Class InvoiceTests
         f.TRACKAGE_ONLY = False
         f.Show()
         forms.Add(f)
-        f.TbxINV_NO.Text = invNo
-        LeaveBox(f.TbxINV_NO)
+        TypeIn(f.TbxINV_NO, invNo)
         Return f
     End Function
 
@@ -47,9 +46,12 @@ Public Class InvoiceTests
         Return f
     End Function
 
-    ' Leaving a box as a user does: every handler of its Leave event runs.
-    Private Shared Sub LeaveBox(ByVal box As Control)
-        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {EventArgs.Empty})
+    ' Types into a box and goes on to the form's CLEAR button, as a user does: the box's Leave
+    ' handlers run.
+    Private Shared Sub TypeIn(ByVal box As Control, ByVal text As String)
+        box.Focus()
+        box.Text = text
+        box.FindForm().Controls.Find("BtnClear", True)(0).Focus()
         Application.DoEvents()
     End Sub
 
@@ -146,15 +148,13 @@ Public Class InvoiceTests
         EditCell(f.GridControl1, 1, "PRICE_UNIT", "LOT")
         Assert.Equal("20.00", f.DataTable1.Rows(1)("INV_AMT").ToString)
 
-        f.TbxVAT_RATE.Text = "10"
-        LeaveBox(f.TbxVAT_RATE)
+        TypeIn(f.TbxVAT_RATE, "10")
         Assert.Equal("40658.00", f.TbxINV_AMT.Text)
         Assert.Equal("4065.80", f.TbxVAT_AMT.Text)
         Assert.Equal("44723.80", f.TbxTOTAL_AMT.Text)
 
         ' Another day of the D/O's month gives another due date.
-        f.TbxINV_DATE.Text = Dmy(DoDate.AddDays(2))
-        LeaveBox(f.TbxINV_DATE)
+        TypeIn(f.TbxINV_DATE, Dmy(DoDate.AddDays(2)))
         Assert.Equal(Dmy(DoDate.AddDays(32)), f.TbxDUE_DATE.Text)
     End Sub
 
@@ -215,8 +215,7 @@ Public Class InvoiceTests
                        "('T-GI17', 1, 'SCRAP STEEL', 2, 400, 800), ('T-GI17', 2, 'TRANSPORT', 1, 200, 200)")
         Dim f As PELNODEX18 = OpenGeneralInvoice()
 
-        f.TbxINV_NO.Text = "T-GI17"
-        LeaveBox(f.TbxINV_NO)
+        TypeIn(f.TbxINV_NO, "T-GI17")
 
         Assert.Equal("V-17", f.TbxVAT_NO.Text)
         Assert.Equal("T18", f.TbxCUST_CODE.Text)
@@ -233,8 +232,7 @@ Public Class InvoiceTests
         Customer("T18", 1000000D)
         Dim f As PELNODEX18 = OpenGeneralInvoice()
 
-        f.TbxCUST_CODE.Text = "T18"
-        LeaveBox(f.TbxCUST_CODE)
+        TypeIn(f.TbxCUST_CODE, "T18")
 
         Assert.Equal("INVOICE TEST CO., LTD.", f.TbxCUST_NAME.Text)
         Assert.Equal("HEAD OFFICE", f.TbxTNAME.Text)
@@ -247,16 +245,12 @@ Public Class InvoiceTests
     Public Sub J19_LinesDepositAndVatMakeTheTotal()
         Customer("T18", 1000000D)
         Dim f As PELNODEX18 = OpenGeneralInvoice()
-        f.TbxCUST_CODE.Text = "T18"
-        LeaveBox(f.TbxCUST_CODE)
+        TypeIn(f.TbxCUST_CODE, "T18")
 
         f.TbxA01_DESCRPT.Text = "CUTTING SERVICE"
-        f.TbxA01_QTY.Text = "2.5"
-        LeaveBox(f.TbxA01_QTY)
-        f.TbxA01_Price.Text = "400"
-        LeaveBox(f.TbxA01_Price)
-        f.TbxDeposit.Text = "200"
-        LeaveBox(f.TbxDeposit)
+        TypeIn(f.TbxA01_QTY, "2.5")
+        TypeIn(f.TbxA01_Price, "400")
+        TypeIn(f.TbxDeposit, "200")
 
         Assert.Equal("1000.00", f.TbxA01_AMT.Text)
         Assert.Equal("2.500", f.TbxTotal_QTY.Text)
@@ -269,12 +263,10 @@ Public Class InvoiceTests
     Public Sub J20_SaveNumbersTheInvoiceLocksItAndPrints()
         Customer("T18", 1000000D)
         Dim f As PELNODEX18 = OpenGeneralInvoice()
-        f.TbxCUST_CODE.Text = "T18"
-        LeaveBox(f.TbxCUST_CODE)
+        TypeIn(f.TbxCUST_CODE, "T18")
         f.TbxA01_DESCRPT.Text = "CUTTING SERVICE"
         f.TbxA01_QTY.Text = "2"
-        f.TbxA01_Price.Text = "500"
-        LeaveBox(f.TbxA01_Price)
+        TypeIn(f.TbxA01_Price, "500")
 
         f.BtnUpdate.PerformClick()
 
@@ -357,8 +349,7 @@ Public Class InvoiceTests
         ForgetInvoice("T-GICX")
         TestDb.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, CANCEL_FLAG) VALUES ('T-GICX', @D, 'T18', '*')", "@D", DoDate)
         Dim h As PELNODEX18 = OpenGeneralInvoice()
-        h.TbxINV_NO.Text = "T-GICX"
-        LeaveBox(h.TbxINV_NO)
+        TypeIn(h.TbxINV_NO, "T-GICX")
         Assert.Contains("INVOICE-NO นี้ได้ถูกยกเลิกแล้ว", boxes.Texts)
         Assert.Equal("", h.TbxCUST_CODE.Text)
     End Sub
@@ -386,8 +377,7 @@ Public Class InvoiceTests
         TestDb.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, LOCK_FLAG) " &
                        "SELECT 'T-GILK', '2', ACC_BRANCH_CODE, 'T18', '*' FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'")
         Dim g As PELNODEX18 = OpenGeneralInvoice()
-        g.TbxINV_NO.Text = "T-GILK"
-        LeaveBox(g.TbxINV_NO)
+        TypeIn(g.TbxINV_NO, "T-GILK")
         Assert.Contains("Invoice Lock แล้ว ไม่สามารถ Print หรือ Save ได้", boxes.Texts)
         Assert.False(g.BtnUpdate.Enabled)
     End Sub
@@ -396,8 +386,7 @@ Public Class InvoiceTests
     Public Sub InvoiceDateMustStayInTheDeliveryOrdersMonth()
         Dim f As PELNODEX10D = OpenTaxInvoice(DeliveryOrder("T-IVDT"))
 
-        f.TbxINV_DATE.Text = Dmy(DoDate.AddMonths(1))
-        LeaveBox(f.TbxINV_DATE)
+        TypeIn(f.TbxINV_DATE, Dmy(DoDate.AddMonths(1)))
 
         Assert.Contains("ห้ามเปลี่ยนแปลงเดือนหรือปีของ INV DATE", boxes.Texts)
         Assert.Equal(Dmy(DoDate), f.TbxINV_DATE.Text)
@@ -446,8 +435,7 @@ Public Class InvoiceTests
         ForgetInvoice("GI-MINE")
         Dim f As PELNODEX18 = OpenGeneralInvoice()
 
-        f.TbxINV_NO.Text = "GI-MINE"
-        LeaveBox(f.TbxINV_NO)
+        TypeIn(f.TbxINV_NO, "GI-MINE")
 
         Assert.Equal("", f.TbxINV_NO.Text)
         Assert.Equal("", f.TbxVAT_NO.Text)
