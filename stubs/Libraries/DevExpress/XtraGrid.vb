@@ -138,6 +138,17 @@ Namespace DevExpress.XtraGrid
             SelectionMode = DataGridViewSelectionMode.FullRowSelect
             MultiSelect = False
             MyBase.DataSource = _binding
+            AddHandler _binding.ListChanged, AddressOf ListChanged
+        End Sub
+
+        ''' <summary>Rows were loaded or added: with rows and none focused, the first row takes the focus.</summary>
+        Private Sub ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            Dim loaded As Boolean = e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.ItemAdded
+            If loaded AndAlso CurrentCell Is Nothing AndAlso _binding.Count > 0 AndAlso Rows.Count = _binding.Count Then
+                FocusedRow = 0
+            Else
+                CheckFocusedRow()
+            End If
         End Sub
 
         Public Property MainView As BaseView
