@@ -134,6 +134,28 @@ Namespace DevExpress.XtraEditors
 
         Public Property EnterMoveNextControl As Boolean
 
+        ''' <summary>The position of the text in the list, or -1; -1 clears the text.</summary>
+        Public Overrides Property SelectedIndex As Integer
+            Get
+                Dim t As String = Text
+                For i As Integer = 0 To Items.Count - 1
+                    If GetItemText(Items(i)) = t Then Return i
+                Next
+                Return -1
+            End Get
+            Set(ByVal value As Integer)
+                If value < 0 OrElse value >= Items.Count Then
+                    MyBase.SelectedIndex = -1
+                    Text = ""
+                    Exit Property
+                End If
+                ' The list may still mark a position whose text was replaced: moving off it first
+                ' brings the item's text back and raises SelectedIndexChanged.
+                If MyBase.SelectedIndex = value AndAlso Text <> GetItemText(Items(value)) Then MyBase.SelectedIndex = -1
+                MyBase.SelectedIndex = value
+            End Set
+        End Property
+
         Private ReadOnly Property TypingBlocked As Boolean
             Get
                 Return _properties.ReadOnly OrElse _properties.TextEditStyle <> TextEditStyles.Standard

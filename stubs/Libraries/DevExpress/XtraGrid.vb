@@ -336,6 +336,27 @@ Namespace DevExpress.XtraGrid
             Invalidate()
         End Sub
 
+        ''' <summary>A look-up cell shows the DisplayMember of the list row whose ValueMember is the cell value.</summary>
+        Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
+            Dim c As GridColumn = ColumnOf(e.ColumnIndex)
+            Dim item As RepositoryItemLookUpEdit = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemLookUpEdit))
+            If item IsNot Nothing AndAlso e.Value IsNot Nothing AndAlso Not IsDBNull(e.Value) Then
+                Dim list As DataTable = TryCast(item.DataSource, DataTable)
+                Dim value As Object = e.Value
+                e.Value = item.NullText
+                If list IsNot Nothing AndAlso list.Columns.Contains(item.ValueMember) AndAlso list.Columns.Contains(item.DisplayMember) Then
+                    For Each r As DataRow In list.Rows
+                        If r(item.ValueMember).ToString() = value.ToString() Then
+                            e.Value = r(item.DisplayMember).ToString()
+                            Exit For
+                        End If
+                    Next
+                End If
+                e.FormattingApplied = True
+            End If
+            MyBase.OnCellFormatting(e)
+        End Sub
+
         Friend Function ColumnOf(ByVal index As Integer) As GridColumn
             If index < 0 OrElse index >= Columns.Count Then Return Nothing
             Return TryCast(Columns(index).Tag, GridColumn)
@@ -763,6 +784,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Function CellText(ByVal rowHandle As Integer, ByVal col As DataGridViewColumn) As String
+            If rowHandle < GridControl.Rows.Count Then Return If(GridControl.Rows(rowHandle).Cells(col.Index).FormattedValue, "").ToString()
             Dim v As Object = GetRowCellValue(rowHandle, col.DataPropertyName)
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
             Dim format As String = col.DefaultCellStyle.Format
