@@ -302,8 +302,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public Event SelectedIndexChanged As EventHandler
-
         Public Property SelectedIndex As Integer
             Get
                 For i As Integer = 0 To _buttons.Count - 1
@@ -341,12 +339,10 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Private Sub ShowValue()
-            Dim before As Integer = SelectedIndex
             Dim index As Integer = IndexOfValue(_value)
             For i As Integer = 0 To _buttons.Count - 1
                 _buttons(i).Checked = (i = index)
             Next
-            If SelectedIndex <> before Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
 
         Private Sub ItemsChanged(ByVal sender As Object, ByVal e As EventArgs)

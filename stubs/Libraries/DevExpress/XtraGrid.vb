@@ -72,7 +72,7 @@ Namespace DevExpress.XtraGrid
 
         Public Property SummaryType As SummaryItemType = SummaryItemType.None
         Public Property DisplayFormat As String = ""
-        Public Property FieldName As String = ""
+        Friend FieldName As String = ""
 
         Public ReadOnly Property SummaryValue As Object
             Get
@@ -387,10 +387,9 @@ Namespace DevExpress.XtraGrid
         Private Sub CheckFocusedRow()
             Dim now As Integer = If(CurrentCell Is Nothing OrElse CurrentCell.RowIndex >= _binding.Count, InvalidRowHandle, CurrentCell.RowIndex)
             If now = _lastFocused Then Exit Sub
-            Dim before As Integer = _lastFocused
             _lastFocused = now
             Dim view As ColumnView = TryCast(_mainView, ColumnView)
-            If view IsNot Nothing Then view.RaiseFocusedRowChanged(New FocusedRowChangedEventArgs(before, now))
+            If view IsNot Nothing Then view.RaiseFocusedRowChanged(New FocusedRowChangedEventArgs(now))
         End Sub
 
         Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
@@ -409,7 +408,7 @@ Namespace DevExpress.XtraGrid
             Dim view As ColumnView = TryCast(_mainView, ColumnView)
             Dim c As GridColumn = ColumnOf(e.ColumnIndex)
             If view IsNot Nothing AndAlso c IsNot Nothing AndAlso e.RowIndex >= 0 Then
-                view.RaiseCellValueChanged(New CellValueChangedEventArgs(e.RowIndex, c, Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
+                view.RaiseCellValueChanged(New CellValueChangedEventArgs(e.RowIndex, c))
             End If
         End Sub
 
@@ -491,12 +490,10 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
 
-        Public Sub New(ByVal prevFocusedRowHandle As Integer, ByVal focusedRowHandle As Integer)
-            Me.PrevFocusedRowHandle = prevFocusedRowHandle
+        Public Sub New(ByVal focusedRowHandle As Integer)
             Me.FocusedRowHandle = focusedRowHandle
         End Sub
 
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
         Public ReadOnly Property FocusedRowHandle As Integer
     End Class
 
@@ -505,15 +502,13 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class CellValueChangedEventArgs
         Inherits EventArgs
 
-        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
+        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn)
             Me.RowHandle = rowHandle
             Me.Column = column
-            Me.Value = value
         End Sub
 
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property Value As Object
     End Class
 
     Public Delegate Sub CellValueChangedEventHandler(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
@@ -882,12 +877,6 @@ Namespace DevExpress.XtraGrid.Columns
                     If String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase) Then Return c
                 Next
                 Return Nothing
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _columns.Count
             End Get
         End Property
 

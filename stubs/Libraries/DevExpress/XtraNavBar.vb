@@ -9,12 +9,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Class NavBarLinkEventArgs
         Inherits EventArgs
-
-        Public Sub New(ByVal item As NavBarItem)
-            Me.Item = item
-        End Sub
-
-        Public ReadOnly Property Item As NavBarItem
     End Class
 
     Public Delegate Sub NavBarLinkEventHandler(ByVal sender As Object, ByVal e As NavBarLinkEventArgs)
@@ -25,13 +19,6 @@ Namespace DevExpress.XtraNavBar
         Private _caption As String = ""
         Private _enabled As Boolean = True
         Friend Event Changed As EventHandler
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal caption As String)
-            _caption = caption
-        End Sub
 
         Public Property Name As String = ""
 
@@ -61,7 +48,7 @@ Namespace DevExpress.XtraNavBar
         ''' <summary>What a click on one of the item's links does.</summary>
         Friend Sub Click()
             If Not _enabled Then Exit Sub
-            Dim e As New NavBarLinkEventArgs(Me)
+            Dim e As New NavBarLinkEventArgs
             RaiseEvent LinkPressed(Me, e)
             RaiseEvent LinkClicked(Me, e)
         End Sub
@@ -78,23 +65,6 @@ Namespace DevExpress.XtraNavBar
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
-        Public Sub Add(ByVal item As NavBarItem)
-            _items.Add(item)
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _items.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As NavBarItem
-            Get
-                Return _items(index)
-            End Get
-        End Property
-
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _items.GetEnumerator()
         End Function
@@ -109,11 +79,6 @@ Namespace DevExpress.XtraNavBar
 
         Public Sub New()
             AddHandler _itemLinks.Changed, Sub(s, e) RaiseEvent Changed(Me, e)
-        End Sub
-
-        Public Sub New(ByVal caption As String)
-            Me.New()
-            _caption = caption
         End Sub
 
         Public Property Name As String = ""
@@ -146,23 +111,6 @@ Namespace DevExpress.XtraNavBar
             _groups.AddRange(groups)
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
-
-        Public Sub Add(ByVal group As NavBarGroup)
-            _groups.Add(group)
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _groups.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As NavBarGroup
-            Get
-                Return _groups(index)
-            End Get
-        End Property
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _groups.GetEnumerator()
