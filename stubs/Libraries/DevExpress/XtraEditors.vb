@@ -80,6 +80,10 @@ Namespace DevExpress.XtraEditors
             _isModified = False
         End Sub
 
+        Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+            Return (EnterMoveNextControl AndAlso keyData = Keys.Enter) OrElse MyBase.IsInputKey(keyData)
+        End Function
+
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Not e.Handled Then
@@ -162,6 +166,10 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+            Return (EnterMoveNextControl AndAlso keyData = Keys.Enter) OrElse MyBase.IsInputKey(keyData)
+        End Function
+
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Not e.Handled Then
@@ -233,6 +241,10 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property EnterMoveNextControl As Boolean
+
+        Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+            Return (EnterMoveNextControl AndAlso keyData = Keys.Enter) OrElse MyBase.IsInputKey(keyData)
+        End Function
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
