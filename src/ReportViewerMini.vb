@@ -27,14 +27,18 @@ Public Class ReportViewerMini
         Dim lcont As Integer
         Dim kind As Integer
 
-        For lcont = 0 To dummyPrintDoc.PrinterSettings.PaperSizes.Count - 1
-            If dummyPrintDoc.PrinterSettings.PaperSizes(lcont).PaperName = PaparSize Then
-                ' The private kind field is read because the public Kind property reports
-                ' driver-specific sizes only as Custom.
-                kind = dummyPrintDoc.PrinterSettings.PaperSizes(lcont).GetType().GetField("kind", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dummyPrintDoc.PrinterSettings.PaperSizes(lcont))
-                Exit For
-            End If
-        Next
+        Try
+            For lcont = 0 To dummyPrintDoc.PrinterSettings.PaperSizes.Count - 1
+                If dummyPrintDoc.PrinterSettings.PaperSizes(lcont).PaperName = PaparSize Then
+                    ' The private kind field is read because the public Kind property reports
+                    ' driver-specific sizes only as Custom.
+                    kind = dummyPrintDoc.PrinterSettings.PaperSizes(lcont).GetType().GetField("kind", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dummyPrintDoc.PrinterSettings.PaperSizes(lcont))
+                    Exit For
+                End If
+            Next
+        Catch ex As System.Drawing.Printing.InvalidPrinterException
+            ' With no printer installed there are no paper names to match.
+        End Try
 
         ' If no paper name matches, kind is still 0 and 0 is assigned.
         ActiveReport.PrintOptions.PaperSize = kind
