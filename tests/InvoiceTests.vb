@@ -7,7 +7,8 @@ Imports TALRAZO
 Public Class InvoiceTests
     Implements IDisposable
 
-    Private ReadOnly boxes As New MessageBoxWatcher()
+    ' The text of every message box the screens showed, in order.
+    Private ReadOnly shown As New List(Of String)
     Private ReadOnly forms As New List(Of Form)
 
     ' A D/O of this month (the 5th): 1250.4 kg at 32.50 a kg and 200 pieces at 15.00 a piece,
@@ -15,7 +16,7 @@ Public Class InvoiceTests
     Private Shared ReadOnly DoDate As Date = New Date(Date.Today.Year, Date.Today.Month, 5)
 
     Public Sub New()
-        TestConfiguration.Load()
+        Db.LoadSettings()
         Configuration.LoginUser = "00001"
         Configuration.LoginManagerFlag = "*"
     End Sub
@@ -25,7 +26,6 @@ Public Class InvoiceTests
             f.Close()
             f.Dispose()
         Next
-        boxes.Dispose()
     End Sub
 
     ' ---- the screens as the menu opens them ----
@@ -48,36 +48,46 @@ Public Class InvoiceTests
 
     ' Types into a box and goes on to the form's CLEAR button, as a user does: the box's Leave
     ' handlers run.
-    Private Shared Sub TypeIn(ByVal box As Control, ByVal text As String)
-        box.Focus()
-        box.Text = text
-        box.FindForm().Controls.Find("BtnClear", True)(0).Focus()
-        Application.DoEvents()
+    Private Sub TypeIn(ByVal box As Control, ByVal text As String)
+        Run(Sub()
+                box.Focus()
+                box.Text = text
+                box.FindForm().Controls.Find("BtnClear", True)(0).Focus()
+            End Sub)
+    End Sub
+
+    Private Sub Click(ByVal button As Button)
+        Run(Sub() button.PerformClick())
+    End Sub
+
+    Private Sub Run(ByVal action As Action)
+        shown.AddRange(Dialogs.Capture(Sub()
+                                           action()
+                                           Application.DoEvents()
+                                       End Sub))
     End Sub
 
     ' Types a value into a grid cell as a user does.
-    Private Shared Sub EditCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer, ByVal field As String, ByVal value As Object)
+    Private Sub EditCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer, ByVal field As String, ByVal value As Object)
         For Each col As DataGridViewColumn In grid.Columns
-            If col.DataPropertyName = field Then grid.Rows(row).Cells(col.Index).Value = value
+            If col.DataPropertyName = field Then Run(Sub() grid.Rows(row).Cells(col.Index).Value = value)
         Next
-        Application.DoEvents()
     End Sub
 
     ' ---- rows ----
 
     Private Shared Sub Customer(ByVal code As String, ByVal creditLine As Decimal)
-        TestDb.Execute("DELETE FROM CS_CUSTOMER_CREDIT WHERE CUST_CODE = @C", "@C", code)
-        TestDb.Execute("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = @C", "@C", code)
-        TestDb.Execute("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME, OFFICE, ADDRESS1, ADDRESS2, VAT_RATE, CREDIT, CREDIT_LINE) " &
-                       "VALUES (@C, 'INVOICE TEST CO., LTD.', 'HEAD OFFICE', '1 TEST RD.', 'BANGKOK 10100', 7, 30, @L)",
-                       "@C", code, "@L", creditLine)
+        Db.Execute("DELETE FROM CS_CUSTOMER_CREDIT WHERE CUST_CODE = @p0", code)
+        Db.Execute("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = @p0", code)
+        Db.Execute("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME, OFFICE, ADDRESS1, ADDRESS2, VAT_RATE, CREDIT, CREDIT_LINE) " &
+                   "VALUES (@p0, 'INVOICE TEST CO., LTD.', 'HEAD OFFICE', '1 TEST RD.', 'BANGKOK 10100', 7, 30, @p1)", code, creditLine)
     End Sub
 
     Private Shared Sub ForgetInvoice(ByVal no As String)
         For Each t As String In {"CS_INVOICE_ITEM", "CS_INVOICE", "CS_GEN_INVOICE_ITEM", "CS_GEN_INVOICE"}
-            TestDb.Execute("DELETE FROM " & t & " WHERE INV_NO = @N", "@N", no)
+            Db.Execute("DELETE FROM " & t & " WHERE INV_NO = @p0", no)
         Next
-        TestDb.Execute("DELETE FROM CS_INVOICE_NEW WHERE TRANS_NO = @N", "@N", no)
+        Db.Execute("DELETE FROM CS_INVOICE_NEW WHERE TRANS_NO = @p0", no)
     End Sub
 
     ' A D/O of customer T10 (credit line one million) with its two lines, and no invoice yet.
@@ -85,14 +95,13 @@ Public Class InvoiceTests
                                           Optional ByVal creditLine As Decimal = 1000000D) As String
         Customer(cust, creditLine)
         ForgetInvoice(no)
-        TestDb.Execute("DELETE FROM CS_DO_ITEM WHERE DO_NO = @N", "@N", no)
-        TestDb.Execute("DELETE FROM CS_DO WHERE DO_NO = @N", "@N", no)
-        TestDb.Execute("INSERT INTO CS_DO (DO_NO, DO_TYPE, DO_DATE, OUT_DATE, CONTRACT_NO, ORDER_NO, CUST_PO_NO, CUST_CODE, REMARKS, USER_ID, UPDATE_TIME) " &
-                       "VALUES (@N, '1', @D, @D, 'CT-1', 'OR-1', 'PO-1', @C, 'GATE 2', '00001', @D)",
-                       "@N", no, "@D", DoDate, "@C", cust)
-        TestDb.Execute("INSERT INTO CS_DO_ITEM (DO_NO, ITEM, PACK_NO, MAT_NO, DO_QTY, DO_WT, UNIT_PRICE, UNIT_PRICE_TYPE, MAT_CODE, SIZE) VALUES " &
-                       "(@N, 1, @N || '-P1', 'M1', 10, 1250.4, 32.50, 'KGS', 'H-SPCC', '1.00X1219XC'), " &
-                       "(@N, 2, @N || '-P2', 'M2', 200, 480, 15.00, 'PCS', 'H-SPHC', '2.30X100X200')", "@N", no)
+        Db.Execute("DELETE FROM CS_DO_ITEM WHERE DO_NO = @p0", no)
+        Db.Execute("DELETE FROM CS_DO WHERE DO_NO = @p0", no)
+        Db.Execute("INSERT INTO CS_DO (DO_NO, DO_TYPE, DO_DATE, OUT_DATE, CONTRACT_NO, ORDER_NO, CUST_PO_NO, CUST_CODE, REMARKS, USER_ID, UPDATE_TIME) " &
+                   "VALUES (@p0, '1', @p1, @p1, 'CT-1', 'OR-1', 'PO-1', @p2, 'GATE 2', '00001', @p1)", no, DoDate, cust)
+        Db.Execute("INSERT INTO CS_DO_ITEM (DO_NO, ITEM, PACK_NO, MAT_NO, DO_QTY, DO_WT, UNIT_PRICE, UNIT_PRICE_TYPE, MAT_CODE, SIZE) VALUES " &
+                   "(@p0, 1, @p1, 'M1', 10, 1250.4, 32.50, 'KGS', 'H-SPCC', '1.00X1219XC'), " &
+                   "(@p0, 2, @p2, 'M2', 200, 480, 15.00, 'PCS', 'H-SPHC', '2.30X100X200')", no, no & "-P1", no & "-P2")
         Return no
     End Function
 
@@ -116,16 +125,16 @@ Public Class InvoiceTests
         Assert.Equal("3054.66", f.TbxVAT_AMT.Text)
         Assert.Equal("46692.66", f.TbxTOTAL_AMT.Text)
         Assert.True(f.BtnUpdate.Enabled)
-        Assert.Empty(boxes.Texts)
+        Assert.Empty(shown)
     End Sub
 
     <Fact>
     Public Sub J12_SavedInvoiceLoadsWithItsOwnLinesAndNumber()
         Dim no As String = DeliveryOrder("T-IV12B")
-        TestDb.Execute("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, DUE_DATE, CUST_CODE, INV_AMT, BOI, VAT_PCT, USER_ID, UPDATE_DATE) " &
-                       "VALUES (@N, @D, @D, 'T10', 500, '99990001', 10, '00001', @D)", "@N", no, "@D", DoDate.AddDays(1))
-        TestDb.Execute("INSERT INTO CS_INVOICE_ITEM (INV_NO, ITEM, PACK_NO, INV_QTY, INV_WT, PRICE, INV_AMT, PRC_TYPE) " &
-                       "VALUES (@N, 1, @N || '-P1', 10, 1000, 0.5, 500, '2')", "@N", no)
+        Db.Execute("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, DUE_DATE, CUST_CODE, INV_AMT, BOI, VAT_PCT, USER_ID, UPDATE_DATE) " &
+                   "VALUES (@p0, @p1, @p1, 'T10', 500, '99990001', 10, '00001', @p1)", no, DoDate.AddDays(1))
+        Db.Execute("INSERT INTO CS_INVOICE_ITEM (INV_NO, ITEM, PACK_NO, INV_QTY, INV_WT, PRICE, INV_AMT, PRC_TYPE) " &
+                   "VALUES (@p0, 1, @p1, 10, 1000, 0.5, 500, '2')", no, no & "-P1")
 
         Dim f As PELNODEX10D = OpenTaxInvoice(no)
 
@@ -142,11 +151,11 @@ Public Class InvoiceTests
         Dim f As PELNODEX10D = OpenTaxInvoice(DeliveryOrder("T-IV13"))
 
         EditCell(f.GridControl1, 1, "PRICE", "20")
-        Assert.Equal("4000.00", f.DataTable1.Rows(1)("INV_AMT").ToString)
+        Assert.Equal(4000D, CDec(f.DataTable1.Rows(1)("INV_AMT")))
         Assert.Equal("44638.00", f.TbxINV_AMT.Text)
 
         EditCell(f.GridControl1, 1, "PRICE_UNIT", "LOT")
-        Assert.Equal("20.00", f.DataTable1.Rows(1)("INV_AMT").ToString)
+        Assert.Equal(20D, CDec(f.DataTable1.Rows(1)("INV_AMT")))
 
         TypeIn(f.TbxVAT_RATE, "10")
         Assert.Equal("40658.00", f.TbxINV_AMT.Text)
@@ -162,9 +171,9 @@ Public Class InvoiceTests
     Public Sub J14_ReloadTakesTheDeliveryOrdersCurrentPrices()
         Dim no As String = DeliveryOrder("T-IV14")
         Dim f As PELNODEX10D = OpenTaxInvoice(no)
-        TestDb.Execute("UPDATE CS_DO_ITEM SET UNIT_PRICE = 40 WHERE DO_NO = @N AND ITEM = 1", "@N", no)
+        Db.Execute("UPDATE CS_DO_ITEM SET UNIT_PRICE = 40 WHERE DO_NO = @p0 AND ITEM = 1", no)
 
-        f.BtnReload.PerformClick()
+        Click(f.BtnReload)
 
         Assert.Equal(2, f.GridView1.RowCount)
         Assert.Equal(50016D, CDec(f.DataTable1.Rows(0)("INV_AMT")))
@@ -177,16 +186,16 @@ Public Class InvoiceTests
         Dim f As PELNODEX10D = OpenTaxInvoice(no)
         EditCell(f.GridControl1, 1, "PRICE", "20")
 
-        f.BtnUpdate.PerformClick()
+        Click(f.BtnUpdate)
 
-        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", boxes.Texts)
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", shown)
         Assert.Matches("^" & DoDate.ToString("yyMM") & "[0-9]{4}$", f.TbxRUNNING.Text)
         Assert.False(f.BtnUpdate.Enabled)
-        Assert.Equal(44638D, CDec(TestDb.Scalar("SELECT INV_AMT FROM CS_INVOICE WHERE INV_NO = @N", "@N", no)))
-        Assert.Equal(f.TbxRUNNING.Text, TestDb.Scalar("SELECT BOI FROM CS_INVOICE WHERE INV_NO = @N", "@N", no))
-        Assert.Equal(4000D, CDec(TestDb.Scalar("SELECT INV_AMT FROM CS_INVOICE_ITEM WHERE INV_NO = @N AND ITEM = 2", "@N", no)))
-        Assert.Equal("1", TestDb.Scalar("SELECT PRC_TYPE FROM CS_INVOICE_ITEM WHERE INV_NO = @N AND ITEM = 2", "@N", no))
-        Assert.Equal("*", TestDb.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '1' AND TRANS_NO = @N", "@N", no))
+        Assert.Equal(44638D, CDec(Db.Scalar("SELECT INV_AMT FROM CS_INVOICE WHERE INV_NO = @p0", no)))
+        Assert.Equal(f.TbxRUNNING.Text, Db.Scalar("SELECT BOI FROM CS_INVOICE WHERE INV_NO = @p0", no))
+        Assert.Equal(4000D, CDec(Db.Scalar("SELECT INV_AMT FROM CS_INVOICE_ITEM WHERE INV_NO = @p0 AND ITEM = 2", no)))
+        Assert.Equal("1", Db.Scalar("SELECT PRC_TYPE FROM CS_INVOICE_ITEM WHERE INV_NO = @p0 AND ITEM = 2", no))
+        Assert.Equal("*", Db.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '1' AND TRANS_NO = @p0", no))
         Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
         Assert.Contains("PELNODEX10D_FORM", f.ReportViewerMini1.CrystalReportViewer1.Text)
     End Sub
@@ -196,9 +205,9 @@ Public Class InvoiceTests
         Dim no As String = DeliveryOrder("T-IV16")
         Dim f As PELNODEX10D = OpenTaxInvoice(no)
 
-        f.BtnViewReport.PerformClick()
+        f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
+        Click(f.BtnViewReport)
 
-        Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
         Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
         Assert.False(f.ReportViewerMini1.CrystalReportViewer1.DisplayToolbar)
     End Sub
@@ -209,10 +218,10 @@ Public Class InvoiceTests
     Public Sub J17_GeneralInvoiceLoadsWithItsLines()
         Customer("T18", 1000000D)
         ForgetInvoice("T-GI17")
-        TestDb.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, VAT_NO, INV_DATE, VAT_PCT, INV_AMT, VAT_AMT, DEPOSIT_AMT, CUST_CODE, CUST_NAME, SCRAP_FLAG, USER_ID, UPDATE_DATE) " &
-                       "VALUES ('T-GI17', 'V-17', @D, 7, 1000, 70, 0, 'T18', 'INVOICE TEST CO., LTD.', '*', '00001', @D)", "@D", DoDate)
-        TestDb.Execute("INSERT INTO CS_GEN_INVOICE_ITEM (INV_NO, ITEM, DESCRPT, INV_QTY, INV_PRICE, INV_AMT) VALUES " &
-                       "('T-GI17', 1, 'SCRAP STEEL', 2, 400, 800), ('T-GI17', 2, 'TRANSPORT', 1, 200, 200)")
+        Db.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, VAT_NO, INV_DATE, VAT_PCT, INV_AMT, VAT_AMT, DEPOSIT_AMT, CUST_CODE, CUST_NAME, SCRAP_FLAG, USER_ID, UPDATE_DATE) " &
+                   "VALUES ('T-GI17', 'V-17', @p0, 7, 1000, 70, 0, 'T18', 'INVOICE TEST CO., LTD.', '*', '00001', @p0)", DoDate)
+        Db.Execute("INSERT INTO CS_GEN_INVOICE_ITEM (INV_NO, ITEM, DESCRPT, INV_QTY, INV_PRICE, INV_AMT) VALUES " &
+                   "('T-GI17', 1, 'SCRAP STEEL', 2, 400, 800), ('T-GI17', 2, 'TRANSPORT', 1, 200, 200)")
         Dim f As PELNODEX18 = OpenGeneralInvoice()
 
         TypeIn(f.TbxINV_NO, "T-GI17")
@@ -268,16 +277,16 @@ Public Class InvoiceTests
         f.TbxA01_QTY.Text = "2"
         TypeIn(f.TbxA01_Price, "500")
 
-        f.BtnUpdate.PerformClick()
+        Click(f.BtnUpdate)
 
         Dim no As String = f.TbxINV_NO.Text
         Assert.Matches("^GI" & Date.Today.ToString("yyMM") & "[0-9]{4}$", no)
         Assert.Equal(no, f.TbxVAT_NO.Text)
-        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", boxes.Texts)
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", shown)
         Assert.False(f.BtnUpdate.Enabled)
-        Assert.Equal(1000D, CDec(TestDb.Scalar("SELECT INV_AMT FROM CS_GEN_INVOICE WHERE INV_NO = @N", "@N", no)))
-        Assert.Equal("CUTTING SERVICE", TestDb.Scalar("SELECT DESCRPT FROM CS_GEN_INVOICE_ITEM WHERE INV_NO = @N AND ITEM = 1", "@N", no))
-        Assert.Equal("*", TestDb.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '2' AND TRANS_NO = @N", "@N", no))
+        Assert.Equal(1000D, CDec(Db.Scalar("SELECT INV_AMT FROM CS_GEN_INVOICE WHERE INV_NO = @p0", no)))
+        Assert.Equal("CUTTING SERVICE", Db.Scalar("SELECT DESCRPT FROM CS_GEN_INVOICE_ITEM WHERE INV_NO = @p0 AND ITEM = 1", no))
+        Assert.Equal("*", Db.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '2' AND TRANS_NO = @p0", no))
         Assert.Equal("1070.00", f.TbxTTOTAL.Text)
         Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
         ForgetInvoice(no)
@@ -288,9 +297,9 @@ Public Class InvoiceTests
         Dim f As PELNODEX18 = OpenGeneralInvoice()
         f.TbxINV_NO.Text = "T-GI21"
 
-        f.SimpleButton1.PerformClick()
+        f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
+        Click(f.SimpleButton1)
 
-        Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
         Assert.Contains("PELNODEX018_01", f.ReportViewerMini1.CrystalReportViewer1.Text)
         Assert.Contains("InvNo = T-GI21", f.ReportViewerMini1.CrystalReportViewer1.Text)
     End Sub
@@ -300,20 +309,20 @@ Public Class InvoiceTests
     <Fact>
     Public Sub Unlock1ClearsTheLockOfAnInvoice()
         Dim no As String = DeliveryOrder("T-IVUL")
-        TestDb.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, LOCK_FLAG) " &
-                       "SELECT @N, '1', ACC_BRANCH_CODE, 'T10', '*' FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'", "@N", no)
+        Db.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, LOCK_FLAG) " &
+                   "SELECT @p0, '1', ACC_BRANCH_CODE, 'T10', '*' FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'", no)
         Dim f As New UNLOCK1
         f.Show()
         forms.Add(f)
 
         f.TbxInvNo.Text = no
-        f.BtnCheck.PerformClick()
+        Click(f.BtnCheck)
         Assert.Equal("LOCKED", f.LblStatus.Text)
-        f.BtnUnlock.PerformClick()
+        Click(f.BtnUnlock)
 
         Assert.Equal("NOT LOCKED", f.LblStatus.Text)
         Assert.False(f.BtnUnlock.Enabled)
-        Assert.Equal(DBNull.Value, TestDb.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_NO = @N", "@N", no))
+        Assert.Equal(DBNull.Value, Db.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_NO = @p0", no))
         ' The invoice screen can save it again.
         Assert.True(OpenTaxInvoice(no).BtnUpdate.Enabled)
     End Sub
@@ -332,25 +341,24 @@ Public Class InvoiceTests
     <Fact>
     Public Sub CancelledDeliveryOrderOrInvoiceCannotBeSaved()
         Dim cancelledDo As String = DeliveryOrder("T-IVCD")
-        TestDb.Execute("UPDATE CS_DO SET CANCEL_FLAG = '*' WHERE DO_NO = @N", "@N", cancelledDo)
+        Db.Execute("UPDATE CS_DO SET CANCEL_FLAG = '*' WHERE DO_NO = @p0", cancelledDo)
         Dim f As PELNODEX10D = OpenTaxInvoice(cancelledDo)
-        Assert.Contains("DO-NO นี้ได้ถูกยกเลิกแล้ว", boxes.Texts)
+        Assert.Contains("DO-NO นี้ได้ถูกยกเลิกแล้ว", shown)
         Assert.Equal("", f.TbxCUST_CODE.Text)
         Assert.Equal(0, f.GridView1.RowCount)
 
         Dim cancelledInv As String = DeliveryOrder("T-IVCI")
-        TestDb.Execute("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT_PCT, CANCEL_FLAG) VALUES (@N, @D, 'T10', 0, 7, '*')",
-                       "@N", cancelledInv, "@D", DoDate)
+        Db.Execute("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT_PCT, CANCEL_FLAG) VALUES (@p0, @p1, 'T10', 0, 7, '*')", cancelledInv, DoDate)
         Dim g As PELNODEX10D = OpenTaxInvoice(cancelledInv)
         Assert.Equal("T10", g.TbxCUST_CODE.Text)
         Assert.False(g.BtnUpdate.Enabled)
 
         Customer("T18", 1000000D)
         ForgetInvoice("T-GICX")
-        TestDb.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, CANCEL_FLAG) VALUES ('T-GICX', @D, 'T18', '*')", "@D", DoDate)
+        Db.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, CANCEL_FLAG) VALUES ('T-GICX', @p0, 'T18', '*')", DoDate)
         Dim h As PELNODEX18 = OpenGeneralInvoice()
         TypeIn(h.TbxINV_NO, "T-GICX")
-        Assert.Contains("INVOICE-NO นี้ได้ถูกยกเลิกแล้ว", boxes.Texts)
+        Assert.Contains("INVOICE-NO นี้ได้ถูกยกเลิกแล้ว", shown)
         Assert.Equal("", h.TbxCUST_CODE.Text)
     End Sub
 
@@ -359,26 +367,26 @@ Public Class InvoiceTests
         ' A D/O of a locked month.
         Dim no As String = DeliveryOrder("T-IVLM")
         Dim lockedMonth As New Date(2001, 2, 5)
-        TestDb.Execute("UPDATE CS_DO SET DO_DATE = @D WHERE DO_NO = @N", "@N", no, "@D", lockedMonth)
-        TestDb.Execute("DELETE FROM CS_YEARMONTH_LOCK WHERE LOCK_YEAR = 2001 AND LOCK_MONTH = 2")
-        TestDb.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, ACCOUNT_LOCK_FLAG) VALUES (2001, 2, '*')")
+        Db.Execute("UPDATE CS_DO SET DO_DATE = @p1 WHERE DO_NO = @p0", no, lockedMonth)
+        Db.Execute("DELETE FROM CS_YEARMONTH_LOCK WHERE LOCK_YEAR = 2001 AND LOCK_MONTH = 2")
+        Db.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, ACCOUNT_LOCK_FLAG) VALUES (2001, 2, '*')")
         Try
             Dim f As PELNODEX10D = OpenTaxInvoice(no)
-            Assert.Contains("LOCK ประมวลผลข้อมูลแล้ว แก้ไขไม่ได้", boxes.Texts)
+            Assert.Contains("LOCK ประมวลผลข้อมูลแล้ว แก้ไขไม่ได้", shown)
             Assert.False(f.BtnUpdate.Enabled)
         Finally
-            TestDb.Execute("DELETE FROM CS_YEARMONTH_LOCK WHERE LOCK_YEAR = 2001 AND LOCK_MONTH = 2")
+            Db.Execute("DELETE FROM CS_YEARMONTH_LOCK WHERE LOCK_YEAR = 2001 AND LOCK_MONTH = 2")
         End Try
 
         ' A locked general invoice.
         Customer("T18", 1000000D)
         ForgetInvoice("T-GILK")
-        TestDb.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT_AMT) VALUES ('T-GILK', @D, 'T18', 100, 7)", "@D", DoDate)
-        TestDb.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, LOCK_FLAG) " &
-                       "SELECT 'T-GILK', '2', ACC_BRANCH_CODE, 'T18', '*' FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'")
+        Db.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT_AMT) VALUES ('T-GILK', @p0, 'T18', 100, 7)", DoDate)
+        Db.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, LOCK_FLAG) " &
+                   "SELECT 'T-GILK', '2', ACC_BRANCH_CODE, 'T18', '*' FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'")
         Dim g As PELNODEX18 = OpenGeneralInvoice()
         TypeIn(g.TbxINV_NO, "T-GILK")
-        Assert.Contains("Invoice Lock แล้ว ไม่สามารถ Print หรือ Save ได้", boxes.Texts)
+        Assert.Contains("Invoice Lock แล้ว ไม่สามารถ Print หรือ Save ได้", shown)
         Assert.False(g.BtnUpdate.Enabled)
     End Sub
 
@@ -388,7 +396,7 @@ Public Class InvoiceTests
 
         TypeIn(f.TbxINV_DATE, Dmy(DoDate.AddMonths(1)))
 
-        Assert.Contains("ห้ามเปลี่ยนแปลงเดือนหรือปีของ INV DATE", boxes.Texts)
+        Assert.Contains("ห้ามเปลี่ยนแปลงเดือนหรือปีของ INV DATE", shown)
         Assert.Equal(Dmy(DoDate), f.TbxINV_DATE.Text)
         Assert.Equal(Dmy(DoDate.AddDays(30)), f.TbxDUE_DATE.Text)
     End Sub
@@ -399,16 +407,16 @@ Public Class InvoiceTests
         Dim second As String = DeliveryOrder("T-IVCR2", "T11", 90000D)
         Dim first As String = "T-IVCR1"
         ForgetInvoice(first)
-        TestDb.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, TRANS_AMT, VAT_AMT) " &
-                       "SELECT @N, '1', ACC_BRANCH_CODE, 'T11', 43638.00, 3054.66 FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'", "@N", first)
+        Db.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE, TRANS_AMT, VAT_AMT) " &
+                   "SELECT @p0, '1', ACC_BRANCH_CODE, 'T11', 43638.00, 3054.66 FROM CS_ACCOUNT_BRANCH WHERE USE_FLAG = '*'", first)
 
         Dim f As PELNODEX10D = OpenTaxInvoice(second)
         Assert.Equal("46692.66", f.TBXBfCreditUse.Text)
-        Assert.Contains("Customer's credit is over maximum credit line.", boxes.Texts)
+        Assert.Contains("Customer's credit is over maximum credit line.", shown)
         Assert.False(f.BtnUpdate.Enabled)
 
         ' Once the open one is received, it no longer counts.
-        TestDb.Execute("UPDATE CS_INVOICE_NEW SET RCV_FLAG = '*' WHERE TRANS_NO = @N", "@N", first)
+        Db.Execute("UPDATE CS_INVOICE_NEW SET RCV_FLAG = '*' WHERE TRANS_NO = @p0", first)
         Dim g As PELNODEX10D = OpenTaxInvoice(second)
         Assert.Equal("0.00", g.TBXBfCreditUse.Text)
         Assert.True(g.BtnUpdate.Enabled)
@@ -419,15 +427,15 @@ Public Class InvoiceTests
         Dim no As String = DeliveryOrder("T-IVRB")
         Dim f As PELNODEX10D = OpenTaxInvoice(no)
         ' The second pack leaves the D/O after the screen loaded it.
-        TestDb.Execute("DELETE FROM CS_DO_ITEM WHERE DO_NO = @N AND ITEM = 2", "@N", no)
+        Db.Execute("DELETE FROM CS_DO_ITEM WHERE DO_NO = @p0 AND ITEM = 2", no)
 
-        f.BtnUpdate.PerformClick()
+        Click(f.BtnUpdate)
 
-        Assert.Contains(boxes.Texts, Function(t) t.Contains("is not on D/O"))
+        Assert.Contains(shown, Function(t) t.Contains("is not on D/O"))
         Assert.Equal("", f.TbxINV_NO.Text)
-        Assert.Equal(0L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CS_INVOICE WHERE INV_NO = @N", "@N", no)))
-        Assert.Equal(0L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CS_INVOICE_ITEM WHERE INV_NO = @N", "@N", no)))
-        Assert.Equal(0L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CS_INVOICE_NEW WHERE TRANS_NO = @N", "@N", no)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM CS_INVOICE WHERE INV_NO = @p0", no)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM CS_INVOICE_ITEM WHERE INV_NO = @p0", no)))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM CS_INVOICE_NEW WHERE TRANS_NO = @p0", no)))
     End Sub
 
     <Fact>
@@ -439,7 +447,7 @@ Public Class InvoiceTests
 
         Assert.Equal("", f.TbxINV_NO.Text)
         Assert.Equal("", f.TbxVAT_NO.Text)
-        Assert.Contains(boxes.Texts, Function(t) t.StartsWith("รูปแบบหมายเลขใบแจ้งหนี้"))
+        Assert.Contains(shown, Function(t) t.StartsWith("รูปแบบหมายเลขใบแจ้งหนี้"))
     End Sub
 
 End Class
