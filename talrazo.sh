@@ -36,10 +36,9 @@ as_postgres() {
 }
 # A server started from here keeps none of the script's open files (such as the lock of
 # `flock /tmp/talrazo-db.lock bash talrazo.sh test`), which it would hold while it runs.
-without_files() {
+close_files() {
   local fd
   for fd in $(ls /proc/$BASHPID/fd); do [ "$fd" -gt 2 ] && eval "exec $fd>&-"; done
-  "$@"
 }
 stop_services() {
   if [ -n "$STANDIN_PID" ]; then kill "$STANDIN_PID" 2>/dev/null || true; wait "$STANDIN_PID" 2>/dev/null || true; fi
@@ -54,7 +53,7 @@ start_services() {  # $1: fresh (drop and create the databases) or keep
     as_postgres "$PGBIN/initdb" -D "$PGDIR/data" -U postgres --auth-local=trust --auth-host=scram-sha-256 >/dev/null
   fi
   if ! as_postgres "$PGBIN/pg_ctl" -D "$PGDIR/data" status >/dev/null 2>&1; then
-    (without_files as_postgres "$PGBIN/pg_ctl" -D "$PGDIR/data" -l "$PGDIR/log" -w \
+    (close_files; as_postgres "$PGBIN/pg_ctl" -D "$PGDIR/data" -l "$PGDIR/log" -w \
       -o "-p $PGPORT -k $PGDIR -c listen_addresses=127.0.0.1" start >/dev/null)
     PG_STARTED=1
   fi
@@ -64,7 +63,7 @@ start_services() {  # $1: fresh (drop and create the databases) or keep
     echo "127.0.0.1:1433 is taken: another SQL Server stand-in runs" >&2
     return 1
   fi
-  without_files dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll --pgport "$PGPORT" &
+  (close_files; exec dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll --pgport "$PGPORT" >&2) &
   STANDIN_PID=$!
   local i
   for i in $(seq 150); do

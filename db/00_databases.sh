@@ -8,6 +8,7 @@
 set -euo pipefail
 ROOT=$(cd "$(dirname "$0")/.." && pwd)
 mode=${1:-fresh}
+export PGOPTIONS="-c client_min_messages=warning"
 
 ini() {
   sed -n '/^\[DATABASE_01\]/,/^\[/p' "$ROOT/CFG_MULTISERVER.INI" | tr -d '\r' |

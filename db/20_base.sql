@@ -8,14 +8,19 @@ VALUES ('01', '01', 'HEAD OFFICE', '*', '*', NULL);
 
 INSERT INTO CS_LOV_MASTER (PARAM, VALUE) VALUES ('VAT_RATE', '7');
 
--- LOCKED 'Y' when the accounting lock of the date's year and month is set, else 'N'.
-CREATE FUNCTION IS_YEARMONTH_LOCKED_ACCOUNT(p jsonb) RETURNS TABLE (LOCKED varchar) LANGUAGE sql AS $$
+-- LOCKED 'Y' when the accounting lock of the date's year and month is set, else 'N'. A date that
+-- is no date is an error.
+CREATE FUNCTION IS_YEARMONTH_LOCKED_ACCOUNT(p jsonb) RETURNS TABLE (LOCKED varchar) LANGUAGE plpgsql AS $$
+DECLARE
+    process_date date := (p->>'p_process_date')::date;
+BEGIN
+    RETURN QUERY
     SELECT CASE WHEN EXISTS (SELECT FROM CS_YEARMONTH_LOCK L
-                              WHERE L.LOCK_YEAR = extract(year FROM d.process_date)
-                                AND L.LOCK_MONTH = extract(month FROM d.process_date)
+                              WHERE L.LOCK_YEAR = extract(year FROM process_date)
+                                AND L.LOCK_MONTH = extract(month FROM process_date)
                                 AND L.ACCOUNT_LOCK_FLAG = '*')
-                THEN 'Y' ELSE 'N' END::varchar
-      FROM (SELECT (p->>'p_process_date')::date AS process_date) d
+                THEN 'Y' ELSE 'N' END::varchar;
+END
 $$;
 
 -- Locks a document of the register: P_INV_TYPE '1' invoice, '2' general invoice, '3' debit note,
