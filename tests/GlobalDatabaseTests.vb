@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports TALRAZO
 
 ' The database rules of Global.vb and the start-up's settings, through the SQL Server stand-in.
@@ -84,9 +83,9 @@ Public Class GlobalDatabaseTests
     Public Sub LockInvoice2RunsOnTheOpenConnectionOutsideATransaction()
         AddInvoice("TL0021", Nothing)
         AddInvoice("TL0022", Nothing)
-        Using conn As New SqlConnection(Configuration.GetSqlConnString())
+        Using conn As New SqlClient.SqlConnection(Configuration.GetSqlConnString())
             conn.Open()
-            Dim trans As SqlTransaction = conn.BeginTransaction()
+            Dim trans As SqlClient.SqlTransaction = conn.BeginTransaction()
             Assert.Throws(Of InvalidOperationException)(Sub() [Global].LockInvoice2(conn, "TL0022", "1"))
             trans.Commit()
             [Global].LockInvoice2(conn, "TL0021", "1")

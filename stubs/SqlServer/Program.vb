@@ -3,8 +3,6 @@
 ' statement on to PostgreSQL through Npgsql (TSql.vb rewrites the T-SQL that PostgreSQL does not
 ' take). builtins.sql holds the SQL Server functions that PostgreSQL lacks.
 '   dotnet SqlServer.dll [--port 1433] [--pghost 127.0.0.1] [--pgport 5432] [--log]
-Imports System.Net
-Imports System.Net.Sockets
 
 Module Program
     Function Main(ByVal args As String()) As Integer

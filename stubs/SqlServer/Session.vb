@@ -2,10 +2,6 @@
 ' one client connection. Its login opens a PostgreSQL connection with the same user, password and
 ' database; its SQL batches, RPCs (sp_executesql and stored procedures) and transaction requests
 ' run there, and the rows, counts, output parameters and errors go back as TDS.
-Imports System.Globalization
-Imports System.Net.Sockets
-Imports System.Text.Json
-Imports NpgsqlTypes
 
 Public Class Session
     Private ReadOnly client As TcpClient

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports TALRAZO
 
 ' The program's own settings and database for tests: Configuration's CF* fields loaded from the
@@ -24,35 +23,35 @@ Public Module Db
     End Function
 
     Public Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-        Using conn As SqlConnection = Open()
+        Using conn As SqlClient.SqlConnection = Open()
             Return Command(conn, sql, values).ExecuteNonQuery()
         End Using
     End Function
 
     Public Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Using conn As SqlConnection = Open()
+        Using conn As SqlClient.SqlConnection = Open()
             Dim table As New DataTable()
-            Call New SqlDataAdapter(Command(conn, sql, values)).Fill(table)
+            Call New SqlClient.SqlDataAdapter(Command(conn, sql, values)).Fill(table)
             Return table
         End Using
     End Function
 
     Public Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
-        Using conn As SqlConnection = Open()
+        Using conn As SqlClient.SqlConnection = Open()
             Return Command(conn, sql, values).ExecuteScalar()
         End Using
     End Function
 
     ' A connection to the account database, opened with the root INI's settings.
-    Public Function Open() As SqlConnection
+    Public Function Open() As SqlClient.SqlConnection
         LoadSettings()
-        Dim conn As New SqlConnection(Configuration.GetSqlConnString())
+        Dim conn As New SqlClient.SqlConnection(Configuration.GetSqlConnString())
         conn.Open()
         Return conn
     End Function
 
-    Private Function Command(ByVal conn As SqlConnection, ByVal sql As String, ByVal values() As Object) As SqlCommand
-        Dim cmd As SqlCommand = conn.CreateCommand()
+    Private Function Command(ByVal conn As SqlClient.SqlConnection, ByVal sql As String, ByVal values() As Object) As SqlClient.SqlCommand
+        Dim cmd As SqlClient.SqlCommand = conn.CreateCommand()
         cmd.CommandText = sql
         For i As Integer = 0 To values.Length - 1
             cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))

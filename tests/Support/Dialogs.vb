@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Message boxes (MsgBox, MessageBox.Show) are modal and would block a test. Capture runs the code
 ' under test with a Windows Forms timer that keeps ticking inside a box's modal loop: each tick
 ' records the text of every open message box and closes it, answering Yes or OK (or the given
@@ -35,7 +33,7 @@ Public Module Dialogs
 
     ' Mono's message box form keeps its text and buttons in private fields.
     Private Function Field(ByVal box As Form, ByVal name As String) As Object
-        Return box.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+        Return box.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
     End Function
 
 End Module
