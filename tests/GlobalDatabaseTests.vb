@@ -22,7 +22,9 @@ Public Class GlobalDatabaseTests
     Public Sub ConfigLoaderTakesTheOneMatchingSectionAndTheBranch()
         Configuration.CFDatabase = Nothing
         Configuration.CFBranchCode = Nothing
-        Assert.Equal(New Object() {1}, Db.LoadSettings().ToArray())
+        Dim found As ArrayList = Nothing
+        Assert.Empty(Dialogs.Capture(Sub() found = Configuration.ConfigLoader(Db.IniPath())))
+        Assert.Equal(New Object() {1}, found.ToArray())
         Assert.Equal("127.0.0.1", Configuration.CFDataSource)
         Assert.Equal("CS_ACCOUNT", Configuration.CFDatabase)
         Assert.Equal("CS_FACTORY", Configuration.CFFactoryDatabase)

@@ -225,7 +225,9 @@ Public Class Session
             Dim col As Column = OutputColumn(p.Type)
             If v IsNot DBNull.Value Then
                 Select Case col.Kind
-                    Case ColumnKind.Text : v = AsText(v)
+                    Case ColumnKind.Text
+                        v = AsText(v)
+                        If CStr(v).Length > 4000 Then col.Size = 4001 ' sent as nvarchar(max)
                     Case ColumnKind.Int : v = Convert.ToInt64(v, CultureInfo.InvariantCulture)
                     Case ColumnKind.Float : v = Convert.ToDouble(v, CultureInfo.InvariantCulture)
                     Case ColumnKind.Dec : v = Convert.ToDecimal(v, CultureInfo.InvariantCulture)
@@ -247,7 +249,7 @@ Public Class Session
             Case &H37, &H3F, &H6A, &H6C, &H3C, &H6E, &H7A : Return New Column With {.Kind = ColumnKind.Dec, .Scale = Math.Min(CInt(t.Scale), 28)}
             Case &H3A, &H3D, &H6F, &H28, &H2A : Return New Column With {.Kind = ColumnKind.DateTime}
             Case &HA5, &HAD, &H22 : Return New Column With {.Kind = ColumnKind.Binary, .Size = 8001}
-            Case Else : Return New Column With {.Kind = ColumnKind.Text, .Size = If(t.IsPlp, 4001, 4000)}
+            Case Else : Return New Column With {.Kind = ColumnKind.Text, .Size = 4000}
         End Select
     End Function
 
