@@ -206,7 +206,7 @@ Public Class InvoiceTests
         Dim no As String = DeliveryOrder("T-IV16")
         Dim f As PELNODEX10D = OpenTaxInvoice(no)
 
-        f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
+        Run(Sub() f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2)
         Click(f.BtnViewReport)
 
         Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
@@ -295,10 +295,13 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub J21_ViewReportShowsTheGeneralInvoiceForm()
+        Customer("T18", 1000000D)
+        ForgetInvoice("T-GI21")
+        Db.Execute("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT_AMT) VALUES ('T-GI21', @p0, 'T18', 100, 7)", DoDate)
         Dim f As PELNODEX18 = OpenGeneralInvoice()
-        f.TbxINV_NO.Text = "T-GI21"
+        TypeIn(f.TbxINV_NO, "T-GI21")
 
-        f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
+        Run(Sub() f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2)
         Click(f.SimpleButton1)
 
         Assert.Contains("PELNODEX018_01", f.ReportViewerMini1.CrystalReportViewer1.Text)
