@@ -19,10 +19,6 @@ BEGIN
 END;
 $$ LANGUAGE plpgsql;
 
-INSERT INTO CS_LOV_MASTER (PARAM, VALUE)
-SELECT 'VAT_RATE', '7'
-WHERE NOT EXISTS (SELECT 1 FROM CS_LOV_MASTER WHERE PARAM = 'VAT_RATE');
-
 -- RF000 fills its year lists from the stored years: with none, the current year's twelve months,
 -- all unlocked.
 INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, LOCK_FLAG, ACCOUNT_LOCK_FLAG, USER_ID, UPDATE_DATE)
