@@ -51,4 +51,16 @@ Public Class LoginForm
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' MainMenu closes itself from this form's Closed event when the login is cancelled. Mono keeps
+    ''' the other forms disabled until ShowDialog returns, and a disabled form ignores Close, so they
+    ''' are enabled again before Closed is raised.
+    ''' </summary>
+    Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
+        For Each f As Form In Application.OpenForms
+            If f IsNot Me Then f.Enabled = True
+        Next
+        MyBase.OnClosed(e)
+    End Sub
+
 End Class
