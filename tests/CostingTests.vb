@@ -29,7 +29,8 @@ Public Class CostingTests
         Assert.True(link.Enabled)
     End Sub
 
-    ' Clicks a To Excel button, choosing the file in its save dialog; returns the file's text.
+    ' Clicks a To Excel button, choosing the file in its save dialog; returns the file's text. Mono's save dialog
+    ' is a modal form of its own (DialogForm): given FileName beforehand, its accept button returns OK with that name.
     Private Shared Function ExportTo(ByVal dialog As SaveFileDialog, ByVal button As DevExpress.XtraEditors.SimpleButton) As String
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "costing-" & Guid.NewGuid().ToString("N") & ".xls")
         dialog.FileName = file
