@@ -761,7 +761,7 @@ Partial Class MainMenu
         '
         'NavREF016_2
         '
-        Me.NavREF016_2.Caption = "REF016"
+        Me.NavREF016_2.Caption = "REF016_2"
         Me.NavREF016_2.Name = "NavREF016_2"
         '
         'NavCSR53
@@ -946,7 +946,7 @@ Partial Class MainMenu
         '
         'NavLENG16_2
         '
-        Me.NavLENG16_2.Caption = "LENG16"
+        Me.NavLENG16_2.Caption = "LENG16_2"
         Me.NavLENG16_2.Name = "NavLENG16_2"
         '
         'NavCSR068D

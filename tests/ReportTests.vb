@@ -80,4 +80,34 @@ Public Class ReportTests
         host.Close()
     End Sub
 
+    <Fact>
+    Public Sub EveryReportLinkOfTheMenuOpensItsReportForm()
+        Dim menu As MainMenu = StartupTests.StartWith(Sub(login) StartupTests.Enter(login, "00001", "manager"))
+        Try
+            Dim links As New List(Of DevExpress.XtraNavBar.NavBarLink)
+            Dim pending As New Queue(Of Control)({menu})
+            While pending.Count > 0
+                For Each child As Control In pending.Dequeue().Controls
+                    If TypeOf child Is DevExpress.XtraNavBar.NavBarLink Then links.Add(child) Else pending.Enqueue(child)
+                Next
+            End While
+            Dim texts As List(Of String) = Dialogs.Capture(
+                Sub()
+                    For Each link As DevExpress.XtraNavBar.NavBarLink In links
+                        If System.Text.RegularExpressions.Regex.IsMatch(link.Item.Caption, "^(CSR|RFR|PCR|DCN03)") Then link.PerformClick()
+                    Next
+                End Sub)
+            Assert.Empty(texts)
+            Dim opened As List(Of String) = Application.OpenForms.OfType(Of ReportForm)().Select(Function(f) f.Text.Split(" "c)(0)).OrderBy(Function(c) c).ToList()
+            Dim codes As List(Of String) = Db.Query("SELECT REPORT_ID FROM CS_REPORT").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).OrderBy(Function(c) c).ToList()
+            Assert.Equal(37, codes.Count)
+            Assert.Equal(codes, opened)
+        Finally
+            For Each f As ReportForm In Application.OpenForms.OfType(Of ReportForm)().ToList()
+                f.Close()
+            Next
+            menu.Close()
+        End Try
+    End Sub
+
 End Class

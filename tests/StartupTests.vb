@@ -4,7 +4,7 @@ Imports TALRAZO
 Public Class StartupTests
 
     ' Opens the main menu as the program does and answers its login form with the given steps.
-    Private Shared Function StartWith(ByVal answer As Action(Of LoginForm), Optional ByRef texts As List(Of String) = Nothing) As MainMenu
+    Friend Shared Function StartWith(ByVal answer As Action(Of LoginForm), Optional ByRef texts As List(Of String) = Nothing) As MainMenu
         ' The program reads .\CFG_MULTISERVER.INI from the folder it starts in.
         IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(Db.IniPath()))
         Configuration.AuthenStatus = False
@@ -26,7 +26,7 @@ Public Class StartupTests
         Return menu
     End Function
 
-    Private Shared Sub Enter(ByVal login As LoginForm, ByVal user As String, ByVal password As String)
+    Friend Shared Sub Enter(ByVal login As LoginForm, ByVal user As String, ByVal password As String)
         login.TbxUserID.Text = user
         login.TbxPassword.Text = password
         login.BtnOK.PerformClick()
