@@ -83,7 +83,7 @@ Public Class DebitCreditNoteTests
                    "VALUES (@p0, @p1::date, 'DCN-V1', 7, @p2, 'DCN-C1', 'NOTE CUSTOMER ONE', 'PRICE ADJUSTMENT', 100, 7, 107, '90001', now())", no, dcDate, flag)
         Db.Execute("INSERT INTO CS_DN_CN_ITEM (DC_NO, ITEM, INV_NO, VAT_NO, MAT_CODE, SIZE, QTY, WT, PRC_TYPE, PRICE, OAMT, NAMT, CAMT) " &
                    "VALUES (@p0, 1, 'DCN-IV1', 'DCN-B1', 'DCNM1', '1.2X100', 10, 100, '1', 10, 1000, 900, 100)", no)
-        Db.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE) VALUES (@p0, '4', '01', 'DCN-C1')", no)
+        Db.Execute("INSERT INTO CS_INVOICE_NEW (TRANS_NO, TRANS_TYPE, BRANCH_CODE, CUST_CODE) VALUES (@p0, @p1, '01', 'DCN-C1')", no, If(flag = "1", "3", "4"))
     End Sub
 
     ' J43
@@ -220,9 +220,15 @@ Public Class DebitCreditNoteTests
     End Sub
 
     <Fact>
-    Public Sub ALockedMonthKeepsSaveOff()
+    Public Sub ALockedNoteOrMonthKeepsSaveOff()
+        AddNote("DCN-N4", Date.Today.ToString("yyyy-MM-dd"), "1")
+        Db.Execute("UPDATE CS_INVOICE_NEW SET LOCK_FLAG = '*' WHERE TRANS_NO = 'DCN-N4'")
+        Assert.Equal({"Invoice Lock แล้ว ไม่สามารถ Print หรือ Save ได้"}, TypeIn(f.TbxDC_NO, "DCN-N4"))
+        Assert.False(f.BtnUpdate.Enabled)
         Db.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, ACCOUNT_LOCK_FLAG) VALUES (2032, 3, '*') ON CONFLICT DO NOTHING")
         AddNote("DCN-N2", "2032-03-10", "1")
+        f.BtnClear.PerformClick()
+        Assert.True(f.BtnUpdate.Enabled)
         Assert.Equal({"LOCK ประมวลผลข้อมูลแล้ว แก้ไขไม่ได้"}, TypeIn(f.TbxDC_NO, "DCN-N2"))
         Assert.False(f.BtnUpdate.Enabled)
         ' A new note dated in that month is refused before anything is saved.
@@ -232,7 +238,7 @@ Public Class DebitCreditNoteTests
         f.TbxDC_DATE.Text = "10/03/2032"
         Assert.Equal({"LOCK ประมวลผลข้อมูลแล้ว แก้ไขไม่ได้"}, Dialogs.Capture(Sub() f.BtnUpdate.PerformClick()))
         Assert.Equal("", f.TbxDC_NO.Text)
-        Assert.Equal(0L, Db.Scalar("SELECT count(*) FROM CS_DN_CN WHERE CUST_CODE = 'DCN-C1' AND DC_NO <> 'DCN-N2'"))
+        Assert.Equal(0L, Db.Scalar("SELECT count(*) FROM CS_DN_CN WHERE CUST_CODE = 'DCN-C1' AND DC_NO NOT IN ('DCN-N2', 'DCN-N4')"))
     End Sub
 
     ' A credit note on two lines of one invoice: each new amount is the old one less the change,
