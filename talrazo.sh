@@ -80,7 +80,7 @@ run_tests() {
   runner=$(ls "$HOME"/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
   out=$(mktemp)
   set +e
-  xvfb-run -a mono "$runner" tests/bin/Debug/net48/TALRAZO.Tests.dll -noshadow "$@" 2>&1 | tee "$out"
+  xvfb-run -a mono "$runner" tests/bin/Debug/net48/TALRAZO.Tests.dll -noshadow -noappdomain "$@" 2>&1 | tee "$out"
   local rc=${PIPESTATUS[0]}
   set -e
   # The plain closing line: N passed, N failed.

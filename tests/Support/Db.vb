@@ -7,7 +7,7 @@ Imports TALRAZO
 Public Module Db
 
     Public Function IniPath() As String
-        Dim dir As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Dim dir As New IO.DirectoryInfo(IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location))
         While Not IO.File.Exists(IO.Path.Combine(dir.FullName, "CFG_MULTISERVER.INI"))
             dir = dir.Parent
         End While
