@@ -84,10 +84,14 @@ run_tests() {
   local rc=${PIPESTATUS[0]}
   set -e
   # The plain closing line: N passed, N failed.
-  sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$out" | tail -1 |
-    awk '{print "tests: " ($1-$2-$3-$4) " passed, " ($2+$3) " failed, " $4 " skipped"}'
+  local summary
+  summary=$(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$out" | tail -1)
   rm -f "$out"
-  return "$rc"
+  [ -n "$summary" ] || return 1
+  set -- $summary
+  echo "tests: $(($1-$2-$3-$4)) passed, $(($2+$3)) failed, $4 skipped"
+  # Mono may fail after the summary, finalizing forms once Windows Forms is gone: the summary decides.
+  [ "$1" -gt 0 ] && [ "$2" = 0 ] && [ "$3" = 0 ] || return "$(( rc == 0 ? 1 : rc ))"
 }
 
 start() {
