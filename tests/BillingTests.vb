@@ -287,7 +287,7 @@ Public Class BillingTests
     <Fact>
     Public Sub ReceivedBillIsReadOnly()
         Bill("TB32", "TC32", "TI321")
-        Db.Exec("INSERT INTO CS_RECEIVE (RCV_NO, RCV_DATE, CUST_CODE, BILL_NO, RCV_AMT) VALUES ('TR32', '2024-03-05', 'TC32', 'TB32', 1070)")
+        Db.Exec("INSERT INTO CS_RECEIVE (RCV_NO, RCV_DATE, CUST_CODE, BILL_NO, RCV_AMT) VALUES ('TRB32', '2024-03-05', 'TC32', 'TB32', 1070)")
         Using boxes As New Boxes
             Dim f As New PELNODEX34
             f.Show()
