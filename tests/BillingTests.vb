@@ -15,6 +15,11 @@ Public Class BillingTests
         nextBox.Focus()
     End Sub
 
+    ' Presses and releases a key in a box.
+    Friend Shared Sub Press(ByVal box As Control, ByVal key As Keys)
+        box.GetType().GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyEventArgs(key)})
+    End Sub
+
     ' Clicks a button as a user does: the focus moves to it first.
     Friend Shared Sub Click(ByVal button As Control)
         button.Focus()
@@ -66,6 +71,12 @@ Public Class BillingTests
             Assert.Equal("5", f.tbxStartDate.Text)
             Assert.Equal("20", f.tbxEndDate.Text)
             Assert.True(f.BtnDelete.Enabled)
+            ' PageDown steps to the code below, PageUp back up to this one.
+            Press(f.TbxBILL_TYPE, Keys.PageDown)
+            Assert.NotEqual("TT22", f.TbxBILL_TYPE.Text)
+            Press(f.TbxBILL_TYPE, Keys.PageUp)
+            Assert.Equal("TT22", f.TbxBILL_TYPE.Text)
+            Assert.Equal("TEST TYPE", f.TbxBILL_REM.Text)
             f.Close()
         End Using
     End Sub

@@ -39,6 +39,11 @@ Public Class CreditTermTests
             Assert.Equal(1, f.rdoDelMonth.SelectedIndex)
             Assert.Equal(2, f.rdoSkipHoliday.SelectedIndex)
             Assert.True(f.BtnDelete.Enabled)
+            ' Enter finds the first code that starts with what is typed.
+            f.TbxCUST_CODE.Text = "TC4"
+            BillingTests.Press(f.TbxCUST_CODE, Keys.Enter)
+            Assert.Equal("TC49", f.TbxCUST_CODE.Text)
+            Assert.Equal("150000.00", f.TbxCREDIT_LINE.Text)
             f.Close()
         End Using
     End Sub
