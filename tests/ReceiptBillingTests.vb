@@ -95,6 +95,7 @@ Public Class ReceiptBillingTests
 
     <Fact>
     Public Sub J35_NewReceiptTakesTheBillsAmount()
+        Receipt("TR370", "TB370", False)
         BillingTests.Bill("TB37", "TC37", "TI371", "TI372")
         Db.Execute("DELETE FROM CS_RECEIVE WHERE RCV_NO = 'TR37'")
         Dim f As PELNODEX39 = BillingTests.Open(Of PELNODEX39)()
