@@ -298,17 +298,19 @@ Public Class BillingTests
         f.TbxINV_DATE.Text = "05/03/2024"
         ' The file dialog opens at the file name it holds; the user accepts it with Save.
         f.SaveFileDialog1.FileName = path
+        Dim saveAs As Form = Nothing
         Using saver As New Timer With {.Interval = 50}
             AddHandler saver.Tick, Sub()
-                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           For Each save As Button In dialog.Controls.OfType(Of Button)().Where(Function(b) dialog.Text = "Save As" AndAlso b.Text = "Save")
-                                               save.PerformClick()
-                                           Next
-                                       Next
+                                       Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(d) d.Text = "Save As")
+                                       If dialog Is Nothing Then Return
+                                       saveAs = dialog
+                                       dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
                                    End Sub
             saver.Start()
             Assert.Equal({"บันทึกข้อมูลเรียบร้อยแล้ว"}, Click(f.BtnProcess))
         End Using
+        ' Mono keeps the dialog's window after it closes; it goes here rather than in a finalizer.
+        saveAs.Dispose()
         f.Close()
         Assert.Equal({"1,TI42,20240305,1,SPHC,2.0X1219,1.000,800.000,1.0000,800.00",
                       "2,TI42,20240305,2,SPCC,,7.000,700.000,1.0000,700.00"}, IO.File.ReadAllLines(path))
