@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports TALRAZO
 
 ' The invoice screens as the main menu opens them: PELNODEX10D (tax invoice from a D/O, J12-J16),
@@ -199,6 +198,17 @@ Public Class InvoiceTests
         Assert.Equal("*", Db.Scalar("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '1' AND TRANS_NO = @p0", no))
         Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
         Assert.Contains("PELNODEX10D_FORM", f.ReportViewerMini1.CrystalReportViewer1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J15_CustomersDenDn1Dn2GetTheirOwnInvoiceForm()
+        Dim no As String = DeliveryOrder("T-IVDN", "DN1")
+        Dim f As PELNODEX10D = OpenTaxInvoice(no)
+
+        Click(f.BtnUpdate)
+
+        Assert.Contains("PELNODEX10D_DEN_FORM", f.ReportViewerMini1.CrystalReportViewer1.Text)
+        Assert.Contains("InvNo = " & no, f.ReportViewerMini1.CrystalReportViewer1.Text)
     End Sub
 
     <Fact>
