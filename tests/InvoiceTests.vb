@@ -318,7 +318,7 @@ Public Class InvoiceTests
         Assert.Contains("InvNo = T-GI21", f.ReportViewerMini1.CrystalReportViewer1.Text)
     End Sub
 
-    ' ---- UNLOCK1 and the plain forms ----
+    ' ---- UNLOCK1, and the menu's links ----
 
     <Fact>
     Public Sub Unlock1ClearsTheLockOfAnInvoice()
@@ -342,13 +342,32 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub DelinvFormsOpenTitledWithTheirCodes()
-        For Each f As Form In New Form() {New DELINV, New DELINV3, New DELINV4}
-            f.Show()
-            forms.Add(f)
+    Public Sub MenuLinksOpenTheInvoiceScreens()
+        Dim menu As MainMenu = StartupTests.StartWith(Sub(login) StartupTests.Enter(login, "00001", "manager"))
+        forms.Add(menu)
+        Dim titles As New List(Of String)
+        For Each item As DevExpress.XtraNavBar.NavBarItem In {menu.NavPELNODEX10D, menu.NavPELNODEX18, menu.NavUNLOCK1,
+                                                               menu.NavDELINV, menu.NavDELINV3, menu.NavDELINV4}
+            Run(Sub() LinkOf(menu, item).PerformClick())
+            Dim opened As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+            forms.Insert(0, opened)
+            titles.Add(opened.GetType().Name & ":" & opened.Text)
         Next
-        Assert.Equal("DELINV DELINV3 DELINV4", String.Join(" ", forms.ConvertAll(Function(f) f.Text)))
+        Assert.Equal(6, titles.Count)
+        Assert.StartsWith("PELNODEX10D:", titles(0))
+        Assert.StartsWith("PELNODEX18:", titles(1))
+        Assert.Equal("UNLOCK1:UNLOCK1 DELINV:DELINV DELINV3:DELINV3 DELINV4:DELINV4", String.Join(" ", titles.GetRange(2, 4)))
     End Sub
+
+    Private Shared Function LinkOf(ByVal parent As Control, ByVal item As DevExpress.XtraNavBar.NavBarItem) As DevExpress.XtraNavBar.NavBarLink
+        For Each c As Control In parent.Controls
+            Dim link As DevExpress.XtraNavBar.NavBarLink = TryCast(c, DevExpress.XtraNavBar.NavBarLink)
+            If link IsNot Nothing AndAlso link.Item Is item Then Return link
+            link = LinkOf(c, item)
+            If link IsNot Nothing Then Return link
+        Next
+        Return Nothing
+    End Function
 
     ' ---- the rules the jobs rest on ----
 
