@@ -424,6 +424,18 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub DueDateFollowsTheCustomersCreditTerm()
+        ' 60 days from the end of January 2025 (the delivery month left out) is 1 April; the payment
+        ' day 26 makes it Saturday 26 April, postponed to Monday 28 April.
+        Dim no As String = DeliveryOrder("T-IVDD", "T13")
+        Db.Execute("UPDATE CS_DO SET DO_DATE = '2025-01-10' WHERE DO_NO = @p0", no)
+        Db.Execute("INSERT INTO CS_CUSTOMER_CREDIT (CUST_CODE, CREDIT_TERM, CREDIT_LINE, PAYMENT_DAY, DELIVERY_MONTH_OPTION, SKIP_HOLIDAY_OPTION, OLD_AR_AMT) " &
+                   "VALUES ('T13', 60, 1000000, 26, 'EX', 'PO', 0)")
+
+        Assert.Equal("28/04/2025", OpenTaxInvoice(no).TbxDUE_DATE.Text)
+    End Sub
+
+    <Fact>
     Public Sub InvoiceDateMustStayInTheDeliveryOrdersMonth()
         Dim f As PELNODEX10D = OpenTaxInvoice(DeliveryOrder("T-IVDT"))
 
