@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Creates the role and the two databases named in CFG_MULTISERVER.INI ([DATABASE_01]: SQLUSER,
 # SQLPASSWD, DATABASE_ACCOUNT, DATABASE_FACTORY) and loads into each of them the SQL Server
-# stand-in's built-ins (stubs/SqlServer/builtins.sql), then db/*.sql in file-name order.
+# stand-in's built-ins (stubs/SqlServer/builtins.sql), then db/*.sql in file-name order. Their
+# collation orders letters without regard to case (ICU und-u-ks-level2), as SQL Server's default does.
 #   bash db/00_databases.sh fresh   drops both databases first
 #   bash db/00_databases.sh keep    leaves a database that exists as it is
 # psql reaches the server as its superuser through PGHOST, PGPORT and PGUSER (talrazo.sh sets them).
@@ -30,7 +31,8 @@ for db in "$(ini DATABASE_ACCOUNT)" "$(ini DATABASE_FACTORY)"; do
   if [ -n "$(echo "SELECT 1 FROM pg_database WHERE datname = :'db'" | psql -tA -d postgres -v db="$db")" ]; then
     continue
   fi
-  echo 'CREATE DATABASE :"db" OWNER :"user"' | psql -q -v ON_ERROR_STOP=1 -d postgres -v db="$db" -v user="$user"
+  echo "CREATE DATABASE :\"db\" OWNER :\"user\" TEMPLATE template0 ENCODING 'UTF8' LOCALE 'C'
+        LOCALE_PROVIDER icu ICU_LOCALE 'und-u-ks-level2'" | psql -q -v ON_ERROR_STOP=1 -d postgres -v db="$db" -v user="$user"
   for f in "$ROOT/stubs/SqlServer/builtins.sql" "$ROOT"/db/*.sql; do
     psql -q -v ON_ERROR_STOP=1 -U "$user" -d "$db" -f "$f" >/dev/null
   done

@@ -181,6 +181,16 @@ Public Class ReferenceTests
         End Using
     End Sub
 
+    ' A code typed in lower case pages from its place among the codes, as SQL Server's collation
+    ' ignores letter case: PageUp from "secc" gives SGCC, the code after SECC.
+    <Fact>
+    Public Sub RF003_PagingIgnoresLetterCase()
+        Using f As RF003 = Open(Of RF003)()
+            Assert.Empty(Press(f.TbxMAT_CODE, Keys.PageUp, "secc"))
+            Assert.Equal("SGCC", f.TbxMAT_CODE.Text)
+        End Using
+    End Sub
+
     ' J7: the variant with kind and type; PageDown steps back.
     <Fact>
     Public Sub RF004_BrowsesMaterialCodes()
@@ -288,6 +298,18 @@ Public Class ReferenceTests
             Assert.Equal("", f.TbxCUST_NAME.Text)
             Assert.Equal("WICHAI", f.TbxSALEMAN.Text)
             Assert.False(f.CbxCONSIGN_FLAG.Checked)
+        End Using
+    End Sub
+
+    ' PageDown from the lowest VAT number wraps to the highest, not to a D/O without one: SQL Server
+    ' sorts NULL lowest.
+    <Fact>
+    Public Sub PF006_VatPagingWrapsPastNull()
+        Assert.True(CInt(Db.Scalar("SELECT COUNT(*) FROM CS_DO WHERE vat_no IS NULL")) > 0)
+        Using f As PF006 = Open(Of PF006)()
+            Assert.Empty(Press(f.TbxVAT_NO, Keys.PageDown, Db.Scalar("SELECT MIN(vat_no) FROM CS_DO")))
+            Assert.Equal(Db.Scalar("SELECT MAX(vat_no) FROM CS_DO"), f.TbxVAT_NO.Text)
+            Assert.NotEqual("", f.TbxDO_NO.Text)
         End Using
     End Sub
 

@@ -1,8 +1,8 @@
 ' Part of the SQL Server stand-in, which stands in for Microsoft SQL Server (it can't be had here):
 ' turns the program's T-SQL into PostgreSQL. Only the constructs that PostgreSQL does not take as
 ' written are rewritten: [brackets], TOP n, CONVERT with a type and a style, ISNULL, the dbo.
-' prefix, + joining text, *= outer joins, LIKE (case-insensitive in SQL Server) and the batch
-' IF EXISTS (...) BEGIN ... END ELSE BEGIN ... END. GETDATE, STR and the text of a CONVERT style
+' prefix, + joining text, *= outer joins, LIKE (case-insensitive in SQL Server), the place of NULL
+' in ORDER BY and the batch IF EXISTS (...) BEGIN ... END ELSE BEGIN ... END. GETDATE, STR and the text of a CONVERT style
 ' come from builtins.sql. @name parameters become $1, $2...
 
 ' One PostgreSQL statement: its text, the T-SQL parameter behind each $n, and the spelling that the
@@ -218,7 +218,7 @@ Public Module TSql
 
     Private Function TranslateStatement(ByVal toks As List(Of Tok), ByVal names As Dictionary(Of String, String),
                                         ByVal primaryKey As Func(Of String, IList(Of String))) As Statement
-        toks = OuterJoins(Rewrite(toks))
+        toks = NullsOrder(OuterJoins(Rewrite(toks)))
         toks = TopToLimit(toks, primaryKey)
         Dim st As New Statement With {.Names = names}
         Dim text As New StringBuilder()
@@ -406,6 +406,43 @@ Public Module TSql
         End If
         out.Add(New Tok(TokKind.Space, " "))
         out.AddRange(toks.GetRange(till, toks.Count - till))
+        Return out
+    End Function
+
+    ' ORDER BY: SQL Server sorts NULL lowest, PostgreSQL highest, so each key that doesn't say where
+    ' its NULLs go gets NULLS FIRST, or NULLS LAST after DESC.
+    Private Function NullsOrder(ByVal toks As List(Of Tok)) As List(Of Tok)
+        Dim out As New List(Of Tok)(toks)
+        Dim i As Integer = 0
+        While i < out.Count
+            If out(i).Is_("ORDER") AndAlso Get_(out, NextWord(out, i)).Is_("BY") Then
+                i = NextWord(out, i) + 1
+                Dim depth As Integer = 0
+                Dim lastAt As Integer = -1
+                Dim hasNulls As Boolean = False
+                While True
+                    Dim t As Tok = Get_(out, i)
+                    If i >= out.Count OrElse (depth = 0 AndAlso (t.Text = ")" OrElse t.Text = "," OrElse t.Text = ";" OrElse
+                                                  t.Is_("LIMIT") OrElse t.Is_("OFFSET") OrElse t.Is_("FOR"))) Then
+                        If lastAt >= 0 AndAlso Not hasNulls Then
+                            out.Insert(lastAt + 1, Raw(If(out(lastAt).Is_("DESC"), " NULLS LAST", " NULLS FIRST")))
+                            i += 1
+                        End If
+                        If Get_(out, i).Text <> "," Then Exit While
+                        lastAt = -1
+                        hasNulls = False
+                    ElseIf t.Kind <> TokKind.Space Then
+                        If t.Text = "(" Then depth += 1
+                        If t.Text = ")" Then depth -= 1
+                        If t.Is_("NULLS") Then hasNulls = True
+                        lastAt = i
+                    End If
+                    i += 1
+                End While
+            Else
+                i += 1
+            End If
+        End While
         Return out
     End Function
 
