@@ -2,8 +2,8 @@
 ' turns the program's T-SQL into PostgreSQL. Only the constructs that PostgreSQL does not take as
 ' written are rewritten: [brackets], TOP n, CONVERT with a type and a style, ISNULL, the dbo.
 ' prefix, + joining text, *= outer joins, LIKE (case-insensitive in SQL Server), the place of NULL
-' in ORDER BY and the batch IF EXISTS (...) BEGIN ... END ELSE BEGIN ... END. GETDATE, STR and the text of a CONVERT style
-' come from builtins.sql. @name parameters become $1, $2...
+' in ORDER BY and the batch IF EXISTS (...) BEGIN ... END ELSE BEGIN ... END. GETDATE, STR and the
+' text of a CONVERT style come from builtins.sql. @name parameters become $1, $2...
 
 ' One PostgreSQL statement: its text, the T-SQL parameter behind each $n, and the spelling that the
 ' T-SQL gave each name (PostgreSQL gives result columns back in lower case).
