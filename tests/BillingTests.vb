@@ -26,8 +26,9 @@ Public Class BillingTests
                                End Sub)
     End Function
 
-    ' Presses and releases a key in a box.
-    Friend Shared Function Press(ByVal box As Control, ByVal key As Keys) As List(Of String)
+    ' Presses and releases a key in a box, after typing text into it if given.
+    Friend Shared Function Press(ByVal box As Control, ByVal key As Keys, Optional ByVal text As String = Nothing) As List(Of String)
+        If text IsNot Nothing Then box.Text = text
         Dim onKeyUp As Reflection.MethodInfo = box.GetType().GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return Dialogs.Capture(Sub() onKeyUp.Invoke(box, New Object() {New KeyEventArgs(key)}))
     End Function

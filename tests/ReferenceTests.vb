@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports TALRAZO
 
 ' J1 to J11: the reference and inquiry screens, each opened as the main menu opens it (New, Show),
@@ -27,20 +26,6 @@ Public Class ReferenceTests
         Db.Execute("UPDATE CS_LOV_MASTER SET VALUE = '7' WHERE PARAM = 'VAT_RATE'")
     End Sub
 
-    ' The screen as the menu link opens it; no message may come up on the way.
-    Private Shared Function Open(Of T As {Form, New})() As T
-        Dim f As New T
-        Assert.Empty(Dialogs.Capture(Sub() f.Show()))
-        Return f
-    End Function
-
-    ' A key released in a text box (KeyUp), after typing text if given; returns the messages shown.
-    Private Shared Function Press(ByVal box As Control, ByVal key As Keys, Optional ByVal text As String = Nothing) As List(Of String)
-        If text IsNot Nothing Then box.Text = text
-        Return Dialogs.Capture(Sub() GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic) _
-                                         .Invoke(box, New Object() {New KeyEventArgs(key)}))
-    End Function
-
     Private Shared Sub AddMaterials()
         Db.Execute("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_ABV, MAT_KIND, MAT_TYPE, MAT_SPEC, MAT_THICK, REMARKS, USER_ID, UPDATE_TIME, CANCEL_FLAG, CANCEL_DATE, LOGO_ID1, LOGO_ID2, LOGO_ID3) VALUES " &
                    "('TQ100', 'TQA', 'STEEL', 'COLD ROLLED', 'SPEC TQ100', '0.60', 'FIRST', '00002', '2024-02-01 10:00', NULL, NULL, '*', NULL, '*'), " &
@@ -63,7 +48,7 @@ Public Class ReferenceTests
     Public Sub RF000_ShowsTheLocksOfAYear()
         Db.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, LOCK_FLAG, ACCOUNT_LOCK_FLAG, USER_ID, UPDATE_DATE) VALUES " &
                    "(2001, 3, NULL, '*', '00002', '2001-04-02'), (2001, 5, '*', NULL, '00002', '2001-06-01')")
-        Using f As RF000 = Open(Of RF000)()
+        Using f As RF000 = BillingTests.Open(Of RF000)()
             Pick2001(f.CboYear)
             Assert.True(f.ChkMar.Checked)
             Assert.False(f.ChkMay.Checked)
@@ -77,7 +62,7 @@ Public Class ReferenceTests
     ' J2: locking an account month of a year with no rows adds the row, and the year shows.
     <Fact>
     Public Sub RF000_LocksAnAccountMonth()
-        Using f As RF000 = Open(Of RF000)()
+        Using f As RF000 = BillingTests.Open(Of RF000)()
             f.TbxYear.Text = "2001"
             f.CboMonth.SelectedIndex = 1
             Dim shown = Dialogs.Capture(Sub() f.BtnLock.PerformClick())
@@ -94,7 +79,7 @@ Public Class ReferenceTests
     <Fact>
     Public Sub RF000_LocksAFactoryMonth()
         Db.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, ACCOUNT_LOCK_FLAG, USER_ID) VALUES (2001, 4, '*', '00002')")
-        Using f As RF000 = Open(Of RF000)()
+        Using f As RF000 = BillingTests.Open(Of RF000)()
             f.TbxYearFac.Text = "2001"
             f.CboMonthFac.SelectedIndex = 3
             Dim shown = Dialogs.Capture(Sub() f.BtnLockFac.PerformClick())
@@ -111,7 +96,7 @@ Public Class ReferenceTests
     Public Sub RF000_SavesTheAccountMonthsOfAYear()
         Db.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, LOCK_FLAG, ACCOUNT_LOCK_FLAG, USER_ID) VALUES " &
                    "(2001, 1, '*', '*', '00002'), (2001, 2, NULL, '*', '00002'), (2001, 3, NULL, '*', '00002')")
-        Using f As RF000 = Open(Of RF000)()
+        Using f As RF000 = BillingTests.Open(Of RF000)()
             Pick2001(f.CboYear)
             Assert.True(f.ChkJan.Checked)
             f.ChkJan.Checked = False
@@ -131,7 +116,7 @@ Public Class ReferenceTests
     Public Sub RF000_SavesTheFactoryMonthsOfAYear()
         Db.Execute("INSERT INTO CS_YEARMONTH_LOCK (LOCK_YEAR, LOCK_MONTH, LOCK_FLAG, ACCOUNT_LOCK_FLAG, USER_ID) VALUES " &
                    "(2001, 6, '*', '*', '00002'), (2001, 7, '*', NULL, '00002')")
-        Using f As RF000 = Open(Of RF000)()
+        Using f As RF000 = BillingTests.Open(Of RF000)()
             Pick2001(f.CboYearFac)
             f.ChkJunFac.Checked = False
             f.ChkJanFac.Checked = True
@@ -148,8 +133,8 @@ Public Class ReferenceTests
     <Fact>
     Public Sub RF003_BrowsesMaterialCodes()
         AddMaterials()
-        Using f As RF003 = Open(Of RF003)()
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.Enter, "tq"))
+        Using f As RF003 = BillingTests.Open(Of RF003)()
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.Enter, "tq"))
             Assert.Equal("TQ100", f.TbxMAT_CODE.Text)
             Assert.Equal("SPEC TQ100", f.TbxMAT_SPEC.Text)
             Assert.Equal("FIRST", f.TbxREMARKS.Text)
@@ -157,7 +142,7 @@ Public Class ReferenceTests
             Assert.False(f.ChkRoHS.Checked)
             Assert.True(f.ChkSoC.Checked)
             Assert.Equal("01/02/2024", f.TbxUpdateTime.Text)
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.PageUp))
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.PageUp))
             Assert.Equal("TQ200", f.TbxMAT_CODE.Text)
             Assert.True(f.CbxCANCEL_FLAG.Checked)
             Assert.Equal("30/06/2024", f.TbxCANCEL_DATE.Text)
@@ -173,10 +158,10 @@ Public Class ReferenceTests
         AddMaterials()
         Dim first As String = Db.Scalar("SELECT MAT_CODE FROM CS_MATERIAL ORDER BY MAT_CODE LIMIT 1")
         Dim last As String = Db.Scalar("SELECT MAT_CODE FROM CS_MATERIAL ORDER BY MAT_CODE DESC LIMIT 1")
-        Using f As RF003 = Open(Of RF003)()
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.PageUp, last))
+        Using f As RF003 = BillingTests.Open(Of RF003)()
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.PageUp, last))
             Assert.Equal(first, f.TbxMAT_CODE.Text)
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.PageDown))
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.PageDown))
             Assert.Equal(last, f.TbxMAT_CODE.Text)
         End Using
     End Sub
@@ -185,8 +170,8 @@ Public Class ReferenceTests
     ' ignores letter case: PageUp from "secc" gives SGCC, the code after SECC.
     <Fact>
     Public Sub RF003_PagingIgnoresLetterCase()
-        Using f As RF003 = Open(Of RF003)()
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.PageUp, "secc"))
+        Using f As RF003 = BillingTests.Open(Of RF003)()
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.PageUp, "secc"))
             Assert.Equal("SGCC", f.TbxMAT_CODE.Text)
         End Using
     End Sub
@@ -195,11 +180,11 @@ Public Class ReferenceTests
     <Fact>
     Public Sub RF004_BrowsesMaterialCodes()
         AddMaterials()
-        Using f As RF004 = Open(Of RF004)()
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.Enter, "TQ2"))
+        Using f As RF004 = BillingTests.Open(Of RF004)()
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.Enter, "TQ2"))
             Assert.Equal("TQ200", f.TbxMAT_CODE.Text)
             Assert.Equal("HOT ROLLED", f.TbxMAT_TYPE.Text)
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.PageDown))
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.PageDown))
             Assert.Equal("TQ100", f.TbxMAT_CODE.Text)
             Assert.Equal("STEEL", f.TbxMAT_KIND.Text)
             Assert.Equal("TQA", f.TbxMAT_ABV.Text)
@@ -210,9 +195,9 @@ Public Class ReferenceTests
     <Fact>
     Public Sub RF004_UnknownCodeIsReported()
         AddMaterials()
-        Using f As RF004 = Open(Of RF004)()
-            Assert.Empty(Press(f.TbxMAT_CODE, Keys.Enter, "TQ1"))
-            Dim shown = Press(f.TbxMAT_CODE, Keys.Enter, "TQ9")
+        Using f As RF004 = BillingTests.Open(Of RF004)()
+            Assert.Empty(BillingTests.Press(f.TbxMAT_CODE, Keys.Enter, "TQ1"))
+            Dim shown = BillingTests.Press(f.TbxMAT_CODE, Keys.Enter, "TQ9")
             Assert.Equal({"ไม่พบข้อมูลนี้ "}, shown)
             Assert.Equal("TQ9", f.TbxMAT_CODE.Text)
             Assert.Equal("", f.TbxMAT_SPEC.Text)
@@ -234,15 +219,15 @@ Public Class ReferenceTests
     <Fact>
     Public Sub PF001_BrowsesMotherCoils()
         AddCoils()
-        Using f As PF001 = Open(Of PF001)()
-            Assert.Empty(Press(f.TbxMAT_NO, Keys.Enter, "TQC"))
+        Using f As PF001 = BillingTests.Open(Of PF001)()
+            Assert.Empty(BillingTests.Press(f.TbxMAT_NO, Keys.Enter, "TQC"))
             Assert.Equal("TQC01", f.TbxMAT_NO.Text)
             Assert.Equal("SPEC TQ100", f.TbxMAT_SPEC.Text)
             Assert.Equal("02/05/2024", f.TbxDO_DATE.Text)
             Assert.Equal("01/04/2024", f.TbxIN_DATE.Text)
             Assert.Equal(8250.0, Val(f.TbxIN_WT.Text))
             Assert.False(f.CbxREWIND_FLAG.Checked)
-            Assert.Empty(Press(f.TbxMAT_NO, Keys.PageUp))
+            Assert.Empty(BillingTests.Press(f.TbxMAT_NO, Keys.PageUp))
             Assert.Equal("TQC02", f.TbxMAT_NO.Text)
             Assert.Equal("TQ999", f.TbxMAT_CODE.Text)
             Assert.Equal("", f.TbxMAT_SPEC.Text)
@@ -258,13 +243,13 @@ Public Class ReferenceTests
         Db.Execute("INSERT INTO CS_Finish_Goods (pack_no, mat_no, mat_code, cust_code, in_qty, in_wt, remain_wt, in_date, new_flag, user_id) VALUES " &
                    "('TQP01', 'TQC01', 'TQ200', 'C900', 1, 1015.00, 1015.00, '2024-04-05', NULL, '00002'), " &
                    "('TQP02', 'TQC02', 'TQ998', 'C901', 50, 1168.00, 0, '2024-04-08', '*', '00002')")
-        Using f As PF005 = Open(Of PF005)()
-            Assert.Empty(Press(f.TbxPACK_NO, Keys.Enter, "TQP02"))
+        Using f As PF005 = BillingTests.Open(Of PF005)()
+            Assert.Empty(BillingTests.Press(f.TbxPACK_NO, Keys.Enter, "TQP02"))
             Assert.Equal("TQP02", f.TbxPACK_NO.Text)
             Assert.Equal("", f.TbxMAT_SPEC.Text)
             Assert.True(f.CbxNEW_FLAG.Checked)
             Assert.Equal("08/04/2024", f.TbxIN_DATE.Text)
-            Assert.Empty(Press(f.TbxPACK_NO, Keys.PageDown))
+            Assert.Empty(BillingTests.Press(f.TbxPACK_NO, Keys.PageDown))
             Assert.Equal("TQP01", f.TbxPACK_NO.Text)
             Assert.Equal("SPEC TQ200", f.TbxMAT_SPEC.Text)
             Assert.Equal(1015.0, Val(f.TbxIN_WT.Text))
@@ -284,15 +269,15 @@ Public Class ReferenceTests
     <Fact>
     Public Sub PF006_BrowsesDOHeaders()
         AddOrders()
-        Using f As PF006 = Open(Of PF006)()
-            Assert.Empty(Press(f.TbxDO_NO, Keys.Enter, "DTQ001"))
+        Using f As PF006 = BillingTests.Open(Of PF006)()
+            Assert.Empty(BillingTests.Press(f.TbxDO_NO, Keys.Enter, "DTQ001"))
             Assert.Equal("VTQ001", f.TbxVAT_NO.Text)
             Assert.Equal("TQ STEEL CO., LTD.", f.TbxCUST_NAME.Text)
             Assert.Equal("30", f.TbxCREDIT.Text)
             Assert.Equal("01/06/2024", f.TbxDUE_DATE.Text)
             Assert.True(f.CbxCONSIGN_FLAG.Checked)
             Assert.True(f.BtnUpdate.Enabled)
-            Assert.Empty(Press(f.TbxVAT_NO, Keys.Enter, "VTQ002"))
+            Assert.Empty(BillingTests.Press(f.TbxVAT_NO, Keys.Enter, "VTQ002"))
             Assert.Equal("DTQ002", f.TbxDO_NO.Text)
             Assert.Equal("TQNONE", f.TbxCUST_CODE.Text)
             Assert.Equal("", f.TbxCUST_NAME.Text)
@@ -306,8 +291,8 @@ Public Class ReferenceTests
     <Fact>
     Public Sub PF006_VatPagingWrapsPastNull()
         Assert.True(CInt(Db.Scalar("SELECT COUNT(*) FROM CS_DO WHERE vat_no IS NULL")) > 0)
-        Using f As PF006 = Open(Of PF006)()
-            Assert.Empty(Press(f.TbxVAT_NO, Keys.PageDown, Db.Scalar("SELECT MIN(vat_no) FROM CS_DO")))
+        Using f As PF006 = BillingTests.Open(Of PF006)()
+            Assert.Empty(BillingTests.Press(f.TbxVAT_NO, Keys.PageDown, Db.Scalar("SELECT MIN(vat_no) FROM CS_DO")))
             Assert.Equal(Db.Scalar("SELECT MAX(vat_no) FROM CS_DO"), f.TbxVAT_NO.Text)
             Assert.NotEqual("", f.TbxDO_NO.Text)
         End Using
@@ -317,9 +302,9 @@ Public Class ReferenceTests
     <Fact>
     Public Sub PF006_UnknownDOIsReported()
         AddOrders()
-        Using f As PF006 = Open(Of PF006)()
-            Assert.Empty(Press(f.TbxDO_NO, Keys.Enter, "DTQ001"))
-            Dim shown = Press(f.TbxDO_NO, Keys.Enter, "DTQ9")
+        Using f As PF006 = BillingTests.Open(Of PF006)()
+            Assert.Empty(BillingTests.Press(f.TbxDO_NO, Keys.Enter, "DTQ001"))
+            Dim shown = BillingTests.Press(f.TbxDO_NO, Keys.Enter, "DTQ9")
             Assert.Equal({"ไม่พบข้อมูลนี้ "}, shown)
             Assert.Equal("", f.TbxVAT_NO.Text)
             Assert.Equal("", f.TbxCUST_NAME.Text)
@@ -330,7 +315,7 @@ Public Class ReferenceTests
     ' J11: the rate on screen is the stored one; a new rate is saved through FSYSP_SAVE.
     <Fact>
     Public Sub FSYSP_SavesTheVatRate()
-        Using f As FSYSP = Open(Of FSYSP)()
+        Using f As FSYSP = BillingTests.Open(Of FSYSP)()
             Assert.Equal("7", f.TbxVAT_RATE.Text)
             f.TbxVAT_RATE.Text = "10"
             Dim shown = Dialogs.Capture(Sub() f.BtnUpdate.PerformClick())
@@ -342,7 +327,7 @@ Public Class ReferenceTests
     ' A negative rate is refused before anything is sent.
     <Fact>
     Public Sub FSYSP_RefusesANegativeRate()
-        Using f As FSYSP = Open(Of FSYSP)()
+        Using f As FSYSP = BillingTests.Open(Of FSYSP)()
             f.TbxVAT_RATE.Text = "-1"
             Dim shown = Dialogs.Capture(Sub() f.BtnUpdate.PerformClick())
             Assert.Equal({"Vat Rate ต้องมากกว่าหรือเท่ากับศูนย์"}, shown)

@@ -39,14 +39,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Kind As ButtonPredefines
     End Class
 
-    Public Class EditorButtonCollection
-        Private ReadOnly _buttons As New List(Of EditorButton)
-
-        Public Sub AddRange(ByVal buttons As EditorButton())
-            _buttons.AddRange(buttons)
-        End Sub
-    End Class
-
     ''' <summary>
     ''' The item list of a combo box. For a combo box editor it is the combo's own item list, so
     ''' what is added here shows in the drop-down at once.

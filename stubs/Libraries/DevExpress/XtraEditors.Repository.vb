@@ -133,10 +133,10 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
 
-        Private ReadOnly _buttons As New EditorButtonCollection
+        Private ReadOnly _buttons As New List(Of EditorButton)
         Private _textEditStyle As TextEditStyles
 
-        Public ReadOnly Property Buttons As EditorButtonCollection
+        Public ReadOnly Property Buttons As List(Of EditorButton)
             Get
                 Return _buttons
             End Get

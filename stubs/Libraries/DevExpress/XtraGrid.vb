@@ -47,22 +47,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property Buttons As New NavigatorButtons
     End Class
 
-    Public Class ViewRepositoryCollection
-        Private ReadOnly _views As New List(Of BaseView)
-
-        Public Sub AddRange(ByVal views As BaseView())
-            _views.AddRange(views)
-        End Sub
-    End Class
-
-    Public Class RepositoryItemCollection
-        Private ReadOnly _items As New List(Of RepositoryItem)
-
-        Public Sub AddRange(ByVal items As RepositoryItem())
-            _items.AddRange(items)
-        End Sub
-    End Class
-
     ''' <summary>A column summary. SummaryValue is worked out from the rows whenever it is read.</summary>
     Public Class GridSummaryItem
         Friend Column As GridColumn
@@ -117,8 +101,8 @@ Namespace DevExpress.XtraGrid
         Public Const NewItemRowHandle As Integer = -2147483647
 
         Private ReadOnly _binding As New BindingSource
-        Private ReadOnly _viewCollection As New ViewRepositoryCollection
-        Private ReadOnly _repositoryItems As New RepositoryItemCollection
+        Private ReadOnly _viewCollection As New List(Of BaseView)
+        Private ReadOnly _repositoryItems As New List(Of RepositoryItem)
         Private ReadOnly _navigator As New ControlNavigator
         Private ReadOnly _lookAndFeel As New UserLookAndFeel
         Private _mainView As BaseView
@@ -163,13 +147,13 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        Public ReadOnly Property ViewCollection As ViewRepositoryCollection
+        Public ReadOnly Property ViewCollection As List(Of BaseView)
             Get
                 Return _viewCollection
             End Get
         End Property
 
-        Public ReadOnly Property RepositoryItems As RepositoryItemCollection
+        Public ReadOnly Property RepositoryItems As List(Of RepositoryItem)
             Get
                 Return _repositoryItems
             End Get
@@ -701,22 +685,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property HeaderPanel As New AppearanceObject
     End Class
 
-    Public Class GridColumnSortInfoCollection
-        Private ReadOnly _infos As New List(Of GridColumnSortInfo)
-
-        Public Sub AddRange(ByVal infos As GridColumnSortInfo())
-            _infos.AddRange(infos)
-        End Sub
-    End Class
-
-    Public Class GridGroupSummaryItemCollection
-        Private ReadOnly _items As New List(Of GridSummaryItem)
-
-        Public Sub AddRange(ByVal items As GridSummaryItem())
-            _items.AddRange(items)
-        End Sub
-    End Class
-
     ''' <summary>The grid's table view: its columns and options. No column is ever grouped.</summary>
     Public Class GridView
         Inherits ColumnView
@@ -731,8 +699,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsFilter As New GridOptionsFilter
         Public ReadOnly Property OptionsLayout As New OptionsLayoutGrid
         Public ReadOnly Property Appearance As New GridViewAppearances
-        Public ReadOnly Property SortInfo As New GridColumnSortInfoCollection
-        Public ReadOnly Property GroupSummary As New GridGroupSummaryItemCollection
+        Public ReadOnly Property SortInfo As New List(Of GridColumnSortInfo)
+        Public ReadOnly Property GroupSummary As New List(Of GridSummaryItem)
 
         Public Property ActiveFilterEnabled As Boolean = True
         Public Property RowHeight As Integer = -1

@@ -54,13 +54,13 @@ Namespace DevExpress.XtraNavBar
         End Sub
     End Class
 
-    Public Class NavBarItemCollection
+    Public Class NavBarCollection(Of T)
         Implements IEnumerable
 
-        Private ReadOnly _items As New List(Of NavBarItem)
+        Private ReadOnly _items As New List(Of T)
         Friend Event Changed As EventHandler
 
-        Public Sub AddRange(ByVal items As NavBarItem())
+        Public Sub AddRange(ByVal items As T())
             _items.AddRange(items)
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
@@ -74,7 +74,7 @@ Namespace DevExpress.XtraNavBar
         Inherits Component
 
         Private _caption As String = ""
-        Private ReadOnly _itemLinks As New NavBarItemCollection
+        Private ReadOnly _itemLinks As New NavBarCollection(Of NavBarItem)
         Friend Event Changed As EventHandler
 
         Public Sub New()
@@ -94,27 +94,11 @@ Namespace DevExpress.XtraNavBar
         End Property
 
         ''' <summary>The items this group shows a link for, in order.</summary>
-        Public ReadOnly Property ItemLinks As NavBarItemCollection
+        Public ReadOnly Property ItemLinks As NavBarCollection(Of NavBarItem)
             Get
                 Return _itemLinks
             End Get
         End Property
-    End Class
-
-    Public Class NavBarGroupCollection
-        Implements IEnumerable
-
-        Private ReadOnly _groups As New List(Of NavBarGroup)
-        Friend Event Changed As EventHandler
-
-        Public Sub AddRange(ByVal groups As NavBarGroup())
-            _groups.AddRange(groups)
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _groups.GetEnumerator()
-        End Function
     End Class
 
     ''' <summary>A link label standing for one item in one group.</summary>
@@ -156,8 +140,8 @@ Namespace DevExpress.XtraNavBar
         Inherits Panel
         Implements ISupportInitialize
 
-        Private ReadOnly _groups As New NavBarGroupCollection
-        Private ReadOnly _items As New NavBarItemCollection
+        Private ReadOnly _groups As New NavBarCollection(Of NavBarGroup)
+        Private ReadOnly _items As New NavBarCollection(Of NavBarItem)
         Private ReadOnly _links As New List(Of NavBarLink)
         Private _initializing As Boolean
 
@@ -166,14 +150,14 @@ Namespace DevExpress.XtraNavBar
             AddHandler _groups.Changed, AddressOf GroupsChanged
         End Sub
 
-        Public ReadOnly Property Groups As NavBarGroupCollection
+        Public ReadOnly Property Groups As NavBarCollection(Of NavBarGroup)
             Get
                 Return _groups
             End Get
         End Property
 
         ''' <summary>Every item of the bar, linked or not.</summary>
-        Public ReadOnly Property Items As NavBarItemCollection
+        Public ReadOnly Property Items As NavBarCollection(Of NavBarItem)
             Get
                 Return _items
             End Get
