@@ -25,8 +25,14 @@ Module Configuration
         Dim iipho As System.Net.IPHostEntry = _
                 System.Net.Dns.GetHostEntry(System.Environment.MachineName)
         Dim ip As System.Net.IPAddress() = iipho.AddressList
-        ' Only the first address the host resolves to is used for matching.
+        ' The first non-loopback IPv4 address the host resolves to is used for matching.
         Dim myip As String = ip(0).ToString
+        For Each addr As System.Net.IPAddress In ip
+            If addr.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork AndAlso Not System.Net.IPAddress.IsLoopback(addr) Then
+                myip = addr.ToString
+                Exit For
+            End If
+        Next
 
         ConfigLoader = New ArrayList()
 
@@ -55,7 +61,9 @@ Module Configuration
         For i = 0 To arrIPFormat.Count - 1
             If myip.Length >= arrIPFormat.Item(i).ToString.Length Then
                 ipformat = myip.Substring(0, arrIPFormat.Item(i).ToString.Length)
-                If String.Compare(arrIPFormat.Item(i).ToString, ipformat) = 0 Then
+                If String.Compare(arrIPFormat.Item(i).ToString, ipformat) = 0 AndAlso _
+                   (ipformat.Length = 0 OrElse myip.Length = ipformat.Length OrElse _
+                    ipformat.EndsWith(".") OrElse myip.Chars(ipformat.Length) = "."c) Then
                     ' The list holds 1-based section numbers, not list indexes.
                     ConfigLoader.Add(i + 1)
                 End If
@@ -80,8 +88,9 @@ Module Configuration
                 FillCFBranchCodeBranchName()
 
             Catch ex As Exception
-                ' The error is shown but not rethrown, and the match list is still returned.
+                ' The error is shown but not rethrown, and an empty list is returned.
                 MsgBox(ex.Message)
+                ConfigLoader.Clear()
             End Try
 
         Else

@@ -4,7 +4,8 @@ Imports TALRAZO
 Public Class ConfigLoaderTests
 
     Friend Shared Function MachineAddress() As String
-        Return Net.Dns.GetHostEntry(Environment.MachineName).AddressList(0).ToString()
+        Dim list As Net.IPAddress() = Net.Dns.GetHostEntry(Environment.MachineName).AddressList
+        Return If(list.FirstOrDefault(Function(a) a.AddressFamily = Net.Sockets.AddressFamily.InterNetwork AndAlso Not Net.IPAddress.IsLoopback(a)), list(0)).ToString()
     End Function
 
     Friend Shared Function WriteIni(ByVal text As String) As String
@@ -29,7 +30,7 @@ Public Class ConfigLoaderTests
         Dim ini As String = WriteIni("[GENERAL]" & vbLf & "DATABASE_COUNT=3" & vbLf &
                                      "[DATABASE_01]" & vbLf & "IPFORMAT=" & ip & vbLf & "DATABASE_ACCOUNT=one" & vbLf &
                                      "[DATABASE_02]" & vbLf & "IPFORMAT=999.999" & vbLf &
-                                     "[DATABASE_03]" & vbLf & "IPFORMAT=" & ip.Substring(0, 1) & vbLf & "DATABASE_ACCOUNT=three" & vbLf)
+                                     "[DATABASE_03]" & vbLf & "IPFORMAT=" & ip.Substring(0, ip.IndexOf(".")) & vbLf & "DATABASE_ACCOUNT=three" & vbLf)
         Dim found As ArrayList = Configuration.ConfigLoader(ini)
         Assert.Equal(New Object() {1, 3}, found.ToArray())
         Assert.Equal("before", Configuration.CFDatabase)
@@ -37,10 +38,14 @@ Public Class ConfigLoaderTests
 
     <Fact>
     Public Sub NoMatchingSectionGivesAnEmptyList()
-        Dim ini As String = WriteIni("[GENERAL]" & vbLf & "DATABASE_COUNT=2" & vbLf &
+        Dim ip As String = MachineAddress()
+        Dim ini As String = WriteIni("[GENERAL]" & vbLf & "DATABASE_COUNT=3" & vbLf &
                                      "[DATABASE_01]" & vbLf & "IPFORMAT=999.1" & vbLf &
-                                     "[DATABASE_02]" & vbLf & "IPFORMAT=999.2" & vbLf)
-        Assert.Empty(Configuration.ConfigLoader(ini))
+                                     "[DATABASE_02]" & vbLf & "IPFORMAT=999.2" & vbLf &
+                                     "[DATABASE_03]" & vbLf & "IPFORMAT=" & ip.Substring(0, ip.IndexOf(".") - 1) & vbLf)
+        Dim found As ArrayList = Nothing
+        Dialogs.Capture(Sub() found = Configuration.ConfigLoader(ini))
+        Assert.Empty(found)
     End Sub
 
 End Class
