@@ -36,7 +36,7 @@ Partial Public Class DCN01B
 
         ' Free invoices skip the customer check and the delivery-number lookup. They are reset
         ' only when the invoice text was edited, so leaving the box again without a change keeps
-        ' the typed description and quantities. Totals are not recalculated on this path.
+        ' the typed description and quantities. Totals are recalculated after the reset.
         If IsFreeInvoice(TbxA05_INVNO.Text.Trim) = True Then
             If TbxA05_INVNO.IsModified = True Then
                 Label3.Visible = True
@@ -60,6 +60,11 @@ Partial Public Class DCN01B
                 TbxA05_PRICE.Text = ""
                 TbxA05_NAMT.Text = ""
                 TbxA05_CAMT.Text = ""
+                CboA05_Spec.Enabled = True
+                TbxA05_WT.Enabled = True
+                Call CalAllTotalAmt()
+                Call CalTotalQty()
+                Call CalTotalWt()
             End If
         Else
             If IsNotGenInvoice(TbxA05_INVNO.Text.Trim) = True Then
@@ -272,7 +277,7 @@ Partial Public Class DCN01B
         End If
 
         ' Same free-invoice rule as the A05 side: reset only when the invoice text was edited,
-        ' with no customer check and no totals recalculation.
+        ' with no customer check, and totals are recalculated after the reset.
         If IsFreeInvoice(TbxA06_INVNO.Text.Trim) = True Then
             If TbxA06_INVNO.IsModified = True Then
                 Label3.Visible = True
@@ -293,6 +298,11 @@ Partial Public Class DCN01B
                 TbxA06_PRICE.Text = ""
                 TbxA06_NAMT.Text = ""
                 TbxA06_CAMT.Text = ""
+                CboA06_Spec.Enabled = True
+                TbxA06_WT.Enabled = True
+                Call CalAllTotalAmt()
+                Call CalTotalQty()
+                Call CalTotalWt()
             End If
         Else
             ' Same rules as the A05 side: reload only when the spec is empty or the text was
