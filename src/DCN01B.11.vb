@@ -75,6 +75,13 @@ Partial Public Class DCN01B
                     TbxA07_PRICE.Text = ""
                     TbxA07_NAMT.Text = ""
                     TbxA07_CAMT.Text = ""
+
+                    CboA07_Spec.Enabled = True
+                    TbxA07_WT.Enabled = True
+
+                    CalAllTotalAmt()
+                    CalTotalQty()
+                    CalTotalWt()
                 End If
 
             Else
@@ -340,6 +347,13 @@ Partial Public Class DCN01B
                     TbxA08_PRICE.Text = ""
                     TbxA08_NAMT.Text = ""
                     TbxA08_CAMT.Text = ""
+
+                    CboA08_Spec.Enabled = True
+                    TbxA08_WT.Enabled = True
+
+                    CalAllTotalAmt()
+                    CalTotalQty()
+                    CalTotalWt()
                 End If
 
             Else
