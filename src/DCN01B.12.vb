@@ -62,8 +62,8 @@ Partial Public Class DCN01B
                 CboA09_Spec.Properties.Items.Clear()
                 CboA09_Size.Text = ""
                 CboA09_Size.Properties.Items.Clear()
-                ' The unit defaults to PCS and the original amount starts at 0.00. This is the
-                ' only path in the handler that does not recalculate the totals.
+                ' The unit defaults to PCS and the original amount starts at 0.00. The totals
+                ' are then recalculated.
                 TbxA09_PRC.Text = "PCS"
                 TbxA09_OAMT.Text = "0.00"
                 TbxA09_Desc.Text = ""
@@ -72,6 +72,10 @@ Partial Public Class DCN01B
                 TbxA09_PRICE.Text = ""
                 TbxA09_NAMT.Text = ""
                 TbxA09_CAMT.Text = ""
+                TbxA09_WT.Enabled = True
+                Call CalAllTotalAmt()
+                Call CalTotalQty()
+                Call CalTotalWt()
             End If
         Else
             If IsNotGenInvoice(TbxA09_INVNO.Text.Trim) Then
@@ -158,6 +162,10 @@ Partial Public Class DCN01B
                     CboA09_Spec.Enabled = True
                     TbxA09_WT.Enabled = True
                 End If
+                Label3.Visible = False
+                TbxA09_Desc.Visible = False
+                CboA09_Spec.Visible = True
+                CboA09_Size.Visible = True
             Else
                 ' For a general invoice the reload depends on the size box being empty instead of
                 ' the spec box.
@@ -177,8 +185,8 @@ Partial Public Class DCN01B
                             TbxA09_NAMT.Text = ""
                             TbxA09_CAMT.Text = ""
                             ' Size descriptions load before the spec list. Spec and weight are
-                            ' then disabled, and only the empty-number, not-found and
-                            ' blank-invoice paths enable them again.
+                            ' then disabled, and only the empty-number, not-found, blank-invoice
+                            ' and free-invoice paths enable them again.
                             Call GenDescForGenInvoice(TbxA09_INVNO.Text.Trim, CboA09_Size)
                             Call GenMatSpecForNewData(TbxA09_INVNO.Text, CboA09_Spec)
                             Call CalAllTotalAmt()
@@ -288,6 +296,10 @@ Partial Public Class DCN01B
                 TbxA10_PRICE.Text = ""
                 TbxA10_NAMT.Text = ""
                 TbxA10_CAMT.Text = ""
+                TbxA10_WT.Enabled = True
+                Call CalAllTotalAmt()
+                Call CalTotalQty()
+                Call CalTotalWt()
             End If
         Else
             If IsNotGenInvoice(TbxA10_INVNO.Text.Trim) Then
@@ -359,6 +371,10 @@ Partial Public Class DCN01B
                     CboA10_Spec.Enabled = True
                     TbxA10_WT.Enabled = True
                 End If
+                Label3.Visible = False
+                TbxA10_Desc.Visible = False
+                CboA10_Spec.Visible = True
+                CboA10_Size.Visible = True
             Else
                 If CboA10_Size.Text = "" Or TbxA10_INVNO.IsModified Then
                     If Not TbxA10_INVNO.Text = "" Then
@@ -443,8 +459,7 @@ Partial Public Class DCN01B
             Exit Sub
         End If
         If IsNotGenInvoice(TbxA01_INVNO.Text) Then
-            ' With no DC number yet, the chosen size is kept by position. Once a DC number exists,
-            ' it is kept by its text instead.
+            ' The chosen size is kept by its text, with or without a DC number.
             If TbxDC_NO.Text = "" Then
                 ' NONE is rejected only for non-general invoices. The message asks for Mat Spec 1,
                 ' and size, quantity, weight and amounts are cleared before the totals are
@@ -465,15 +480,17 @@ Partial Public Class DCN01B
                     Call CalTotalWt()
                     Exit Sub
                 Else
-                    ' The old position is reapplied to the rebuilt list, so whatever item now sits
-                    ' at that index becomes selected. A value of -1 means no size was chosen, and
-                    ' the row's amounts are cleared instead.
+                    ' The chosen size is looked up by its text in the rebuilt list. A value of -1
+                    ' means no size was chosen or the new spec has no such size, and the row's
+                    ' amounts are cleared instead.
                     i_mat = CboA01_Size.SelectedIndex
+                    Dim sizeText As String = CboA01_Size.Text
                     CboA01_Size.Text = ""
                     CboA01_Size.Properties.Items.Clear()
                     k_mat = FindMatCode(TbxA01_INVNO.Text.Trim, CboA01_Spec.Text.Trim, CboA01_Size.Text.Trim)
 
                     Call GenMatSizeForNewData(TbxA01_INVNO.Text.Trim, CboA01_Spec.Text.Trim, CboA01_Size)
+                    If Not i_mat = -1 Then i_mat = CboA01_Size.Properties.Items.IndexOf(sizeText)
                     If Not i_mat = -1 Then
                         CboA01_Size.SelectedIndex = i_mat
                         Call CalAllTotalAmt()
