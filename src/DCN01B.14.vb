@@ -34,15 +34,17 @@ Partial Public Class DCN01B
                     ' Read before the list is cleared, because clearing the items loses the
                     ' selection.
                     Dim c As Integer = CboA07_Size.SelectedIndex
+                    Dim cText As String = CboA07_Size.Text
                     ' The old sizes belonged to the previous spec, so the text and the list are
                     ' emptied before the new list is built.
                     CboA07_Size.Text = ""
                     CboA07_Size.Properties.Items.Clear()
                     Dim tmp_CodeA07_AMT As String = FindMatCode(TbxA07_INVNO.Text.Trim, CboA07_Spec.Text.Trim, CboA07_Size.Text.Trim)
                     GenMatSizeForNewData(TbxA07_INVNO.Text.Trim, CboA07_Spec.Text.Trim, CboA07_Size)
-                    ' Restoring by index assumes the rebuilt list keeps the same order for this
-                    ' spec. -1 means no size was chosen, so the line's figures are cleared
-                    ' instead.
+                    ' The chosen size is looked up by its text in the rebuilt list. -1 means no
+                    ' size was chosen or the new spec has no such size, so the line's figures
+                    ' are cleared instead.
+                    If c <> -1 Then c = CboA07_Size.Properties.Items.IndexOf(cText)
                     If c <> -1 Then
                         CboA07_Size.SelectedIndex = c
                         CalAllTotalAmt()
@@ -78,9 +80,8 @@ Partial Public Class DCN01B
                     CalTotalQty()
                     CalTotalWt()
                 Else
-                    ' With a DC number the size is kept as text rather than as a position, so a
-                    ' saved size is put back even if the rebuilt list orders its items
-                    ' differently.
+                    ' With a DC number the size is kept as text too, so a saved size is put back
+                    ' even if the rebuilt list orders its items differently.
                     Dim c As String = CboA07_Size.Text
                     CboA07_Size.Text = ""
                     CboA07_Size.Properties.Items.Clear()
@@ -137,12 +138,14 @@ Partial Public Class DCN01B
                     CalTotalWt()
                 Else
                     Dim c As Integer = CboA08_Size.SelectedIndex
+                    Dim cText As String = CboA08_Size.Text
                     CboA08_Size.Text = ""
                     CboA08_Size.Properties.Items.Clear()
                     Dim tmp_CodeA08_AMT As String = FindMatCode(TbxA08_INVNO.Text.Trim, CboA08_Spec.Text.Trim, CboA08_Size.Text.Trim)
 
                     GenMatSizeForNewData(TbxA08_INVNO.Text.Trim, CboA08_Spec.Text.Trim, CboA08_Size)
 
+                    If c <> -1 Then c = CboA08_Size.Properties.Items.IndexOf(cText)
                     If c <> -1 Then
                         CboA08_Size.SelectedIndex = c
 
@@ -234,10 +237,12 @@ Partial Public Class DCN01B
                     CalTotalWt()
                 Else
                     Dim c As Integer = CboA09_Size.SelectedIndex
+                    Dim cText As String = CboA09_Size.Text
                     CboA09_Size.Text = ""
                     CboA09_Size.Properties.Items.Clear()
                     Dim tmp_CodeA09_AMT As String = FindMatCode(TbxA09_INVNO.Text.Trim, CboA09_Spec.Text.Trim, CboA09_Size.Text.Trim)
                     GenMatSizeForNewData(TbxA09_INVNO.Text.Trim, CboA09_Spec.Text.Trim, CboA09_Size)
+                    If c <> -1 Then c = CboA09_Size.Properties.Items.IndexOf(cText)
                     If c <> -1 Then
                         CboA09_Size.SelectedIndex = c
                         CalAllTotalAmt()
@@ -324,6 +329,7 @@ Partial Public Class DCN01B
                     CalTotalWt()
                 Else
                     Dim c As Integer = CboA10_Size.SelectedIndex
+                    Dim cText As String = CboA10_Size.Text
                     CboA10_Size.Text = ""
                     CboA10_Size.Properties.Items.Clear()
 
@@ -331,6 +337,7 @@ Partial Public Class DCN01B
 
                     GenMatSizeForNewData(TbxA10_INVNO.Text.Trim, CboA10_Spec.Text.Trim, CboA10_Size)
 
+                    If c <> -1 Then c = CboA10_Size.Properties.Items.IndexOf(cText)
                     If c <> -1 Then
                         CboA10_Size.SelectedIndex = c
                         CalAllTotalAmt()
