@@ -210,7 +210,7 @@ Partial Public Class DCN01B
         Me.BtnClear.Size = New System.Drawing.Size(120, 56)
         Me.BtnClear.TabIndex = 4
         Me.BtnClear.Text = "CLEAR"
-        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;user id=sa;password=<DB_PASSWORD>;data source" & _
+        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;data source" & _
             "=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         Me.sqlconn.FireInfoMessageEventOnUserErrors = False
         Me.ChkShowTotalFlag.Location = New System.Drawing.Point(576, 67)
