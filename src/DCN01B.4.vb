@@ -72,7 +72,7 @@ Partial Public Class DCN01B
             query.Parameters.AddWithValue("@INV_NO", invNo)
             Dim rsOld As SqlClient.SqlDataReader
             ' The connection is used as passed and is not opened here. If the query throws, the
-            ' message shows and the function returns 0.
+            ' message shows and the error is passed on to the caller.
             rsOld = query.ExecuteReader
             ' Only the first row is used. An invoice with no row in either table counts as 0.00.
             If rsOld.Read = True Then
@@ -83,6 +83,7 @@ Partial Public Class DCN01B
             rsOld.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
     End Function
 
@@ -182,9 +183,8 @@ Partial Public Class DCN01B
         Dim PRC_TYPE As String = ""
         If InvNoBox.Text = "" Then
             DoNoBox.Text = ""
-            ' MatCodeBox and MatSizeBox are passed by value, so these assignments only steer the
-            ' lookup below. A cleared invoice always takes the no-size query with material code
-            ' NONE.
+            ' MatCodeBox and MatSizeBox are passed by value, so these assignments only change the
+            ' local copies. A cleared invoice runs no lookup; only the totals are recomputed.
             MatCodeBox = "NONE"
             MatSizeBox = "NONE"
             QtyBox.Text = ""
@@ -194,6 +194,10 @@ Partial Public Class DCN01B
             OldAmtBox.Text = ""
             NewAmtBox.Text = ""
             ChangeAmtBox.Text = ""
+            CalAllTotalAmt()
+            CalTotalQty()
+            CalTotalWt()
+            Exit Sub
         End If
         'ถ้ายังไม่เลือก ไซด์
         If MatSizeBox = "NONE" Then
