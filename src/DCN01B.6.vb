@@ -62,6 +62,10 @@ Partial Public Class DCN01B
             OldAmtBox.Text = ""
             NewAmtBox.Text = ""
             ChangeAmtBox.Text = ""
+            CalAllTotalAmt()
+            CalTotalQty()
+            CalTotalWt()
+            Exit Sub
         End If
 
         Try
