@@ -115,7 +115,7 @@ Partial Public Class DCN01B
             If TbxA01_INVNO.IsModified Then  'จะทำาเมือ่มีการแก้ไขค่าใน textbox INVNO เท่ัน้
                 ' A free invoice has no spec or size to pick, so the line switches to a free-text
                 ' description. The DO number is the invoice number itself, the unit is PCS and the
-                ' original amount is 0.00. Totals are not recalculated in this branch. The block
+                ' original amount is 0.00, and the totals are recalculated. The block
                 ' runs only when the invoice box was modified, so leaving it unchanged keeps the
                 ' typed description.
                 Label3.Visible = True
@@ -138,6 +138,11 @@ Partial Public Class DCN01B
                 TbxA01_PRICE.Text = ""
                 TbxA01_NAMT.Text = ""
                 TbxA01_CAMT.Text = ""
+                TbxA01_WT.Enabled = True
+                '-----------------------------------------------------
+                CalAllTotalAmt()
+                CalTotalQty()
+                CalTotalWt()
             End If
 
         Else
@@ -293,7 +298,8 @@ Partial Public Class DCN01B
 
                             ' Spec and weight stay locked for this kind of invoice. They are
                             ' unlocked again only when the line is cleared, the invoice is
-                            ' rejected, or an invoice accepted by IsNotGenInvoice replaces it.
+                            ' rejected, or a free invoice or one accepted by IsNotGenInvoice
+                            ' replaces it.
                             CboA01_Spec.Enabled = False
                             TbxA01_WT.Enabled = False
                         Else
@@ -394,6 +400,11 @@ Partial Public Class DCN01B
                 TbxA02_PRICE.Text = ""
                 TbxA02_NAMT.Text = ""
                 TbxA02_CAMT.Text = ""
+                TbxA02_WT.Enabled = True
+                '-----------------------------------------------------
+                CalAllTotalAmt()
+                CalTotalQty()
+                CalTotalWt()
             End If
 
         Else
