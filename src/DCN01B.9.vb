@@ -70,6 +70,12 @@ Partial Public Class DCN01B
                 TbxA03_PRICE.Text = ""
                 TbxA03_NAMT.Text = ""
                 TbxA03_CAMT.Text = ""
+                TbxA03_WT.Enabled = True
+
+                CalAllTotalAmt()
+
+                CalTotalQty()
+                CalTotalWt()
             End If
         ElseIf IsNotGenInvoice(TbxA03_INVNO.Text.Trim) Then
             ' The line is reloaded only when no spec is chosen yet or the invoice number was
@@ -166,6 +172,10 @@ Partial Public Class DCN01B
                 CboA03_Spec.Enabled = True
                 TbxA03_WT.Enabled = True
             End If
+            Label3.Visible = False
+            TbxA03_Desc.Visible = False
+            CboA03_Spec.Visible = True
+            CboA03_Size.Visible = True
         Else
             ' For this kind the size list decides whether to reload, because sizes are filled from
             ' the invoice description.
@@ -319,6 +329,12 @@ Partial Public Class DCN01B
                 TbxA04_PRICE.Text = ""
                 TbxA04_NAMT.Text = ""
                 TbxA04_CAMT.Text = ""
+                TbxA04_WT.Enabled = True
+
+                CalAllTotalAmt()
+
+                CalTotalQty()
+                CalTotalWt()
             End If
         ElseIf IsNotGenInvoice(TbxA04_INVNO.Text.Trim) Then
             ' The line is reloaded only when no spec is chosen or the number was edited, as on
@@ -399,6 +415,10 @@ Partial Public Class DCN01B
                 CboA04_Spec.Enabled = True
                 TbxA04_WT.Enabled = True
             End If
+            Label3.Visible = False
+            TbxA04_Desc.Visible = False
+            CboA04_Spec.Visible = True
+            CboA04_Size.Visible = True
         Else
             ' Reload is keyed on the size combo for this kind, as on line A03.
             If CboA04_Size.Text = "" Or TbxA04_INVNO.IsModified = True Then

@@ -205,6 +205,13 @@ Public Class DebitCreditNoteTests
         Assert.Equal("DCN-FREE1", f.TbxA02_DONO.Text)
         Assert.Equal("PCS", f.TbxA02_PRC.Text)
         Assert.Equal("0.00", f.TbxA02_OAMT.Text)
+        ' A row that held a general invoice (weight locked) is freed, and its figures leave the totals.
+        Assert.Empty(TypeIn(f.TbxA03_INVNO, "DCN-GI1"))
+        Assert.Empty(Pick(f.CboA03_Size, "REPAIR SERVICE"))
+        Assert.Equal("1.000", f.TbxTQTY.Text)
+        Assert.Empty(TypeIn(f.TbxA03_INVNO, "DCN-FREE2"))
+        Assert.True(f.TbxA03_WT.Enabled)
+        Assert.Equal("0.000", f.TbxTQTY.Text)
     End Sub
 
     <Fact>
