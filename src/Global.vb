@@ -218,7 +218,7 @@ Module [Global]
                 builder = New System.Text.StringBuilder
 
                 For Each col As DataColumn In table.Columns
-                    builder.Append(sep).Append("""" & row(col.ColumnName) & """")
+                    builder.Append(sep).Append("""" & ("" & row(col.ColumnName)).Replace("""", """""") & """")
                     sep = sepChar
                 Next
                 writer.WriteLine(builder.ToString())
