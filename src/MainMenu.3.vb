@@ -26,8 +26,11 @@ Partial Public Class MainMenu
         ' FormLogin.Closed fires before ShowDialog returns. By the time the next line runs,
         ' LoginForm_Closed has already shown this form, or closed it after a failed login.
         FormLogin.ShowDialog()
+        If Configuration.AuthenStatus = False Then
+            Exit Sub
+        End If
         ' These two calls repeat what LoginForm_Closed has just done on success. GetProgramInfo
-        ' appends to the caption each time it runs.
+        ' adds the description to the caption only once.
         Set_MenuPermission()
         GetProgramInfo()
 
@@ -108,9 +111,12 @@ Partial Public Class MainMenu
         Me.LblServer.Text = "Server : " & Configuration.CFDataSource
         Me.LblDatabase.Text = " Database : " & Configuration.CFDatabase
         Me.LblVersion.Text = "Version : " & Application.ProductVersion
-        ' Appends rather than replaces, so every call adds another bracketed description to the
-        ' caption.
-        Me.Text = Me.Text & "   [ " & Configuration.CFDescription & " ]"
+        ' Appends rather than replaces, but skips the append when the caption already ends with
+        ' the same bracketed description.
+        Dim descSuffix As String = "   [ " & Configuration.CFDescription & " ]"
+        If Not Me.Text.EndsWith(descSuffix) Then
+            Me.Text = Me.Text & descSuffix
+        End If
     End Sub
 
     Private Sub btnReleaseNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
