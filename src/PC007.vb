@@ -15,8 +15,9 @@ Public Class PC007
         Try
             Dim ReturnColumn As DevExpress.XtraGrid.Columns.GridColumn = CtrView.Columns(ColumnName)
             ' LocateByValue searches from row 0. This form treats -999999 as "no row found", and
-            ' FocusedRowChanged and btnSave_Click check for the same value.
+            ' btnSave_Click checks for the same value.
             IsFound = CtrView.LocateByValue(0, ReturnColumn, SearchText)
+            If IsFound = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then IsFound = -999999
             GridCtr.Tag = "FINDING"
             If IsFound <> -999999 Then
                 GridViewCtr.FocusedRowHandle = IsFound
@@ -268,7 +269,7 @@ Public Class PC007
     Private Sub GridView1_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
 
         If GridControl1.IsFocused = True Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Me.TbxMCCode.Text = GridView1.GetFocusedRowCellValue("MC_CODE").ToString
                 Me.TbxCostRatio.Text = GridView1.GetFocusedRowCellValue("COST_RATIO").ToString
                 TbxUserID.Text = GridView1.GetFocusedRowCellValue("USER_ID").ToString
