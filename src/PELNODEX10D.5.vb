@@ -192,27 +192,30 @@ Partial Public Class PELNODEX10D
             Cmd.Parameters("@PACK_NO").Value = PackNoBox.Text
 
             Reader = Cmd.ExecuteReader()
-            If Reader.Read() Then
-                ' IndexOf returns -1 for a unit not in the list, which leaves the combo with no
-                ' selection.
-                PriceUnitBox.SelectedIndex = PriceUnitBox.Properties.Items.IndexOf(Reader("PRC_UNIT").ToString())
-                PriceBox.Text = Reader("PRICE").ToString()
+            Try
+                If Reader.Read() Then
+                    ' IndexOf returns -1 for a unit not in the list, which leaves the combo with no
+                    ' selection.
+                    PriceUnitBox.SelectedIndex = PriceUnitBox.Properties.Items.IndexOf(Reader("PRC_UNIT").ToString())
+                    PriceBox.Text = Reader("PRICE").ToString()
 
-                Dim PrcType As String = Reader("PRC_TYPE").ToString()
-                Select Case PrcType
-                    Case "1"    ' PCS
-                        AmountBox.Text = (Double.Parse(PriceBox.Text) * Double.Parse(IIf(InvQtyBox.Text = "", "0", InvQtyBox.Text))).ToString()
-                    Case "2"    ' KGS
-                        AmountBox.Text = (Double.Parse(PriceBox.Text) * Double.Parse(IIf(InvWtBox.Text = "", "0", InvWtBox.Text))).ToString()
-                    Case "3"    ' LOT
-                        ' LOT prices the whole item once, whatever the quantity or weight.
-                        AmountBox.Text = (Double.Parse(PriceBox.Text) * Double.Parse("1")).ToString()
-                End Select
-                AmountBox.Text = CDbl(AmountBox.Text).ToString("0.00")
-            End If
-            ' The reader must be closed before the next ExecuteReader on the same connection and
-            ' command.
-            Reader.Close()
+                    Dim PrcType As String = Reader("PRC_TYPE").ToString()
+                    Select Case PrcType
+                        Case "1"    ' PCS
+                            AmountBox.Text = (Double.Parse(PriceBox.Text) * Double.Parse(IIf(InvQtyBox.Text = "", "0", InvQtyBox.Text))).ToString()
+                        Case "2"    ' KGS
+                            AmountBox.Text = (Double.Parse(PriceBox.Text) * Double.Parse(IIf(InvWtBox.Text = "", "0", InvWtBox.Text))).ToString()
+                        Case "3"    ' LOT
+                            ' LOT prices the whole item once, whatever the quantity or weight.
+                            AmountBox.Text = (Double.Parse(PriceBox.Text) * Double.Parse("1")).ToString()
+                    End Select
+                    AmountBox.Text = CDbl(AmountBox.Text).ToString("0.00")
+                End If
+            Finally
+                ' The reader must be closed before the next ExecuteReader on the same connection and
+                ' command.
+                Reader.Close()
+            End Try
         End If
     End Sub
 
@@ -305,6 +308,7 @@ Partial Public Class PELNODEX10D
 
         If DataTable1.Rows.Count > 0 Then
             For Each row As DataRow In DataTable1.Rows()
+                amt = 0
                 If row("PRICE_UNIT").ToString = "PCS" Then
                     amt = (Double.Parse(IIf(row("PRICE").ToString = "", "0", row("PRICE").ToString)) * Double.Parse(IIf(row("INV_QTY").ToString = "", "0", row("INV_QTY").ToString))).ToString()
                 ElseIf row("PRICE_UNIT").ToString = "KGS" Then
