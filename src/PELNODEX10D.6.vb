@@ -224,6 +224,7 @@ Partial Public Class PELNODEX10D
                                     "  FROM CS_DO_ITEM DI, CS_DO D, CS_CUSTOMER C " & _
                                     " WHERE DI.DO_NO = '" & Replace(Me.TbxINV_NO.Text, "'", "''") & "' " & _
                                     " AND D.CANCEL_FLAG IS NULL  " & _
+                                    " AND DI.CANCEL_FLAG IS NULL  " & _
                                     " AND D.DO_NO = DI.DO_NO  " & _
                                     " AND D.CUST_CODE = C.CUST_CODE  " & _
                                     " ORDER BY DI.DO_NO, DI.ITEM "
@@ -273,7 +274,8 @@ Partial Public Class PELNODEX10D
     Private Sub TbxINV_DATE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxINV_DATE.Leave
         ' Empty when no record has set it. In that case only the DO_DATE check below applies.
         If Hidden_InvDate.Text <> "" Then
-            If Me.TbxINV_DATE.Text.Substring(3, 2) <> Hidden_InvDate.Text.Substring(3, 2) Or _
+            If Me.TbxINV_DATE.Text.Length < 10 OrElse _
+               Me.TbxINV_DATE.Text.Substring(3, 2) <> Hidden_InvDate.Text.Substring(3, 2) OrElse _
                Me.TbxINV_DATE.Text.Substring(6, 4) <> Hidden_InvDate.Text.Substring(6, 4) Then
                 MsgBox("ห้ามเปลี่ยนแปลงเดือนหรือปีของ INV DATE")
                 ' Month or year changes are reverted to the loaded date. Only the day may change.

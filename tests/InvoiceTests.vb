@@ -128,6 +128,10 @@ Public Class InvoiceTests
         Assert.Equal("46692.66", f.TbxTOTAL_AMT.Text)
         Assert.True(f.BtnUpdate.Enabled)
         Assert.Empty(shown)
+        ' A cancelled line of a D/O stays out of its new invoice.
+        DeliveryOrder("T-IV12C")
+        Db.Execute("UPDATE CS_DO_ITEM SET CANCEL_FLAG = '*' WHERE DO_NO = 'T-IV12C' AND ITEM = 2")
+        Assert.Equal(1, OpenTaxInvoice("T-IV12C").GridView1.RowCount)
     End Sub
 
     <Fact>
