@@ -31,7 +31,7 @@ Partial Public Class PELNODEX18
                             "WHERE CUST_CODE = @CUST_CODE"
             cmd.Parameters.AddWithValue("@CUST_CODE", CustCode)
             ' The order date is today, sent as "yyyy-MM-dd".
-            cmd.Parameters.AddWithValue("@ORDER_DATE", ThDate2DBDate(Date.Now.ToString("dd/MM/yyyy")))
+            cmd.Parameters.AddWithValue("@ORDER_DATE", ThDate2DBDate(Date.Now.ToString("dd/MM/yyyy", New System.Globalization.CultureInfo("en-US"))))
             reader = cmd.ExecuteReader
             If reader.Read Then
                 TbxCreditUse.Text = reader("CREDIT").ToString
