@@ -76,6 +76,8 @@ Partial Public Class PELNODEX18
                 TbxA10_AMT.Text = IIf(IsDBNull(drHead!INV_AMT), "", drHead!INV_AMT)
             End If
         End While
+        drHead.Close()
+        comhead.Dispose()
 
         ' Runs only after every row has been read, so the total covers all loaded quantity boxes.
         CalTotalQty()
