@@ -177,9 +177,10 @@ Partial Public Class PELNODEX18
         If Hidden_InvDate.Text <> "" Then
             ' The date is expected as dd/MM/yyyy with at least 10 characters. For example,
             ' "15/03/2024" gives month "03" from position 3 and year "2024" from position 6. A
-            ' shorter text in either box makes Substring throw.
-            If TbxINV_DATE.Text.Substring(3, 2) <> Hidden_InvDate.Text.Substring(3, 2) _
-                                            Or TbxINV_DATE.Text.Substring(6, 4) <> Hidden_InvDate.Text.Substring(6, 4) Then
+            ' shorter entered date is treated as a change of month or year.
+            If TbxINV_DATE.Text.Length < 10 _
+                                            OrElse TbxINV_DATE.Text.Substring(3, 2) <> Hidden_InvDate.Text.Substring(3, 2) _
+                                            OrElse TbxINV_DATE.Text.Substring(6, 4) <> Hidden_InvDate.Text.Substring(6, 4) Then
                 MsgBox("ห้ามเปลี่ยนแปลงเดือนหรือปีของ INV DATE")
                 ' The whole stored date is restored, so any change to the day made in the same
                 ' edit is also undone.
