@@ -246,7 +246,7 @@ Partial Class PELNODEX33
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;user id=sa;password=<password>;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
+        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         Me.sqlconn.FireInfoMessageEventOnUserErrors = False
         '
         'DataSet1
