@@ -198,7 +198,7 @@ Public Class PELNODEX33
 
 
     ''' <summary>
-    ''' Any query error is reported as False, the same as "not found".
+    ''' Any query error is passed on to the caller after the connection is closed.
     ''' </summary>
     Private Function IsExist(ByVal BillType As String) As Boolean
         Dim rtn As Boolean
@@ -215,6 +215,7 @@ Public Class PELNODEX33
                 rtn = False
             End If
         Catch ex As Exception
+            Throw
         Finally
             sqlconn.Close()
         End Try
@@ -455,11 +456,16 @@ Public Class PELNODEX33
         ' BtnAdd_Click sends for a new type. An existing code is sent as its own old code. The
         ' existence check uses the trimmed code, while the parameters carry the text as typed.
         Dim IsEXIT As Boolean
-        If Me.IsExist(Me.TbxBILL_TYPE.Text.Trim) = False Then
-            IsEXIT = False
-        Else
-            IsEXIT = True
-        End If
+        Try
+            If Me.IsExist(Me.TbxBILL_TYPE.Text.Trim) = False Then
+                IsEXIT = False
+            Else
+                IsEXIT = True
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         ' Save Section 
         Try
@@ -489,10 +495,15 @@ Public Class PELNODEX33
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
 
         ' Existence is checked again at click time, not taken from the last lookup.
-        If Me.IsExist(Me.TbxBILL_TYPE.Text.Trim) = False Then   '##view
-            MsgBox("ไม่พบข้อมูลที่ต้องการลบในฐานข้อมูล", MsgBoxStyle.Critical, "พบข้อผิดพลาด")
+        Try
+            If Me.IsExist(Me.TbxBILL_TYPE.Text.Trim) = False Then   '##view
+                MsgBox("ไม่พบข้อมูลที่ต้องการลบในฐานข้อมูล", MsgBoxStyle.Critical, "พบข้อผิดพลาด")
+                Exit Sub
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
             Exit Sub
-        End If
+        End Try
 
         If MessageBox.Show("ต้องการลบข้อมูลของ Bill Type : " & Me.TbxBILL_TYPE.Text & " หรือไม่?", "ยืนยันการลบข้อมูล", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
             '*** Save 
@@ -553,6 +564,12 @@ Public Class PELNODEX33
         If Me.tbxEndDateAdd.Text = "" Then
             MsgBox("กรุณากรอก End Date ก่อนสั่งบันทึก")
             Me.tbxEndDateAdd.Focus()
+            Exit Sub
+        End If
+
+        If CInt(Me.tbxStartDateAdd.Text) > CInt(Me.tbxEndDateAdd.Text) Then
+            MsgBox("วันเริ่มต้นมากกว่าวันสิ้นสุด")
+            Me.tbxStartDateAdd.Focus()
             Exit Sub
         End If
 
