@@ -81,6 +81,7 @@ Public Class PELNODEX33C
                 ShowTable(sy, sqlconn, TbxBILL_TYPE.Text)
             Else
                 MsgBox("ไม่มีประเภทใบวางบิลนี้")
+                TbxBILL_TYPE.Text = ""
                 TbxBILL_TYPE.Focus()
             End If
         Catch ex As Exception
@@ -107,6 +108,7 @@ Public Class PELNODEX33C
                 ' Any non-null CANCEL_FLAG counts as cancelled, whatever its value.
                 If Not IsDBNull(sqldtreaDR.Item("CANCEL_FLAG")) Then
                     MsgBox("CUST-CODE นี้ได้ถูกยกเลิกแล้ว")
+                    TbxCustCode.Text = ""
                     TbxCustCode.Focus()
                     ' Exit Sub inside Try still runs Finally, so the connection is closed.
                     Exit Sub
@@ -116,6 +118,7 @@ Public Class PELNODEX33C
                 TbxCustName.Text = CStr(sqldtreaDR.Item("CUST_NAME"))
             Else
                 MsgBox("ไม่พบ CUST-CODE นี้")
+                TbxCustCode.Text = ""
                 TbxCustCode.Focus()
             End If
         Catch ex As Exception
@@ -127,6 +130,12 @@ Public Class PELNODEX33C
     End Sub
 
     Private Sub BtnRowAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRowAdd.Click
+
+        If TbxBILL_TYPE.Text = "" Then
+            MsgBox("กรุณากรอก ประเภทใบวางบิล ก่อนสั่งบันทึก")
+            TbxBILL_TYPE.Focus()
+            Exit Sub
+        End If
 
         If TbxCustCode.Text = "" Then
             MsgBox("ยังไม่ได้ระบุ รหัสลูกค้า ที่ต้องการเพิ่ม")
@@ -152,6 +161,7 @@ Public Class PELNODEX33C
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
