@@ -333,6 +333,7 @@ Public Class PELNODEX34
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
             Finally
                 sqlconn.Close()
             End Try
