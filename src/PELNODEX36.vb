@@ -140,7 +140,7 @@ Public Class PELNODEX36
         End If
         ' The amounts must satisfy RCV_AMT = CHEQUE_AMT + ADJUST_AMT. For example, 1000.00 =
         ' 950.00 + 50.00.
-        If Val(Me.TbxRCV_AMT.Text) <> Val(Me.TbxCHEQUE_AMT.Text) + Val(Me.TbxADJUST_AMT.Text) Then
+        If CDec(Val(Me.TbxRCV_AMT.Text)) <> CDec(Val(Me.TbxCHEQUE_AMT.Text)) + CDec(Val(Me.TbxADJUST_AMT.Text)) Then
             MsgBox("จำนวนเงินไม่ตรงกับในใบวางบิล")
             Me.TbxCHEQUE_AMT.Focus()
             Exit Sub

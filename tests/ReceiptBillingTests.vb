@@ -80,6 +80,14 @@ Public Class ReceiptBillingTests
         Assert.Equal({"จำนวนเงินไม่ตรงกับในใบวางบิล"}, BillingTests.Click(f.BtnUpdate))
         f.Close()
         Assert.Equal("---", Flags("TR35"))
+        ' Tenths that add up are accepted: 0.10 + 0.20 makes a receipt of 0.30.
+        Db.Execute("UPDATE CS_RECEIVE SET RCV_AMT = 0.30, CHEQUE_AMT = NULL, ADJUST_AMT = NULL WHERE RCV_NO = 'TR35'")
+        f = BillingTests.Open(Of PELNODEX36)()
+        BillingTests.Enter(f.TbxRCV_NO, "TR35", f.TbxCHEQUE_AMT)
+        BillingTests.Enter(f.TbxCHEQUE_AMT, "0.1", f.BtnUpdate)
+        Assert.Equal("0.20", f.TbxADJUST_AMT.Text)
+        Assert.NotEqual("จำนวนเงินไม่ตรงกับในใบวางบิล", BillingTests.Click(f.BtnUpdate).First())
+        f.Close()
     End Sub
 
     <Fact>
