@@ -163,6 +163,7 @@ Public Class PELNODEX39
         If TbxBILL_NO.Text = "" Then
             Exit Sub
         End If
+        TbxRCV_AMT.Text = ""
 
         Try
             sqlconn.Open()
@@ -418,13 +419,13 @@ Public Class PELNODEX39
                 Me.Cursor = Cursors.Default
                 ' A NULL output makes CStr throw, and that rolls the whole cancellation back.
                 vOutResult = CStr(cmd.Parameters("@OUT_RESULT").Value)
+                ' The commit comes before the message box is shown, so the transaction is
+                ' closed while the box is open.
+                SqlTran.Commit()
                 MsgBox("ยกเลิกข้อมูลการชำระเงินเรียบร้อยแล้ว" & vbCrLf & vOutResult)
                 ' ยกเลิกข้อมูลรับชำระเสร็จเรียบร้อยแล้ว  REVERSE กลับ
                 BtnUpdate.Enabled = True
                 btnPaymentCancel.Enabled = False
-                ' The commit comes after the message box is dismissed, so the transaction stays
-                ' open while the box is shown.
-                SqlTran.Commit()
             Catch myError As Exception
                 SqlTran.Rollback()
                 MsgBox(myError.Message, MsgBoxStyle.Critical)
