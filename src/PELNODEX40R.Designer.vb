@@ -145,7 +145,7 @@ Partial Class PELNODEX40R
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=workstation.example;packet size=4096;user id=sa;password=<password>;data source" & _
+        Me.sqlconn.ConnectionString = "workstation id=workstation.example;packet size=4096;data source" & _
             "=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         '
         'PELNODEX40R
