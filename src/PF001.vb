@@ -182,7 +182,7 @@ Partial Public Class PF001
     Private Function GetTop() As String
         Dim cmd As SqlCommand = SqlConnection1.CreateCommand()
 
-        Dim strCommand As String = "SELECT TOP 1 mat_no FROM CS_Mother_Coil"
+        Dim strCommand As String = "SELECT TOP 1 mat_no FROM CS_Mother_Coil ORDER BY mat_no"
         Dim result As String = ""
 
         cmd.CommandText = strCommand
@@ -197,7 +197,7 @@ Partial Public Class PF001
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString)
         Finally
             SqlConnection1.Close()
         End Try
@@ -209,7 +209,7 @@ Partial Public Class PF001
     Private Function GetUp(ByVal InData As String) As String
         Dim cmd As SqlCommand = SqlConnection1.CreateCommand()
 
-        Dim strCommand As String = "SELECT TOP 1 mat_no FROM CS_Mother_Coil WHERE mat_no > @mat_no"
+        Dim strCommand As String = "SELECT TOP 1 mat_no FROM CS_Mother_Coil WHERE mat_no > @mat_no ORDER BY mat_no"
         Dim result As String = ""
 
         cmd.CommandText = strCommand
@@ -223,14 +223,15 @@ Partial Public Class PF001
                 result = ""
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString)
+            Return ""
         Finally
             SqlConnection1.Close()
         End Try
 
         ' The fallback runs only after the Finally above has closed the connection. Moving it
-        ' inside the Try would make GetTop's Open fail. A lookup error is swallowed, leaves result
-        ' empty and also ends up here.
+        ' inside the Try would make GetTop's Open fail. A lookup error is shown and returns empty
+        ' without reaching it.
         If result = "" Then
             ' Past the last record, PageUp wraps round to the record GetTop returns.
             result = GetTop()
@@ -256,7 +257,7 @@ Partial Public Class PF001
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString)
         Finally
             SqlConnection1.Close()
         End Try
@@ -283,7 +284,8 @@ Partial Public Class PF001
                 result = ""
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString)
+            Return ""
         Finally
             SqlConnection1.Close()
         End Try
@@ -302,7 +304,7 @@ Partial Public Class PF001
 
         ' The typed text is a prefix, so "AB" finds the first mat_no starting with "AB". A % or _
         ' typed by the user acts as a wildcard.
-        Dim strCommand As String = "SELECT TOP 1 mat_no FROM CS_Mother_Coil WHERE mat_no LIKE @mat_no + '%'"
+        Dim strCommand As String = "SELECT TOP 1 mat_no FROM CS_Mother_Coil WHERE mat_no LIKE @mat_no + '%' ORDER BY mat_no"
         Dim result As String = ""
 
         cmd.CommandText = strCommand
@@ -316,7 +318,7 @@ Partial Public Class PF001
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString)
         Finally
             SqlConnection1.Close()
         End Try
