@@ -1194,7 +1194,7 @@ Partial Class PF005
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;user id=sa;password=<password>;data source" & _
+        Me.SqlConnection1.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;data source" & _
             "=dbserver.example;persist security info=False;initial catalog=StockDb"
         '
         'PanelControl4
