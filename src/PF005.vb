@@ -157,8 +157,8 @@ Partial Public Class PF005
         Dim cmd As SqlCommand = SqlConnection1.CreateCommand
         Dim str As String
         ' Used as the starting point and as the wrap-around target for paging up. Any exception is
-        ' swallowed, leaving "".
-        str = "SELECT TOP 1 fg.pack_no from CS_Finish_Goods fg, CS_Material m where fg.mat_code *= m.mat_code"
+        ' shown, leaving "".
+        str = "SELECT TOP 1 fg.pack_no from CS_Finish_Goods fg, CS_Material m where fg.mat_code *= m.mat_code ORDER BY fg.pack_no"
         GetTop = ""
         cmd.CommandText = str
         Try
@@ -170,6 +170,7 @@ Partial Public Class PF005
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.ToString)
         Finally
             SqlConnection1.Close()
         End Try
@@ -180,7 +181,7 @@ Partial Public Class PF005
         Dim str As String
         ' The comparison is on pack_no as stored, so the order follows the column's type and
         ' collation.
-        str = "SELECT TOP 1 fg.pack_no from CS_Finish_Goods fg, CS_Material m where fg.mat_code *= m.mat_code and fg.pack_no > @InData"
+        str = "SELECT TOP 1 fg.pack_no from CS_Finish_Goods fg, CS_Material m where fg.mat_code *= m.mat_code and fg.pack_no > @InData ORDER BY fg.pack_no"
         GetUp = ""
         cmd.CommandText = str
         cmd.Parameters.AddWithValue("@InData", InData)
@@ -193,6 +194,8 @@ Partial Public Class PF005
                 GetUp = ""
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+            Exit Function
         Finally
             SqlConnection1.Close()
         End Try
@@ -219,6 +222,7 @@ Partial Public Class PF005
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.ToString)
         Finally
             SqlConnection1.Close()
         End Try
@@ -240,6 +244,8 @@ Partial Public Class PF005
                 GetDown = ""
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+            Exit Function
         Finally
             SqlConnection1.Close()
         End Try
@@ -254,7 +260,7 @@ Partial Public Class PF005
         Dim cmd As SqlCommand = SqlConnection1.CreateCommand
         Dim str As String
         ' Prefix match on the typed text. Any % or _ the user types also acts as a LIKE wildcard.
-        str = "SELECT TOP 1 fg.pack_no from CS_Finish_Goods fg, CS_Material m where fg.mat_code *= m.mat_code and fg.pack_no LIKE @InData + '%'"
+        str = "SELECT TOP 1 fg.pack_no from CS_Finish_Goods fg, CS_Material m where fg.mat_code *= m.mat_code and fg.pack_no LIKE @InData + '%' ORDER BY fg.pack_no"
         GetLike = ""
         cmd.CommandText = str
         cmd.Parameters.AddWithValue("@InData", InData)
@@ -267,6 +273,7 @@ Partial Public Class PF005
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.ToString)
         Finally
             SqlConnection1.Close()
         End Try
