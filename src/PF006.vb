@@ -219,11 +219,11 @@ Public Class PF006
         End Try
     End Sub
     ''' <summary>
-    ''' Any one D/O number; used when the box is empty or after wrapping past the end.
+    ''' Lowest D/O number; used when the box is empty or after wrapping past the end.
     ''' </summary>
     Private Function GetTop() As String
         Dim Comm As SqlCommand = Me.SqlConnection1.CreateCommand
-        Dim strSQL As String = "SELECT TOP 1 do_no FROM CS_DO"
+        Dim strSQL As String = "SELECT TOP 1 do_no FROM CS_DO ORDER BY do_no"
         Dim ret As String = ""
 
         Comm.CommandText = strSQL
@@ -239,7 +239,7 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me.SqlConnection1.Close()
         End Try
@@ -248,7 +248,7 @@ Public Class PF006
     End Function
     Private Function GetTop_VAT() As String
         Dim Comm As SqlCommand = Me.SqlConnection1.CreateCommand
-        Dim strSQL As String = "SELECT TOP 1 vat_no FROM CS_DO"
+        Dim strSQL As String = "SELECT TOP 1 vat_no FROM CS_DO WHERE vat_no IS NOT NULL ORDER BY vat_no"
         Dim ret As String = ""
 
         Comm.CommandText = strSQL
@@ -264,7 +264,7 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me.SqlConnection1.Close()
         End Try
@@ -294,13 +294,14 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Return ""
         Finally
             Me.SqlConnection1.Close()
         End Try
 
-        ' Wraps around: past the highest number, PageUp jumps back to the first row. An error also
-        ' leaves ret empty and so lands here.
+        ' Wraps around: past the highest number, PageUp jumps back to the first row. An error is
+        ' shown and returns before this.
         If ret = "" Then ret = GetTop()
         Return ret
     End Function
@@ -323,7 +324,8 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Return ""
         Finally
             Me.SqlConnection1.Close()
         End Try
@@ -353,7 +355,7 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me.SqlConnection1.Close()
         End Try
@@ -378,7 +380,7 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me.SqlConnection1.Close()
         End Try
@@ -408,7 +410,8 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Return ""
         Finally
             Me.SqlConnection1.Close()
         End Try
@@ -436,7 +439,8 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Return ""
         Finally
             Me.SqlConnection1.Close()
         End Try
@@ -451,7 +455,7 @@ Public Class PF006
     ''' </summary>
     Private Function GetLike(ByVal InData As String) As String
         Dim Comm As SqlCommand = Me.SqlConnection1.CreateCommand
-        Dim strSQL As String = "SELECT TOP 1 do_no FROM CS_DO WHERE do_no LIKE @InData + '%'"
+        Dim strSQL As String = "SELECT TOP 1 do_no FROM CS_DO WHERE do_no LIKE @InData + '%' ORDER BY do_no"
         Dim ret As String = ""
 
         Comm.CommandText = strSQL
@@ -470,6 +474,7 @@ Public Class PF006
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             Me.SqlConnection1.Close()
@@ -479,7 +484,7 @@ Public Class PF006
     End Function
     Private Function GetLike_VAT(ByVal InData As String) As String
         Dim Comm As SqlCommand = Me.SqlConnection1.CreateCommand
-        Dim strSQL As String = "SELECT TOP 1 vat_no FROM CS_DO WHERE vat_no LIKE @InData + '%'"
+        Dim strSQL As String = "SELECT TOP 1 vat_no FROM CS_DO WHERE vat_no LIKE @InData + '%' ORDER BY vat_no"
         Dim ret As String = ""
 
         Comm.CommandText = strSQL
@@ -497,7 +502,7 @@ Public Class PF006
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me.SqlConnection1.Close()
         End Try
