@@ -22,6 +22,7 @@ Public Class REF016
 
         TbxUpdateUser.Text = ""
         TbxUpdateTime.Text = ""
+        BtnUpdate.Enabled = False
         BtnDelete.Enabled = False
 
         rdoCreditTerm.SelectedIndex = 0
@@ -685,7 +686,7 @@ Public Class REF016
 
     Private Sub TbxCUST_CODE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles TbxCUST_CODE.Leave
-        Me.TbxCUST_NAME.Text = ""
+        ClearScreen()
         Dim bShow As Boolean = False
         Dim tmpCustCode As String = String.Empty
 

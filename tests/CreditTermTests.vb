@@ -51,6 +51,10 @@ Public Class CreditTermTests
         BillingTests.Press(f.TbxCUST_CODE, Keys.Enter)
         Assert.Equal("TC49", f.TbxCUST_CODE.Text)
         Assert.Equal("150000.00", f.TbxCREDIT_LINE.Text)
+        ' An unknown code leaves nothing of the customer shown before it to save.
+        Assert.Equal({"ไม่มีรหัสลูกค้านี้"}, BillingTests.Enter(f.TbxCUST_CODE, "TC49X", f.TbxCREDIT_LINE))
+        Assert.Equal("", f.TbxCREDIT_LINE.Text)
+        Assert.False(f.BtnUpdate.Enabled)
         f.Close()
     End Sub
 
