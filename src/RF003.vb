@@ -114,7 +114,7 @@ Public Class RF003
     End Sub
 
     ''' <summary>
-    ''' Lowest code overall. Errors are swallowed and give "", which Search then ignores.
+    ''' Lowest code overall. Errors are shown and give "", which Search then ignores.
     ''' </summary>
     Private Function GetTop() As String
         Dim cmd As SqlClient.SqlCommand
@@ -135,7 +135,7 @@ Public Class RF003
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             SqlConnection1.Close()
         End Try
@@ -165,7 +165,8 @@ Public Class RF003
                 GetUp = ""
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Function
         Finally
             SqlConnection1.Close()
         End Try
@@ -196,7 +197,7 @@ Public Class RF003
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             SqlConnection1.Close()
         End Try
@@ -225,7 +226,8 @@ Public Class RF003
                 GetDown = ""
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Function
         Finally
             SqlConnection1.Close()
         End Try
@@ -255,6 +257,7 @@ Public Class RF003
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             SqlConnection1.Close()
