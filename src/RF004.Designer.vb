@@ -296,7 +296,7 @@ Partial Class RF004
         Me.TbxMAT_TYPE.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
         Me.TbxMAT_TYPE.Properties.LookAndFeel.UseDefaultLookAndFeel = False
         Me.TbxMAT_TYPE.Properties.LookAndFeel.UseWindowsXPTheme = False
-        Me.TbxMAT_TYPE.Properties.Mask.EditMask = "HOT ROLED|COLD ROLLED"
+        Me.TbxMAT_TYPE.Properties.Mask.EditMask = "HOT ROLLED|COLD ROLLED"
         Me.TbxMAT_TYPE.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxMAT_TYPE.Properties.Mask.ShowPlaceHolders = False
         Me.TbxMAT_TYPE.Size = New System.Drawing.Size(416, 26)
