@@ -74,7 +74,7 @@ Public Class RF004
     End Sub
     Private Sub Search(ByVal Data As String)
         ' The lookup functions return "" when nothing is found or the query fails, so this exits
-        ' without a message and leaves the screen as ClearScreen left it.
+        ' without a further message and leaves the screen as ClearScreen left it.
         If Data = "" Then Exit Sub
 
         Dim SqlCmd As SqlCommand = SqlConnection1.CreateCommand
@@ -112,7 +112,7 @@ Public Class RF004
 
     ''' <summary>
     ''' Returns the lowest code. When the table is empty it returns "" after a message; on error it
-    ''' returns "" without one.
+    ''' shows the error and returns "".
     ''' </summary>
     Private Function GetTop() As String
         Dim SqlCmd As SqlCommand = SqlConnection1.CreateCommand
@@ -129,7 +129,7 @@ Public Class RF004
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             SqlConnection1.Close()
         End Try
@@ -153,11 +153,12 @@ Public Class RF004
                 Result = ""
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Return ""
         Finally
             SqlConnection1.Close()
         End Try
-        ' Past the last code, or on a failed query, this wraps round to the first code. For
+        ' Past the last code this wraps round to the first code. For
         ' example, with A, B and C stored, PageUp from C shows A.
         If Result = "" Then Result = GetTop()
         Return Result
@@ -181,7 +182,7 @@ Public Class RF004
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             SqlConnection1.Close()
         End Try
@@ -205,11 +206,12 @@ Public Class RF004
                 Result = ""
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Return ""
         Finally
             SqlConnection1.Close()
         End Try
-        ' Mirror of GetUp: below the first code, or on a failed query, this wraps to the last
+        ' Mirror of GetUp: below the first code this wraps to the last
         ' code.
         If Result = "" Then Result = GetLess()
         Return Result
@@ -217,9 +219,9 @@ Public Class RF004
 
     Private Function GetLike(ByVal InData As String) As String
         Dim SqlCmd As SqlCommand = SqlConnection1.CreateCommand
-        ' Prefix match without ORDER BY, so when several codes match, the one returned is not
-        ' fixed by the query. A % or _ typed by the user acts as a wildcard.
-        Dim SearchStr As String = "SELECT TOP 1 MAT_CODE FROM CS_MATERIAL WHERE MAT_CODE LIKE @MAT_CODE + '%'"
+        ' Prefix match ordered by code, so when several codes match, the lowest is returned and
+        ' an exact code comes first. A % or _ typed by the user acts as a wildcard.
+        Dim SearchStr As String = "SELECT TOP 1 MAT_CODE FROM CS_MATERIAL WHERE MAT_CODE LIKE @MAT_CODE + '%' ORDER BY MAT_CODE"
         Dim Result As String = ""
 
         SqlCmd.CommandText = SearchStr
@@ -233,7 +235,7 @@ Public Class RF004
                 MessageBox.Show("ไม่พบข้อมูลนี้ ")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             SqlConnection1.Close()
         End Try
