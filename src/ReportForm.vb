@@ -73,13 +73,7 @@ Public Class ReportForm
         myConnection.ServerName = Configuration.CFDataSource
         myConnection.DatabaseName = Configuration.CFDatabase
         myConnection.UserID = Configuration.CFUser
-        If Configuration.CFDataSource = "reportsrv1.example" Then
-            myConnection.Password = "<report-password>"
-        ElseIf Configuration.CFDataSource = "reportsrv2.example" Then
-            myConnection.Password = "<report-password>"
-        Else
-            myConnection.Password = "<password>"
-        End If
+        myConnection.Password = Configuration.CFPasswd
         myConnection.Type = ConnectionInfoType.SQL
 
         PrepareReportConnection = myConnection
@@ -234,6 +228,7 @@ Public Class ReportForm
                 fields(I - 1).ParameterFieldName = ReportDS1.CS_Report_Param.Rows(I - 1).Item("Param_id")
             Catch ex1 As Exception
                 MessageBox.Show("รายงานนี้ยังพัฒนาไม่สมบูรณ์", "Under Construction", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
 
             Values(I - 1) = New ParameterDiscreteValue()
@@ -369,30 +364,33 @@ Public Class ReportForm
         ' These procedures run on SqlConnection2, whose connection and V2 command allow 300
         ' seconds.
         If ReportID = "CSR038" Or ReportID = "CSR038I" Then
-            SqlConnection2.Open()
-            ' Order matters here. SEQ returns a new @p_seqNo, CLEAR empties the rows for that
-            ' number, and V2 fills them. The same number is then passed to the report as seqNo, so
-            ' it reads only this run's rows.
-            SeqDa.SelectCommand.ExecuteNonQuery()
-            ClearDa.SelectCommand.Parameters("@p_seqNo").Value = SeqDa.SelectCommand.Parameters("@p_seqNo").Value
-            ClearDa.SelectCommand.ExecuteNonQuery()
-            V2Da.SelectCommand.Parameters("@p_seqNo").Value = SeqDa.SelectCommand.Parameters("@p_seqNo").Value()
-            V2Da.SelectCommand.Parameters("@p_userId").Value = "SYSTEM"
+            Try
+                SqlConnection2.Open()
+                ' Order matters here. SEQ returns a new @p_seqNo, CLEAR empties the rows for that
+                ' number, and V2 fills them. The same number is then passed to the report as seqNo, so
+                ' it reads only this run's rows.
+                SeqDa.SelectCommand.ExecuteNonQuery()
+                ClearDa.SelectCommand.Parameters("@p_seqNo").Value = SeqDa.SelectCommand.Parameters("@p_seqNo").Value
+                ClearDa.SelectCommand.ExecuteNonQuery()
+                V2Da.SelectCommand.Parameters("@p_seqNo").Value = SeqDa.SelectCommand.Parameters("@p_seqNo").Value()
+                V2Da.SelectCommand.Parameters("@p_userId").Value = "SYSTEM"
 
-            ' CSR038I filters by invoice only, and CSR038 by material range only. The unused
-            ' filter is sent as an empty string.
-            If ReportID = "CSR038I" Then
-                V2Da.SelectCommand.Parameters("@p_matNoFrom").Value = ""
-                V2Da.SelectCommand.Parameters("@p_matNoTo").Value = ""
-                V2Da.SelectCommand.Parameters("@p_invNo").Value = invNo
-            Else
-                V2Da.SelectCommand.Parameters("@p_matNoFrom").Value = matNoFrom
-                V2Da.SelectCommand.Parameters("@p_matNoTo").Value = matNoTo
-                V2Da.SelectCommand.Parameters("@p_invNo").Value = ""
-            End If
+                ' CSR038I filters by invoice only, and CSR038 by material range only. The unused
+                ' filter is sent as an empty string.
+                If ReportID = "CSR038I" Then
+                    V2Da.SelectCommand.Parameters("@p_matNoFrom").Value = ""
+                    V2Da.SelectCommand.Parameters("@p_matNoTo").Value = ""
+                    V2Da.SelectCommand.Parameters("@p_invNo").Value = invNo
+                Else
+                    V2Da.SelectCommand.Parameters("@p_matNoFrom").Value = matNoFrom
+                    V2Da.SelectCommand.Parameters("@p_matNoTo").Value = matNoTo
+                    V2Da.SelectCommand.Parameters("@p_invNo").Value = ""
+                End If
 
-            V2Da.SelectCommand.ExecuteNonQuery()
-            SqlConnection2.Close()
+                V2Da.SelectCommand.ExecuteNonQuery()
+            Finally
+                SqlConnection2.Close()
+            End Try
 
 
             fields(I) = New ParameterField
@@ -427,6 +425,12 @@ Public Class ReportForm
         Finally
             Me.Cursor = Cursors.Default
         End Try
+    End Sub
+
+    Private Sub ReportForm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If ActiveReport IsNot Nothing Then
+            ActiveReport.Dispose()
+        End If
     End Sub
 
 End Class
