@@ -181,7 +181,12 @@ Public Class ReportViewer
                 paramFieldsCollection_Full(0) = New CrystalDecisions.Shared.ParameterField
                 paramFieldsCollection_Full(0).ParameterFieldName = "seqNo"
                 discreteValueCollection_Full(0) = New CrystalDecisions.Shared.ParameterDiscreteValue
-                discreteValueCollection_Full(0).Value = CSR038Process(Report38_MatNoFrom, Report38_MatNoTo, Configuration.LoginUser)
+                Try
+                    discreteValueCollection_Full(0).Value = CSR038Process(Report38_MatNoFrom, Report38_MatNoTo, Configuration.LoginUser)
+                Catch ex As Exception
+                    ReturnMsg = ex.Message
+                    Return Nothing
+                End Try
                 paramFieldsCollection_Full(0).CurrentValues.Add(discreteValueCollection_Full(0))
                 paramfields_Full.Add(paramFieldsCollection_Full(0))
 
@@ -201,7 +206,12 @@ Public Class ReportViewer
                 paramFieldsCollection_Full(0) = New CrystalDecisions.Shared.ParameterField
                 paramFieldsCollection_Full(0).ParameterFieldName = "seqNo"
                 discreteValueCollection_Full(0) = New CrystalDecisions.Shared.ParameterDiscreteValue
-                discreteValueCollection_Full(0).Value = CSR038IProcess(Report38I_InvNo, Configuration.LoginUser)
+                Try
+                    discreteValueCollection_Full(0).Value = CSR038IProcess(Report38I_InvNo, Configuration.LoginUser)
+                Catch ex As Exception
+                    ReturnMsg = ex.Message
+                    Return Nothing
+                End Try
                 paramFieldsCollection_Full(0).CurrentValues.Add(discreteValueCollection_Full(0))
                 paramfields_Full.Add(paramFieldsCollection_Full(0))
 
@@ -244,7 +254,7 @@ Public Class ReportViewer
                 myTable.ApplyLogOnInfo(myTableLogOnInfo)
                 ' Tables with "proc" in the name get the database and dbo schema prefixed to their
                 ' location, so they resolve in the configured database.
-                If myTable.Name.IndexOf("proc", System.StringComparison.OrdinalIgnoreCase) > -1 Then
+                If myTable.Name.IndexOf("proc", System.StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName + ".dbo.", System.StringComparison.OrdinalIgnoreCase) Then
                     myTable.Location = myConnectionInfo.DatabaseName + ".dbo." + myTable.Location
 
                 End If
@@ -270,13 +280,7 @@ Public Class ReportViewer
         MyReportConnection.ServerName = Configuration.CFDataSource
         MyReportConnection.DatabaseName = Configuration.CFDatabase
         MyReportConnection.UserID = Configuration.CFUser
-        If Configuration.CFDataSource = "CSMS" Then
-            MyReportConnection.Password = "<DB_PASSWORD>"
-        ElseIf Configuration.CFDataSource = "MERCURY" Then
-            MyReportConnection.Password = "<DB_PASSWORD>"
-        Else
-            MyReportConnection.Password = "<DB_PASSWORD_DEFAULT>"
-        End If
+        MyReportConnection.Password = Configuration.CFPasswd
 
         MyReportConnection.Type = CrystalDecisions.Shared.ConnectionInfoType.SQL
 
@@ -445,8 +449,8 @@ Public Class ReportViewer
 
 
         Catch ex As Exception
-            ' On failure the message is shown and seqNo is still returned, which may be empty.
-            MsgBox(ex.Message)
+            ' On failure the error is passed on to the caller.
+            Throw
         Finally
             rptConn.Close()
         End Try
@@ -497,7 +501,7 @@ Public Class ReportViewer
 
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         Finally
             rptConn.Close()
         End Try
