@@ -75,7 +75,7 @@ Public Class ReportViewerMini
             myTable.ApplyLogOnInfo(myTableLogonInfo)
 
             'Qualify stored procedures with the database name.
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName + ".dbo" + ".", StringComparison.OrdinalIgnoreCase) Then
                 ' Any table whose name contains "proc", in any case, gets a qualified location,
                 ' e.g. database Acct and location procSales become Acct.dbo.procSales.
                 myTable.Location = myConnectionInfo.DatabaseName + ".dbo" + "." + myTable.Location
@@ -93,13 +93,7 @@ Public Class ReportViewerMini
         connection.ServerName = Configuration.CFDataSource
         connection.DatabaseName = Configuration.CFDatabase
         connection.UserID = Configuration.CFUser
-        If Configuration.CFDataSource = "dbserver1.example" Then
-            connection.Password = "<DB_PASSWORD_1>"
-        ElseIf Configuration.CFDataSource = "dbserver2.example" Then
-            connection.Password = "<DB_PASSWORD_1>"
-        Else
-            connection.Password = "<DB_PASSWORD_2>"
-        End If
+        connection.Password = Configuration.CFPasswd
         connection.Type = ConnectionInfoType.SQL
         Return connection
     End Function
@@ -124,5 +118,12 @@ Public Class ReportViewerMini
 
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         pfs = New ParameterFields
+    End Sub
+
+    Private Sub ReportViewerMini_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If ActiveReport IsNot Nothing Then
+            ActiveReport.Dispose()
+            ActiveReport = Nothing
+        End If
     End Sub
 End Class
