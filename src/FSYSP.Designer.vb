@@ -118,7 +118,7 @@ Partial Class FSYSP
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;user id=sa;password=<password>;data source" & _
+        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;data source" & _
             "=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         '
         'FSYSP

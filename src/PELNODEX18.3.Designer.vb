@@ -1800,7 +1800,7 @@ Partial Class PELNODEX18
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=ws01.example;packet size=4096;user id=sa;password=<password>;data source" & _
+        Me.sqlconn.ConnectionString = "workstation id=ws01.example;packet size=4096;data source" & _
             "=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         Me.sqlconn.FireInfoMessageEventOnUserErrors = False
         '

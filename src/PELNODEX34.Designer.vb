@@ -572,7 +572,7 @@ Partial Class PELNODEX34
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=workstation.example;packet size=4096;user id=sa;password=<password>;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
+        Me.sqlconn.ConnectionString = "workstation id=workstation.example;packet size=4096;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         '
         'DataSet1
         '

@@ -392,7 +392,7 @@ Partial Class PELNODEX36
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;user id=sa;password=<password>;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
+        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         '
         'BtnClear
         '

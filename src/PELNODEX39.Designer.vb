@@ -412,7 +412,7 @@ Partial Class PELNODEX39
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION;packet size=4096;user id=sa;password=<password>;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
+        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION;packet size=4096;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         Me.sqlconn.FireInfoMessageEventOnUserErrors = False
         '
         'PanelControl4

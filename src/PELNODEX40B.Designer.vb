@@ -148,7 +148,7 @@ Partial Class PELNODEX40B
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=workstation.example;packet size=4096;user id=sa;password=YOUR_PASSWORD;data sourc" & _
+        Me.sqlconn.ConnectionString = "workstation id=workstation.example;packet size=4096;data sourc" & _
             "e=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         '
         'PELNODEX40B

@@ -501,7 +501,7 @@ Partial Class REF016_2
         '
         'sqlconn
         '
-        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;user id=sa;password=YOUR_PASSWORD;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
+        Me.sqlconn.ConnectionString = "workstation id=WORKSTATION01;packet size=4096;data source=dbserver.example;persist security info=False;initial catalog=CS_ACCOUNT"
         Me.sqlconn.FireInfoMessageEventOnUserErrors = False
         '
         'DataSet1

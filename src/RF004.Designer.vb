@@ -508,7 +508,7 @@ Partial Class RF004
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "workstation id=ws01.example;packet size=4096;user id=sa;password=<password>;data source" & _
+        Me.SqlConnection1.ConnectionString = "workstation id=ws01.example;packet size=4096;data source" & _
             "=dbserver.example;persist security info=False;initial catalog=InventoryDb"
         '
         'SqlInsertCommand1

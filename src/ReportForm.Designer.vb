@@ -163,8 +163,8 @@ Partial Class ReportForm
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "workstation id=ws01.example;packet size=4096;user id=sa;data source=dbserver.example;persist " & _
-        "security info=True;initial catalog=AccountingDB;password=<password>"
+        Me.SqlConnection1.ConnectionString = "workstation id=ws01.example;packet size=4096;data source=dbserver.example;persist " & _
+        "security info=True;initial catalog=AccountingDB"
         '
         'CrystalReportViewer1
         '
@@ -191,8 +191,8 @@ Partial Class ReportForm
         '
         'SqlConnection2
         '
-        Me.SqlConnection2.ConnectionString = "workstation id=ws01.example;packet size=4096;user id=sa;data source=dbserver.example;persist " & _
-        "security info=True;initial catalog=AccountingDB;password=<password>;timeout=300"
+        Me.SqlConnection2.ConnectionString = "workstation id=ws01.example;packet size=4096;data source=dbserver.example;persist " & _
+        "security info=True;initial catalog=AccountingDB;timeout=300"
         '
         'ClearDa
         '
