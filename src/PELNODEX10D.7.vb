@@ -456,7 +456,7 @@ Partial Public Class PELNODEX10D
             sqlcm.Parameters.AddWithValue("@CUST_CODE", CustCode)
             ' Today's date is formatted by the current culture as dd/MM/yyyy and then reordered
             ' for the query.
-            sqlcm.Parameters.AddWithValue("@ORDER_DATE", ThDate2DBDate(Date.Now.ToString("dd/MM/yyyy")))
+            sqlcm.Parameters.AddWithValue("@ORDER_DATE", ThDate2DBDate(Date.Now.ToString("dd/MM/yyyy", New System.Globalization.CultureInfo("en-US"))))
             Dim dr As SqlDataReader = sqlcm.ExecuteReader
             If dr.Read Then
                 TbxCreditUse.Text = dr("CREDIT").ToString
