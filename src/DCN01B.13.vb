@@ -16,8 +16,7 @@ Partial Public Class DCN01B
         ' Only this branch clears or restores the line's values. For other invoices the final Else
         ' just reloads the size choices.
         If (Me.IsNotGenInvoice(Me.TbxA02_INVNO.Text)) Then
-            ' With no note number the earlier size is kept by its position in the list. With a
-            ' note number it is kept by its text.
+            ' The earlier size is kept by its text, with or without a note number.
             If (Me.TbxDC_NO.Text = "") Then
                 ' This is an exact, case-sensitive match on the untrimmed text, so any other
                 ' spelling of NONE takes the reload path below.
@@ -47,15 +46,15 @@ Partial Public Class DCN01B
                     ' Read the index before the next two lines run, because clearing the text and
                     ' the items resets the selection.
                     index = Me.CboA02_Size.SelectedIndex
+                    Dim sizeText As String = Me.CboA02_Size.Text
                     Me.CboA02_Size.Text = ""
                     Me.CboA02_Size.Properties.Items.Clear()
                     code = Me.FindMatCode(Me.TbxA02_INVNO.Text.Trim, Me.CboA02_Spec.Text.Trim, Me.CboA02_Size.Text.Trim)
                     ' The size choices are rebuilt from the invoice number and the newly chosen
                     ' spec into the now-empty list.
                     Me.GenMatSizeForNewData(Me.TbxA02_INVNO.Text.Trim, Me.CboA02_Spec.Text.Trim, Me.CboA02_Size)
+                    If index <> -1 Then index = Me.CboA02_Size.Properties.Items.IndexOf(sizeText)
                     If (index <> -1) Then
-                        ' This restores a position, not a value. Whatever size sits at that
-                        ' position in the new list becomes selected, even if the list changed.
                         Me.CboA02_Size.SelectedIndex = index
                         Me.CalAllTotalAmt()
                         Me.CalTotalQty()
@@ -157,13 +156,13 @@ Partial Public Class DCN01B
                     Dim index As Integer, code As String
                     ' Read the index before the box is cleared, or it would always be lost.
                     index = Me.CboA03_Size.SelectedIndex
+                    Dim sizeText As String = Me.CboA03_Size.Text
                     Me.CboA03_Size.Text = ""
                     Me.CboA03_Size.Properties.Items.Clear()
                     code = Me.FindMatCode(Me.TbxA03_INVNO.Text.Trim, Me.CboA03_Spec.Text.Trim, Me.CboA03_Size.Text.Trim)
                     Me.GenMatSizeForNewData(Me.TbxA03_INVNO.Text.Trim, Me.CboA03_Spec.Text.Trim, Me.CboA03_Size)
+                    If index <> -1 Then index = Me.CboA03_Size.Properties.Items.IndexOf(sizeText)
                     If (index <> -1) Then
-                        ' This selects by position in the new list, so the size shown may differ
-                        ' from the one chosen before.
                         Me.CboA03_Size.SelectedIndex = index
                         Me.CalAllTotalAmt()
                         Me.CalTotalQty()
@@ -260,13 +259,13 @@ Partial Public Class DCN01B
                     Dim index As Integer, code As String
                     ' Read the index before the box is cleared below, which would reset it.
                     index = Me.CboA04_Size.SelectedIndex
+                    Dim sizeText As String = Me.CboA04_Size.Text
                     Me.CboA04_Size.Text = ""
                     Me.CboA04_Size.Properties.Items.Clear()
                     code = Me.FindMatCode(Me.TbxA04_INVNO.Text.Trim, Me.CboA04_Spec.Text.Trim, Me.CboA04_Size.Text.Trim)
                     Me.GenMatSizeForNewData(Me.TbxA04_INVNO.Text.Trim, Me.CboA04_Spec.Text.Trim, Me.CboA04_Size)
+                    If index <> -1 Then index = Me.CboA04_Size.Properties.Items.IndexOf(sizeText)
                     If (index <> -1) Then
-                        ' Position-based restore: the choice at the same position in the new list
-                        ' is selected.
                         Me.CboA04_Size.SelectedIndex = index
                         Me.CalAllTotalAmt()
                         Me.CalTotalQty()
@@ -361,12 +360,13 @@ Partial Public Class DCN01B
                     Dim index As Integer, code As String
                     ' Read the index before the box is cleared, which resets the selection.
                     index = Me.CboA05_Size.SelectedIndex
+                    Dim sizeText As String = Me.CboA05_Size.Text
                     Me.CboA05_Size.Text = ""
                     Me.CboA05_Size.Properties.Items.Clear()
                     code = Me.FindMatCode(Me.TbxA05_INVNO.Text.Trim, Me.CboA05_Spec.Text.Trim, Me.CboA05_Size.Text.Trim)
                     Me.GenMatSizeForNewData(Me.TbxA05_INVNO.Text.Trim, Me.CboA05_Spec.Text.Trim, Me.CboA05_Size)
+                    If index <> -1 Then index = Me.CboA05_Size.Properties.Items.IndexOf(sizeText)
                     If (index <> -1) Then
-                        ' Restores the position in the new list, not the earlier size itself.
                         Me.CboA05_Size.SelectedIndex = index
                         Me.CalAllTotalAmt()
                         Me.CalTotalQty()
@@ -458,13 +458,13 @@ Partial Public Class DCN01B
                     Dim index As Integer, code As String
                     ' Read the index before the box is cleared, which resets it.
                     index = Me.CboA06_Size.SelectedIndex
+                    Dim sizeText As String = Me.CboA06_Size.Text
                     Me.CboA06_Size.Text = ""
                     Me.CboA06_Size.Properties.Items.Clear()
                     code = Me.FindMatCode(Me.TbxA06_INVNO.Text.Trim, Me.CboA06_Spec.Text.Trim, Me.CboA06_Size.Text.Trim)
                     Me.GenMatSizeForNewData(Me.TbxA06_INVNO.Text.Trim, Me.CboA06_Spec.Text.Trim, Me.CboA06_Size)
+                    If index <> -1 Then index = Me.CboA06_Size.Properties.Items.IndexOf(sizeText)
                     If (index <> -1) Then
-                        ' The choice at the saved position in the rebuilt list is selected,
-                        ' whatever size it now holds.
                         Me.CboA06_Size.SelectedIndex = index
                         Me.CalAllTotalAmt()
                         Me.CalTotalQty()
