@@ -1,4 +1,0 @@
-Partial Class PF005
-    Inherits System.Windows.Forms.Form
-
-End Class
