@@ -22,9 +22,9 @@ Module Configuration
 
     Public Function ConfigLoader(ByVal inipath As String) As ArrayList
 
-        Dim iipho As System.Net.IPHostEntry = _
+        Dim hostEntry As System.Net.IPHostEntry = _
                 System.Net.Dns.GetHostEntry(System.Environment.MachineName)
-        Dim ip As System.Net.IPAddress() = iipho.AddressList
+        Dim ip As System.Net.IPAddress() = hostEntry.AddressList
         ' The first non-loopback IPv4 address the host resolves to is used for matching.
         Dim myip As String = ip(0).ToString
         For Each addr As System.Net.IPAddress In ip

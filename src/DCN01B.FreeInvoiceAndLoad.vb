@@ -16,11 +16,11 @@ Partial Public Class DCN01B
         Try
 
             sqlconn.Open()
-            Dim LoyCommand As SqlClient.SqlCommand = sqlconn.CreateCommand
+            Dim command As SqlClient.SqlCommand = sqlconn.CreateCommand
 
             ' Any row from either table means the number is taken. The INV_TYPE tag is selected
             ' but not read here.
-            LoyCommand.CommandText = "SELECT A.INV_TYPE " & _
+            command.CommandText = "SELECT A.INV_TYPE " & _
                                 "FROM ( " & _
                                 "SELECT I.INV_NO, I.CUST_CODE, '1' [INV_TYPE] " & _
                                 "FROM CS_INVOICE I " & _
@@ -31,14 +31,14 @@ Partial Public Class DCN01B
                                 "WHERE G.INV_NO = @inv_no " & _
                                 ") A "
 
-            LoyCommand.Parameters.AddWithValue("@inv_no", InvNo)
+            command.Parameters.AddWithValue("@inv_no", InvNo)
 
-            Dim LoyReader As SqlClient.SqlDataReader = LoyCommand.ExecuteReader
+            Dim reader As SqlClient.SqlDataReader = command.ExecuteReader
 
-            If LoyReader.Read = True Then
+            If reader.Read = True Then
                 ret = False
             End If
-            LoyReader.Close()
+            reader.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -70,11 +70,11 @@ Partial Public Class DCN01B
 
         Try
             sqlconn.Open()
-            Dim LoyCommand As SqlClient.SqlCommand = sqlconn.CreateCommand
+            Dim command As SqlClient.SqlCommand = sqlconn.CreateCommand
             ' Only general invoices listed in CS_INVOICE_NEW with TRANS_TYPE '2', for the branch
             ' whose CS_ACCOUNT_BRANCH row has USE_FLAG '*', are matched. Items with the same
             ' description are summed, so several lines of one size give one row.
-            LoyCommand.CommandText = " SELECT INV.INV_NO,INVI.DESCRPT, SUM(INVI.INV_AMT) INV_AMT, INV.VAT_NO, SUM(INVI.INV_QTY) INV_QTY, INV.CANCEL_FLAG " & _
+            command.CommandText = " SELECT INV.INV_NO,INVI.DESCRPT, SUM(INVI.INV_AMT) INV_AMT, INV.VAT_NO, SUM(INVI.INV_QTY) INV_QTY, INV.CANCEL_FLAG " & _
                                      " FROM CS_GEN_INVOICE INV, CS_GEN_INVOICE_ITEM INVI, CS_INVOICE_NEW INVN " & _
                                      " WHERE(INV.INV_NO = INVN.TRANS_NO) " & _
                                      " AND INV.INV_NO = INVI.INV_NO " & _
@@ -85,18 +85,18 @@ Partial Public Class DCN01B
                                      " GROUP BY INV.INV_NO, INV.VAT_NO, INVI.DESCRPT, INV.CANCEL_FLAG " & _
                                      " ORDER BY INV.INV_NO "
 
-            LoyCommand.Parameters.AddWithValue("@INV_NO", InvNoBox.Text.Trim)
-            LoyCommand.Parameters.AddWithValue("@DESC", SizeBox.Text.Trim)
-            Dim LoyReader As SqlClient.SqlDataReader = LoyCommand.ExecuteReader
-            If LoyReader.Read = True Then
-                InvNoBox.Text = LoyReader("INV_NO").ToString
-                DoNoBox.Text = LoyReader("VAT_NO").ToString
-                QtyBox.Text = LoyReader("INV_QTY").ToString
+            command.Parameters.AddWithValue("@INV_NO", InvNoBox.Text.Trim)
+            command.Parameters.AddWithValue("@DESC", SizeBox.Text.Trim)
+            Dim reader As SqlClient.SqlDataReader = command.ExecuteReader
+            If reader.Read = True Then
+                InvNoBox.Text = reader("INV_NO").ToString
+                DoNoBox.Text = reader("VAT_NO").ToString
+                QtyBox.Text = reader("INV_QTY").ToString
                 PRCBox.Text = "PCS"
                 PriceBox.Text = "0.00"
                 ' The old amount is the summed invoice amount for the size. New and change amounts
                 ' start at 0.00 for the user to fill in.
-                OldAmtBox.Text = LoyReader("INV_AMT").ToString
+                OldAmtBox.Text = reader("INV_AMT").ToString
                 NewAmtBox.Text = "0.00"
                 ChangeAmtBox.Text = "0.00"
             Else

@@ -62,17 +62,17 @@ Public Class PELNODEX33C
             " , USER_ID, CONVERT(VARCHAR(20),UPDATE_DATE,13) UPDATE_DATE  " & _
             "FROM CS_BILL_TYPE  WHERE BILL_TYPE = @BILL_TYPE "
             sqlcomd.Parameters.AddWithValue("@BILL_TYPE", TbxBILL_TYPE.Text)
-            Dim dtreaDR As SqlDataReader = sqlcomd.ExecuteReader
-            If dtreaDR.Read Then
+            Dim billTypeReader As SqlDataReader = sqlcomd.ExecuteReader
+            If billTypeReader.Read Then
                 ' The box is rewritten with the code as stored in CS_BILL_TYPE, which the later
                 ' saves and reloads use.
-                TbxBILL_TYPE.Text = dtreaDR.Item("BILL_TYPE").ToString
-                TbxBILL_REM.Text = dtreaDR.Item("BILL_REM").ToString
-                tbxStartDate.Text = dtreaDR.Item("DAY_FROM").ToString
-                tbxEndDate.Text = dtreaDR.Item("DAY_TO").ToString
+                TbxBILL_TYPE.Text = billTypeReader.Item("BILL_TYPE").ToString
+                TbxBILL_REM.Text = billTypeReader.Item("BILL_REM").ToString
+                tbxStartDate.Text = billTypeReader.Item("DAY_FROM").ToString
+                tbxEndDate.Text = billTypeReader.Item("DAY_TO").ToString
                 ' Close the reader before ShowTable, because a connection allows only one open
                 ' reader at a time and the Fill would otherwise fail.
-                dtreaDR.Close()
+                billTypeReader.Close()
 
                 Dim sy As String = " SELECT BC.BILL_TYPE, BC.ITEM, BC.CUST_CODE  " & _
                 ", (SELECT C.CUST_NAME FROM CS_CUSTOMER C WHERE C.CUST_CODE=BC.CUST_CODE) CUST_NAME" & _
@@ -103,19 +103,19 @@ Public Class PELNODEX33C
         		"		FROM CS_CUSTOMER  " & _
         		"		WHERE CUST_CODE = @CUST_CODE"
             sqlcomd.Parameters.AddWithValue("@CUST_CODE", TbxCustCode.Text)
-            Dim sqldtreaDR As SqlDataReader = sqlcomd.ExecuteReader
-            If sqldtreaDR.Read Then
+            Dim customerReader As SqlDataReader = sqlcomd.ExecuteReader
+            If customerReader.Read Then
                 ' Any non-null CANCEL_FLAG counts as cancelled, whatever its value.
-                If Not IsDBNull(sqldtreaDR.Item("CANCEL_FLAG")) Then
+                If Not IsDBNull(customerReader.Item("CANCEL_FLAG")) Then
                     MsgBox("CUST-CODE นี้ได้ถูกยกเลิกแล้ว")
                     TbxCustCode.Text = ""
                     TbxCustCode.Focus()
                     ' Exit Sub inside Try still runs Finally, so the connection is closed.
                     Exit Sub
                 End If
-                TbxCustCode.Text = CStr(sqldtreaDR.Item("CUST_CODE"))
+                TbxCustCode.Text = CStr(customerReader.Item("CUST_CODE"))
                 ' CStr throws on a DB NULL name. The Catch below shows that message.
-                TbxCustName.Text = CStr(sqldtreaDR.Item("CUST_NAME"))
+                TbxCustName.Text = CStr(customerReader.Item("CUST_NAME"))
             Else
                 MsgBox("ไม่พบ CUST-CODE นี้")
                 TbxCustCode.Text = ""
@@ -152,8 +152,8 @@ Public Class PELNODEX33C
             "and BC.CUST_CODE = @CUST_CODE"
             sqlcomd.Parameters.AddWithValue("@BILL_TYPE", TbxBILL_TYPE.Text)
             sqlcomd.Parameters.AddWithValue("@CUST_CODE", TbxCustCode.Text)
-            Dim sqldtreader As SqlDataReader = sqlcomd.ExecuteReader
-            If sqldtreader.Read Then
+            Dim duplicateReader As SqlDataReader = sqlcomd.ExecuteReader
+            If duplicateReader.Read Then
                 MsgBox("กรอกรหัสลูกค้าซ้ำ")
                 TbxCustCode.Focus()
                 ' Finally still closes the connection before this exit.

@@ -212,7 +212,7 @@ Public Class ReportForm
         Dim Values(20) As ParameterDiscreteValue
         Dim Require As Boolean = False
         Dim dateValue(3) As String
-        Dim splashChar As Char = "/"
+        Dim slashChar As Char = "/"
         Dim matNoFrom As String = ""
         Dim matNoTo As String = ""
         Dim invNo As String = ""
@@ -250,7 +250,7 @@ Public Class ReportForm
                     ' Accepts d/m/yyyy with slashes, or exactly eight digits as ddmmyyyy. Any
                     ' other length throws and falls into the catch below.
                     If myDate.IndexOf("/") >= 0 Then
-                        dateValue = myDate.Split(splashChar)
+                        dateValue = myDate.Split(slashChar)
                     Else
                         If myDate.Length <> 8 Then
                             Throw New Exception("Not Date Format Exception.")

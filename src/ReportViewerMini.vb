@@ -21,7 +21,7 @@ Public Class ReportViewerMini
         ' field.
         pfs.Add(pf)
     End Sub
-    Public Sub ForcePaperSize(ByVal PaparSize As String)
+    Public Sub ForcePaperSize(ByVal PaperName As String)
         ' The list of paper names comes from the default printer.
         Dim dummyPrintDoc As New System.Drawing.Printing.PrintDocument
         Dim lcont As Integer
@@ -29,7 +29,7 @@ Public Class ReportViewerMini
 
         Try
             For lcont = 0 To dummyPrintDoc.PrinterSettings.PaperSizes.Count - 1
-                If dummyPrintDoc.PrinterSettings.PaperSizes(lcont).PaperName = PaparSize Then
+                If dummyPrintDoc.PrinterSettings.PaperSizes(lcont).PaperName = PaperName Then
                     ' The private kind field is read because the public Kind property reports
                     ' driver-specific sizes only as Custom.
                     kind = dummyPrintDoc.PrinterSettings.PaperSizes(lcont).GetType().GetField("kind", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dummyPrintDoc.PrinterSettings.PaperSizes(lcont))
