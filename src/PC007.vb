@@ -14,12 +14,11 @@ Public Class PC007
 
         Try
             Dim ReturnColumn As DevExpress.XtraGrid.Columns.GridColumn = CtrView.Columns(ColumnName)
-            ' LocateByValue searches from row 0. This form treats -999999 as "no row found", and
+            ' LocateByValue searches from row 0 and gives InvalidRowHandle when no row is found;
             ' btnSave_Click checks for the same value.
             IsFound = CtrView.LocateByValue(0, ReturnColumn, SearchText)
-            If IsFound = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then IsFound = -999999
             GridCtr.Tag = "FINDING"
-            If IsFound <> -999999 Then
+            If IsFound <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GridViewCtr.FocusedRowHandle = IsFound
             End If
             GridCtr.Tag = Nothing
@@ -313,7 +312,7 @@ Public Class PC007
                 LoadTable()
 
                 IsFound = FindGridRow(GridControl1, GridView1, "MC_CODE", Me.TbxMCCode.Text.Trim)
-                If IsFound <> -999999 Then
+                If IsFound <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                     Me.GridView1.FocusedRowHandle = IsFound
                 Else
                     Me.GridView1.FocusedRowHandle = RepeatIndexRow
