@@ -26,13 +26,10 @@ Partial Public Class MainMenu
         ' FormLogin.Closed fires before ShowDialog returns. By the time the next line runs,
         ' LoginForm_Closed has already shown this form, or closed it after a failed login.
         FormLogin.ShowDialog()
+        ' LoginForm_Closed has set the menu permissions and the program info on success.
         If Configuration.AuthenStatus = False Then
             Exit Sub
         End If
-        ' These two calls repeat what LoginForm_Closed has just done on success. GetProgramInfo
-        ' adds the description to the caption only once.
-        Set_MenuPermission()
-        GetProgramInfo()
 
         ' Built after both dialogs, so it uses whatever configuration they left behind.
         sqlconn.ConnectionString = Configuration.GetSqlConnString()
@@ -111,12 +108,8 @@ Partial Public Class MainMenu
         Me.LblServer.Text = "Server : " & Configuration.CFDataSource
         Me.LblDatabase.Text = " Database : " & Configuration.CFDatabase
         Me.LblVersion.Text = "Version : " & Application.ProductVersion
-        ' Appends rather than replaces, but skips the append when the caption already ends with
-        ' the same bracketed description.
-        Dim descSuffix As String = "   [ " & Configuration.CFDescription & " ]"
-        If Not Me.Text.EndsWith(descSuffix) Then
-            Me.Text = Me.Text & descSuffix
-        End If
+        ' Appends rather than replaces; it runs once, when the login closes.
+        Me.Text = Me.Text & "   [ " & Configuration.CFDescription & " ]"
     End Sub
 
     Private Sub btnReleaseNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
