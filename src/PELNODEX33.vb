@@ -214,8 +214,6 @@ Public Class PELNODEX33
             Else
                 rtn = False
             End If
-        Catch ex As Exception
-            Throw
         Finally
             sqlconn.Close()
         End Try

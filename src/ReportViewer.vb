@@ -448,9 +448,7 @@ Public Class ReportViewer
             process.ExecuteNonQuery()
 
 
-        Catch ex As Exception
-            ' On failure the error is passed on to the caller.
-            Throw
+            ' On failure the error is passed on to the caller once Finally has run.
         Finally
             rptConn.Close()
         End Try
@@ -500,8 +498,6 @@ Public Class ReportViewer
             process.ExecuteNonQuery()
 
 
-        Catch ex As Exception
-            Throw
         Finally
             rptConn.Close()
         End Try
