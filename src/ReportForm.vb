@@ -347,7 +347,7 @@ Public Class ReportForm
 
         If ReportID = "CSR47" Or ReportID = "CSR47B" Then
             ' CSR47 reports first run PELNODEX44_EXEC for the chosen month and year. A failure is
-            ' shown, and the report is still displayed afterwards.
+            ' shown. SelectReport lists no CSR47 report, so no report is displayed afterwards.
             Try
                 SqlConnection1.Open()
                 PELNODEX44Da.SelectCommand.Parameters("@P_MONTH").Value = Month
